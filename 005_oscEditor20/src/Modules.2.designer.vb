@@ -1,0 +1,4 @@
+Partial Public Class Modules
+    Inherits System.Windows.Forms.Form
+
+End Class
