@@ -450,10 +450,10 @@ Partial Public Class MainForm
     Public Shared Sub CreateProductsMainList(ByVal XMLString As String, ByVal root As String)
 
         Dim reader As StringReader = New StringReader(XMLString)
-        Dim speedImage As Image
+        Dim speedImage As System.Drawing.Image
 
 
-        speedImage = Image.FromFile("C:\Dokumente und Einstellungen\Admin\Eigene Dateien\Visual Studio Projects\xmlreader\bin\dvd\speed.gif")
+        speedImage = System.Drawing.Image.FromFile("C:\Dokumente und Einstellungen\Admin\Eigene Dateien\Visual Studio Projects\xmlreader\bin\dvd\speed.gif")
 
         ' As in CreateProductList, the check tests a fixed name but the remove and add use root,
         ' so callers pass "ProductsMain" as root.

@@ -28,10 +28,6 @@ Inherits DevExpress.XtraEditors.XtraForm
 #End Region
 
 #Region "Disable Close Button"
-	Private Const SC_CLOSE As Int32 = &HF060&
-	Private Declare Function RemoveMenu Lib "user32" (ByVal hMenu As Integer, ByVal nPosition As Integer, ByVal wFlags As Integer) As Integer
-	Private Declare Function DrawMenuBar Lib "user32" (ByVal hwnd As Integer) As Integer
-	Private Declare Function GetSystemMenu Lib "user32" (ByVal hwnd As Integer, ByVal bRevert As Integer) As Integer
 
 	''' <summary>
 	''' Runs on every activation, not just once, so the Close entry is removed again whenever the

@@ -42,7 +42,7 @@ Partial Public Class ProductsForm
                     Console.Write("Image Download failed: " & imagename)
                 End Try
 
-                Dim imageObject As Image
+                Dim imageObject As System.Drawing.Image
                 Dim sImagepath As String
 
                 ' If the file is missing or unreadable, imageObject stays Nothing, so both picture
@@ -50,7 +50,7 @@ Partial Public Class ProductsForm
                 Try
                     sImagepath = Application.StartupPath
                     sImagepath = sImagepath & "\images\" & imagename
-                    imageObject = Image.FromFile(sImagepath)
+                    imageObject = System.Drawing.Image.FromFile(sImagepath)
                 Catch
                 End Try
 

@@ -646,7 +646,7 @@ Partial Public Class settings
             MySQLPort.Text = 3306
         End If
 
-        Dim port As [Integer] = CInt(MySQLPort.Text)
+        Dim port As Integer = CInt(MySQLPort.Text)
         Dim server As [String] = MySQLHost.Text
 
         Dim client As New TcpClient()
