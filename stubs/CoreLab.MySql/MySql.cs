@@ -2,6 +2,7 @@
 using System;
 using System.Data;
 using System.Globalization;
+using System.Net;
 using System.Net.Sockets;
 using System.Text;
 using Mc = MySqlConnector;
@@ -15,11 +16,14 @@ namespace CoreLab.MySql
         /// <summary>The server's error number, or the client's (2003 host not reached, 2005 unknown host).</summary>
         public int Code { get; }
 
-        internal static MySqlException From(Mc.MySqlException e)
+        internal static MySqlException From(Mc.MySqlException e, string host = null)
         {
             int code = e.Number;
             if (e.ErrorCode == Mc.MySqlErrorCode.UnableToConnectToHost)
-                code = e.InnerException is SocketException s && s.SocketErrorCode == SocketError.HostNotFound ? 2005 : 2003;
+            {
+                code = 2003;
+                try { Dns.GetHostAddresses(host); } catch (SocketException) { code = 2005; }
+            }
             return new MySqlException(e.Message, code, e);
         }
     }
@@ -43,11 +47,12 @@ namespace CoreLab.MySql
             var b = new Mc.MySqlConnectionStringBuilder
             {
                 Server = Host, Port = (uint)Port, UserID = UserId, Password = Password, Database = Database,
-                SslMode = Mc.MySqlSslMode.None, AllowUserVariables = true, ConvertZeroDateTime = true
+                SslMode = Mc.MySqlSslMode.None, AllowUserVariables = true, ConvertZeroDateTime = true,
+                TreatTinyAsBoolean = false, GuidFormat = Mc.MySqlGuidFormat.None
             };
             Inner = new Mc.MySqlConnection(b.ConnectionString);
             try { Inner.Open(); }
-            catch (Mc.MySqlException e) { Inner = null; throw MySqlException.From(e); }
+            catch (Mc.MySqlException e) { Inner = null; throw MySqlException.From(e, Host); }
         }
 
         public void Close()
