@@ -70,6 +70,7 @@ namespace lorbeVia
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("lorbeVia.__HTMLed\0\0")]
     public class HTMLedClass : _HTMLed, HTMLed, __HTMLed_Event
     {
+        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] public virtual extern void _VtblGap7_482();
         
         /// <summary>
         /// Both positions go by reference, so the control can read and rewrite them; pass

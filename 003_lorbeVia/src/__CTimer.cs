@@ -31,7 +31,6 @@ namespace lorbeVia
     /// <summary>
     /// Delegate for the ThatTime event; its empty signature must match the event method.
     /// </summary>
-    [TypeLibType(16)]
     [ComVisible(false)]
     public delegate void __CTimer_ThatTimeEventHandler();
 }

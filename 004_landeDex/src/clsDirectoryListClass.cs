@@ -8,10 +8,9 @@ namespace landeDex {
     ///+ Item
     ///+ Count
     ///</summary>
-    [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("B78D633D-0D87-44BF-93B2-409EEA43A9D1")]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
-    public class clsDirectoryListClass : _clsDirectoryList, clsDirectoryList {
+    public partial class clsDirectoryListClass : _clsDirectoryList, clsDirectoryList {
 
         /// <summary>
         /// The index is passed as a VARIANT by reference, so a number or a string key can both be
@@ -19,15 +18,13 @@ namespace landeDex {
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809346)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
-        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        public virtual extern clsDirectoryItem Item([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct)] ref object Index);
+        public virtual clsDirectoryItem Item([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct)] ref object Index) => At(Index);
 
         /// <summary>
         /// Count is exposed as a method, not a property, so callers must invoke it with
         /// parentheses.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809347)]
-        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        public virtual extern int Count();
+        public virtual int Count() => items.Length;
     }
 }
