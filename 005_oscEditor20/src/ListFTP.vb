@@ -12,6 +12,59 @@ Partial Public Class ListFTP
 
     Public FileContents As String
 
+    ''' <summary>
+    ''' Lists the folders below settings.FTPDirectory, three levels deep, with the FTP login typed
+    ''' into the open settings dialog (the stored login if none is open). Each entry is the folder's
+    ''' path without its leading "/", which the selection handlers put back.
+    ''' </summary>
+    Private Sub ListFTP_Load(ByVal sender As Object, ByVal e As EventArgs)
+        Dim frm As Form
+        AxFTP.Host = MainForm.FTPHost
+        AxFTP.UserName = MainForm.FTPUser
+        AxFTP.Password = MainForm.FTPPassword
+        For Each frm In Application.OpenForms
+            If TypeOf frm Is settings Then
+                AxFTP.Host = CType(frm, settings).FTPHost.Text
+                AxFTP.UserName = CType(frm, settings).FTPUser.Text
+                AxFTP.Password = CType(frm, settings).FTPPassword.Text
+            End If
+        Next
+        If IsNumeric(MainForm.FTPPort) Then AxFTP.set_FTPPort(CInt(MainForm.FTPPort))
+        AxFTP.Passive = MainForm.FTPPassive
+        Cursor.Current = Cursors.WaitCursor
+        If AxFTP.connect() = True Then
+            ListFolders(IIf(settings.FTPDirectory = "", "/", settings.FTPDirectory), 3)
+            AxFTP.Disconnect()
+        Else
+            MessageBox.Show(ml_string(357, "FTP connection failed - please check host, user and password!"))
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub ListFolders(ByVal folder As String, ByVal depth As Integer)
+        Dim i As Object
+        Dim entry As landeDex.clsDirectoryItem
+        Dim child As String
+        Dim folders As New ArrayList
+        If Not AxFTP.SetCurrDirectory(folder) OrElse Not AxFTP.GetDirectoryListing("*") Then Exit Sub
+        For i = 1 To AxFTP.DirectoryList.Count
+            entry = AxFTP.DirectoryList.Item(i)
+            If entry.IsDirectory And entry.Name <> "." And entry.Name <> ".." Then
+                child = folder.TrimEnd("/"c) & "/" & entry.Name
+                folders.Add(child)
+                With lstRemote.Items.Add(child.TrimStart("/"c))
+                    .SubItems.Add(entry.Size.ToString)
+                    .SubItems.Add(entry.Modified.ToString)
+                End With
+            End If
+        Next
+        If depth > 1 Then
+            For Each child In folders
+                ListFolders(child, depth - 1)
+            Next
+        End If
+    End Sub
+
     Private Sub lbRemote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbRemote.Click
 
     End Sub

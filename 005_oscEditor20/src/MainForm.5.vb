@@ -122,6 +122,7 @@ Partial Public Class MainForm
 
 
     Public Shared Sub ShowMessages(ByVal View As Byte, ByVal SQL As String, ByVal root As String, ByVal FieldCnt As Integer)
+        SQLstring = SQL
         If ConnectionType = "PHP" Then
             If Not SQL.IndexOf("LIKE ") > 0 Then
                 SQL = HttpUtility.UrlEncode(SQL)

@@ -395,4 +395,38 @@ Partial Public Class ProductsForm
 
     End Sub
 
+    ''' <summary>
+    ''' A picture the user loads or pastes into ImageEdit1 replaces the selected product's image:
+    ''' it is saved over the downloaded copy (MainForm.CurrentImagePath) and uploaded by FTP under
+    ''' the same name below the FTP images folder.
+    ''' </summary>
+    Private Sub ImageEdit1_Modified(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImageEdit1.Modified
+        Dim imageName As String = Mid(MainForm.CurrentImagePath, Len(Application.StartupPath & "\images\") + 1)
+        If ImageEdit1.Image Is Nothing Or imageName = "" Then Exit Sub
+        Dim newImage As New Bitmap(ImageEdit1.Image)
+        Dim format As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
+        If LCase(Path.GetExtension(imageName)) = ".gif" Then format = System.Drawing.Imaging.ImageFormat.Gif
+        If LCase(Path.GetExtension(imageName)) = ".png" Then format = System.Drawing.Imaging.ImageFormat.Png
+        PictureBox1.Image = newImage
+        ' The old picture was read from the same file and holds it open until disposed.
+        If Not MainForm.imageObject Is Nothing Then MainForm.imageObject.Dispose()
+        MainForm.imageObject = newImage
+        Try
+            newImage.Save(MainForm.CurrentImagePath, format)
+            AxFTP.Host = MainForm.FTPHost
+            AxFTP.InitDir = MainForm.FTPImages
+            AxFTP.UserName = MainForm.FTPUser
+            AxFTP.Password = MainForm.FTPPassword
+            If AxFTP.connect() = True Then
+                AxFTP.SetCurrDirectory(MainForm.FTPImages)
+                If AxFTP.PutFileProgress(imageName.Replace("\", "/"), MainForm.CurrentImagePath) = True Then StatusBar1.Caption = "Image uploaded: " & imageName
+                AxFTP.Disconnect()
+            Else
+                MessageBox.Show(MLString.ml_string(357, "FTP connection failed - please check host, user and password!"))
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Image upload error: " & ex.Message)
+        End Try
+    End Sub
+
 End Class

@@ -673,7 +673,7 @@ Partial Public Class settings
     End Sub
 
     Private Sub SimpleButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim sqlform As New SQLForm
+        Dim sqlform As New SQL
         sqlform.Show()
     End Sub
 
@@ -734,7 +734,7 @@ Partial Public Class settings
     Private Sub SimpleButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSQL.Click
         If MainForm.DebugModus Then
             SaveSettings()
-            Dim sqlform As New SQLForm
+            Dim sqlform As New SQL
             sqlform.Show()
         End If
         
