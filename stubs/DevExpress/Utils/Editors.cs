@@ -286,7 +286,13 @@ namespace DevExpress.XtraEditors {
 		protected internal ImageEdit(RepositoryItem properties) : base(properties) {
 			AddInner(picture);
 			RefreshEditor();
+			picture.ContextMenu = new ContextMenu(new[] {
+				new MenuItem("Load...", (s, e) => { using (var d = new OpenFileDialog()) if (d.ShowDialog() == DialogResult.OK) SetByUser(Image.FromFile(d.FileName)); }),
+				new MenuItem("Paste", (s, e) => { if (Clipboard.ContainsImage()) SetByUser(Clipboard.GetImage()); }) });
 		}
+		/// <summary>Raised when the user loads or pastes a picture, not when code sets Image/EditValue.</summary>
+		public event EventHandler Modified;
+		public void SetByUser(Image image) { EditValue = image; Modified?.Invoke(this, EventArgs.Empty); }
 		public new RepositoryItemImageEdit Properties { get { return (RepositoryItemImageEdit)base.Properties; } }
 		public Image Image { get { return RepositoryItemImageEdit.ToImage(EditValue); } set { EditValue = value; } }
 		protected override void UpdateInner() {
