@@ -80,12 +80,12 @@ namespace DevExpress.XtraGrid {
 	/// <summary>Shows the rows of DataSource through its MainView; the embedded navigator removes the focused row.</summary>
 	public class GridControl : Control, ISupportInitialize {
 		internal readonly DataGridView Grid = Cells.NewGrid();
-		readonly ControlNavigator navigator = new ControlNavigator { Dock = DockStyle.Bottom, Visible = false };
-		object dataSource, removing, started;
+		readonly ControlNavigator navigator = new ControlNavigator { Visible = false };
+		object dataSource, removing;
+		bool useNavigator;
 		string dataMember = "";
 		BaseView mainView;
 		public GridControl() {
-			Grid.Dock = DockStyle.Fill;
 			Controls.Add(Grid);
 			Controls.Add(navigator);
 			Grid.MouseDown += (s, e) => OnMouseDown(e);
@@ -94,38 +94,35 @@ namespace DevExpress.XtraGrid {
 			Grid.CellBeginEdit += (s, e) => {
 				GridColumn c = View?.ColumnAt(e.ColumnIndex);
 				int row = e.RowIndex;
-				e.Cancel = c != null && row < View.RowCount && Cells.Edit(Grid, e.ColumnIndex, row, c.ColumnEdit, View.GetRowCellValue(row, c), v => View.SetRowCellValue(row, c, v));
+				e.Cancel = c != null && Cells.Edit(Grid, e.ColumnIndex, row, c.ColumnEdit, View.GetRowCellValue(row, c), v => View.SetRowCellValue(row, c, v));
 			};
-			Grid.CellValueChanged += (s, e) => {
-				InitNewRow(e.RowIndex);
-				View?.OnCellValueChanged(e.RowIndex, View.ColumnAt(e.ColumnIndex), View.GetRowCellValue(e.RowIndex, View.ColumnAt(e.ColumnIndex)));
-			};
+			Grid.CellValueChanged += (s, e) => View?.OnCellValueChanged(e.RowIndex, View.ColumnAt(e.ColumnIndex), View.GetRowCellValue(e.RowIndex, View.ColumnAt(e.ColumnIndex)));
 			Grid.ColumnWidthChanged += (s, e) => View?.OnColumnWidthChanged(e.Column.Tag as GridColumn);
-			Grid.UserAddedRow += (s, e) => InitNewRow(e.Row.Index - 1);
 			navigator.ButtonClick += (s, e) => removing = View?.GetRow(Grid.CurrentCellAddress.Y);
 			navigator.DefaultAction += (s, e) => {
 				var row = removing as DataRowView;
 				if (e.Button.ButtonType == NavigatorButtonType.Remove && row != null && row.Row.RowState != DataRowState.Deleted && row.Row.RowState != DataRowState.Detached) row.Delete();
-				var list = List as IBindingList;
-				if (e.Button.ButtonType == NavigatorButtonType.Append && list != null && list.AllowNew) {
-					((IEditableObject)list.AddNew()).EndEdit();
-					View?.OnInitNewRow(list.Count - 1);
+				var list = List as DataView;
+				if (e.Button.ButtonType == NavigatorButtonType.Append && list != null) {
+					DataRow added = list.Table.NewRow();
+					list.Table.Rows.Add(added);
+					View?.OnInitNewRow(list.Cast<DataRowView>().TakeWhile(v => v.Row != added).Count());
 				}
 			};
 		}
 		ColumnView View { get { return mainView as ColumnView; } }
-		/// <summary>Raises InitNewRow once for a row the user starts in the new item row, before its first CellValueChanged.</summary>
-		void InitNewRow(int rowHandle) {
-			var row = View?.GetRow(rowHandle) as DataRowView;
-			if (row == null || !row.IsNew || row == started) return;
-			started = row;
-			View.OnInitNewRow(rowHandle);
-		}
 		internal IList List { get { return Cells.List(dataSource, dataMember); } }
 		public object DataSource { get { return dataSource; } set { dataSource = value; RefreshDataSource(); } }
 		public string DataMember { get { return dataMember; } set { dataMember = value ?? ""; RefreshDataSource(); } }
 		public ControlNavigator EmbeddedNavigator { get { return navigator; } }
-		public bool UseEmbeddedNavigator { get { return navigator.Visible; } set { navigator.Visible = value; } }
+		public bool UseEmbeddedNavigator { get { return useNavigator; } set { useNavigator = navigator.Visible = value; PerformLayout(); } }
+		/// <summary>The rows fill the control above the navigator strip (whatever the designer set on the navigator).</summary>
+		protected override void OnLayout(LayoutEventArgs e) {
+			int h = useNavigator ? 24 : 0;
+			navigator.SetBounds(0, Height - h, Width, h);
+			Grid.SetBounds(0, 0, Width, Height - h);
+			base.OnLayout(e);
+		}
 		public BaseView MainView {
 			get { return mainView; }
 			set {
@@ -218,7 +215,7 @@ namespace DevExpress.XtraGrid.Views.Base {
 
 	/// <summary>A view of rows in columns. A row handle is the row's position in the grid's list; negative handles are no row.</summary>
 	public abstract class ColumnView : BaseView {
-		public const int InvalidRowHandle = int.MinValue, NewItemRowHandle = int.MinValue + 1;
+		public const int InvalidRowHandle = int.MinValue;
 		protected ColumnView() { Columns = new GridColumnCollection(this); }
 		public GridColumnCollection Columns { get; }
 		public event EventHandler<CellValueChangedEventArgs> CellValueChanged;
@@ -240,7 +237,6 @@ namespace DevExpress.XtraGrid.Views.Base {
 			row.BeginEdit();
 			row[column.FieldName] = value ?? DBNull.Value;
 			OnCellValueChanged(rowHandle, column, value);
-			if (row.IsNew) return;
 			if (Grid != null && Grid.IsHandleCreated && Grid.CurrentCellAddress.Y == rowHandle) Grid.BeginInvoke((Action)row.EndEdit);
 			else row.EndEdit();
 		}
@@ -255,7 +251,6 @@ namespace DevExpress.XtraGrid.Views.Base {
 		}
 		internal void OnInitNewRow(int rowHandle) { InitNewRow?.Invoke(this, new InitNewRowEventArgs(rowHandle)); }
 		internal GridColumn ColumnAt(int index) { return index >= 0 && Grid != null && index < Grid.Columns.Count ? Grid.Columns[index].Tag as GridColumn : null; }
-		internal virtual bool AllowNewRow { get { return false; } }
 
 		/// <summary>Puts the columns (one per field when there are none) into the grid and binds its rows.</summary>
 		internal void Attach() {
@@ -264,9 +259,9 @@ namespace DevExpress.XtraGrid.Views.Base {
 			if (Columns.Count == 0) foreach (PropertyDescriptor p in Cells.Fields(GridControl.List)) Columns.AddField(p.Name);
 			g.DataSource = null;
 			Build();
-			g.AllowUserToAddRows = AllowNewRow;
 			g.DataMember = GridControl.DataMember;
 			g.DataSource = GridControl.DataSource;
+			g.AllowUserToAddRows = false;
 		}
 		/// <summary>Hides the columns with a negative VisibleIndex; the grid puts the others in order once it shows.</summary>
 		internal void Order() {
@@ -276,7 +271,7 @@ namespace DevExpress.XtraGrid.Views.Base {
 		}
 		/// <summary>Puts the grid's columns in VisibleIndex order (the hidden ones last).</summary>
 		internal void Arrange() {
-			if (Grid != null && !Shown.Select(c => c.Col).SequenceEqual(Grid.Columns.Cast<DataGridViewColumn>())) Build();
+			if (Grid != null && !Shown.Select(c => c.Col).SequenceEqual(Grid.Columns.Cast<DataGridViewColumn>())) Attach();
 		}
 		IEnumerable<GridColumn> Shown { get { return Columns.OrderBy(c => c.VisibleIndex < 0 ? int.MaxValue : c.VisibleIndex); } }
 		void Build() {
@@ -312,14 +307,12 @@ namespace DevExpress.XtraGrid.Views.Grid {
 		public int RowHandle { get; }
 	}
 	public class GridOptionsView {
-		internal GridView View;
-		NewItemRowPosition newItemRowPosition;
 		public bool EnableAppearanceEvenRow { get; set; }
 		public bool EnableAppearanceOddRow { get; set; }
 		public bool ShowFooter { get; set; }
 		public bool ShowGroupPanel { get; set; } = true;
-		/// <summary>Bottom shows an empty row under the rows; typing in it adds a row (InitNewRow).</summary>
-		public NewItemRowPosition NewItemRowPosition { get { return newItemRowPosition; } set { newItemRowPosition = value; View.Attach(); } }
+		/// <summary>Held; a new row is added by the embedded navigator's Append button (InitNewRow).</summary>
+		public NewItemRowPosition NewItemRowPosition { get; set; }
 	}
 	public class GridViewAppearances {
 		public AppearanceObject ColumnFilterButton { get; } = new AppearanceObject();
@@ -349,9 +342,9 @@ namespace DevExpress.XtraGrid.Views.Grid {
 	}
 
 	public class GridView : ColumnView {
-		public GridView() { OptionsView = new GridOptionsView { View = this }; }
+		public GridView() { }
 		public GridView(GridControl grid) : this() { GridControl = grid; }
-		public GridOptionsView OptionsView { get; }
+		public GridOptionsView OptionsView { get; } = new GridOptionsView();
 		public GridViewAppearances Appearance { get; } = new GridViewAppearances();
 		public int BestFitMaxRowCount { get; set; }
 		public string ChildGridLevelName { get; set; }
@@ -361,14 +354,13 @@ namespace DevExpress.XtraGrid.Views.Grid {
 		public string PreviewFieldName { get; set; }
 		public string VertScrollTipFieldName { get; set; }
 		public string ViewCaption { get; set; }
-		internal override bool AllowNewRow { get { return OptionsView.NewItemRowPosition != NewItemRowPosition.None; } }
 		/// <summary>The row under a point of the grid control.</summary>
 		public GridHitInfo CalcHitInfo(Point pt) {
 			var hit = new GridHitInfo();
 			DataGridView g = GridControl?.MainView == this ? GridControl.Grid : null;
 			DataGridView.HitTestInfo t = g?.HitTest(pt.X, pt.Y);
 			if (t != null && t.RowIndex >= 0 && (t.Type == DataGridViewHitTestType.Cell || t.Type == DataGridViewHitTestType.RowHeader))
-				hit.RowHandle = t.RowIndex == g.NewRowIndex ? NewItemRowHandle : t.RowIndex;
+				hit.RowHandle = t.RowIndex;
 			return hit;
 		}
 		public BaseExportLink CreateExportLink(IExportProvider provider) { return new GridViewExportLink(this, provider); }
