@@ -182,7 +182,7 @@ namespace DevExpress.XtraGrid.Columns {
 		readonly ColumnView view;
 		internal GridColumnCollection(ColumnView view) { this.view = view; }
 		public GridColumn this[string fieldName] { get { return this.FirstOrDefault(c => c.FieldName == fieldName); } }
-		public GridColumn AddField(string fieldName) {
+		internal GridColumn AddField(string fieldName) {
 			var c = new GridColumn { FieldName = fieldName, Name = "col" + fieldName };
 			Add(c);
 			c.VisibleIndex = Count - 1;

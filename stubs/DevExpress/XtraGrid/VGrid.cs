@@ -5,6 +5,7 @@ using System.Collections.ObjectModel;
 using System.ComponentModel;
 using System.Data;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
 using DevExpress.XtraEditors.Controls;
@@ -52,10 +53,10 @@ namespace DevExpress.XtraVerticalGrid {
 			grid.Columns.Add(new DataGridViewTextBoxColumn { ReadOnly = true, Width = 100, DefaultCellStyle = { BackColor = SystemColors.Control, SelectionBackColor = SystemColors.Control, SelectionForeColor = SystemColors.ControlText } });
 			grid.Columns.Add(new DataGridViewTextBoxColumn { AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill });
 			Controls.Add(grid);
-			grid.CellFormatting += (s, e) => { if (e.ColumnIndex == 1) Cells.Format(Rows[e.RowIndex].Properties.RowEdit, Rows[e.RowIndex].Properties.Format, e); };
-			grid.CellPainting += (s, e) => { if (e.ColumnIndex == 1 && e.RowIndex >= 0) Cells.Paint(Rows[e.RowIndex].Properties.RowEdit, e); };
-			grid.CellBeginEdit += (s, e) => { BaseRow r = Rows[e.RowIndex]; e.Cancel = Cells.Edit(grid, 1, e.RowIndex, r.Properties.RowEdit, Value(r, 0), v => Post(r, v)); };
-			grid.CellValueChanged += (s, e) => { if (!filling && e.ColumnIndex == 1) Post(Rows[e.RowIndex], grid[1, e.RowIndex].Value); };
+			grid.CellFormatting += (s, e) => { if (e.ColumnIndex == 1) Cells.Format(RowAt(e.RowIndex).Properties.RowEdit, RowAt(e.RowIndex).Properties.Format, e); };
+			grid.CellPainting += (s, e) => { if (e.ColumnIndex == 1 && e.RowIndex >= 0) Cells.Paint(RowAt(e.RowIndex).Properties.RowEdit, e); };
+			grid.CellBeginEdit += (s, e) => { BaseRow r = RowAt(e.RowIndex); e.Cancel = Cells.Edit(grid, 1, e.RowIndex, r.Properties.RowEdit, Value(r, 0), v => Post(r, v)); };
+			grid.CellValueChanged += (s, e) => { if (!filling && e.ColumnIndex == 1) Post(RowAt(e.RowIndex), grid[1, e.RowIndex].Value); };
 		}
 		public object DataSource { get { return dataSource; } set { dataSource = value; Bind(); } }
 		public string DataMember { get { return dataMember; } set { dataMember = value ?? ""; Bind(); } }
@@ -94,21 +95,26 @@ namespace DevExpress.XtraVerticalGrid {
 		}
 		void OnListChanged(object sender, ListChangedEventArgs e) { if (!filling) Fill(); }
 		void Fill() { foreach (BaseRow r in Rows) Show(r); }
-		internal void Added(BaseRow row) { row.Grid = this; grid.Rows.Add(); Show(row); }
+		BaseRow RowAt(int index) { return (BaseRow)grid.Rows[index].Tag; }
+		internal void Added(BaseRow row) {
+			row.Grid = this;
+			if (row.Visible) grid.Rows[grid.Rows.Add()].Tag = row;
+			Show(row);
+		}
+		/// <summary>Lists the visible rows again (the grid holds only those).</summary>
+		internal void Relist() {
+			grid.Rows.Clear();
+			foreach (BaseRow row in Rows) if (row.Visible) grid.Rows[grid.Rows.Add()].Tag = row;
+			Fill();
+		}
 		internal void Show(BaseRow row) {
-			int i = Rows.IndexOf(row);
-			if (i < 0 || i >= grid.Rows.Count) return;
-			DataGridViewRow r = grid.Rows[i];
+			DataGridViewRow r = grid.Rows.Cast<DataGridViewRow>().FirstOrDefault(g => g.Tag == row);
+			if (r == null) return;
 			filling = true;
 			try {
 				r.Cells[0].Value = row.Properties.Caption;
 				r.Cells[1].Value = Value(row, 0);
 				r.Cells[1].ReadOnly = row.Properties.ReadOnly || list == null || list.Count == 0;
-				if (row.Height > 0) r.Height = row.Height;
-				if (r.Visible != row.Visible) {
-					if (!row.Visible && grid.CurrentCell != null && grid.CurrentCell.RowIndex == i) grid.CurrentCell = null;
-					r.Visible = row.Visible;
-				}
 			} finally { filling = false; }
 		}
 		/// <summary>Writes a value the user entered into the record and raises CellValueChanged.</summary>
@@ -142,14 +148,14 @@ namespace DevExpress.XtraVerticalGrid.Rows {
 
 	public class BaseRow {
 		internal VGridControl Grid;
-		int height;
 		bool visible = true;
 		public BaseRow() { Properties = new RowProperties(this); }
 		public string Name { get; set; }
 		public RowProperties Properties { get; }
 		public AppearanceObject Style { get; } = new AppearanceObject();
-		public int Height { get { return height; } set { height = value; Grid?.Show(this); } }
-		public bool Visible { get { return visible; } set { visible = value; Grid?.Show(this); } }
+		/// <summary>Held; the rows keep the grid's height (a changed row height draws wrong under Mono).</summary>
+		public int Height { get; set; }
+		public bool Visible { get { return visible; } set { if (visible == value) return; visible = value; Grid?.Relist(); } }
 	}
 
 	public class EditorRow : BaseRow {
