@@ -32,3 +32,4 @@ If($acc == 'CHANGE ME')
     }
     echo '</NewDataSet>';
 }
+else echo 'error: wrong bridge password';

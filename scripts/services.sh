@@ -21,7 +21,8 @@ start() {
   alive web || { rm -rf "$WWW"; cp -r "$OSC_ROOT/stubs/shop/www" "$WWW"; }
   mysqladmin ping >/dev/null 2>&1 || service mariadb start >/dev/null
   for _ in $(seq 50); do mysqladmin ping >/dev/null 2>&1 && break; sleep 0.2; done
-  # The shop's tables were made for the non-strict server mode it ran on.
+  # The shop's own server mode: MySQL before 5.7 (the shop's and the program's era) ran non-strict, truncating
+  # over-long or mistyped values with a warning where MariaDB's strict default rejects the whole statement.
   mysql -uroot <<SQL
 SET GLOBAL sql_mode = 'NO_ENGINE_SUBSTITUTION';
 DROP DATABASE IF EXISTS $OSC_DB_NAME;

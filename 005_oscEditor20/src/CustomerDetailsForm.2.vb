@@ -20,7 +20,7 @@ Partial Public Class CustomerDetailsForm
         Dim entry_gender As String
 
 
-        If rbMale.Checked = True Then : gender = "male" : ElseIf rbFemale.Checked = True Then : gender = "female" : Else : gender = "male" : End If
+        If rbMale.Checked = True Then : gender = "m" : ElseIf rbFemale.Checked = True Then : gender = "f" : Else : gender = "m" : End If
 
         Dim dummy As String
 
@@ -33,7 +33,7 @@ Partial Public Class CustomerDetailsForm
         Dim custgender As String = gender
         Dim custfirstname As String = EscapeSql(tbFirstname.Text)
         Dim custlastname As String = EscapeSql(tbLastName.Text)
-        Dim custbirth As String = EscapeSql(pdBirth.Text)
+        Dim custbirth As String = Format(pdBirth.DateTime, "yyyy-MM-dd")
         Dim custemail As String = EscapeSql(tbEmail.Text)
         Dim custadrid As String = 0
         ' adrid =0   then when order is done , the adr has two functions:
@@ -44,10 +44,10 @@ Partial Public Class CustomerDetailsForm
         Dim custpass As String = tbPassword.Text
         Dim md5pass As New MD5()
         custpass = md5pass.Encrypt(custpass)
-        Dim custnewsl As String = cbNewsletter.Checked
+        Dim custnewsl As String = If(cbNewsletter.Checked, "1", "0")
 
         sql_columns = "customers_gender,customers_firstname,customers_lastname,customers_dob,customers_email_address,customers_default_address_id,customers_telephone,customers_fax,customers_password,customers_newsletter "
-        sql_table = "customers"
+        sql_table = MainForm.TablePrefix & "customers"
         Try
             Dim sqlstring As String = "INSERT INTO " & sql_table & " (" & sql_columns & ") VALUES ('" & custgender & "','" & custfirstname & "','" & custlastname & "','" & custbirth & "','" & custemail & "'," & custadrid & ",'" & custphone & "','" & custfax & "','" & custpass & "','" & custnewsl & "')"
             System.Windows.Forms.MessageBox.Show(sqlstring)
@@ -61,7 +61,7 @@ Partial Public Class CustomerDetailsForm
         ' now insert the address data
 
         sql_columns = "customers_id,entry_gender,entry_company,entry_firstname,entry_lastname,entry_street_address,entry_suburb,entry_postcode,entry_city,entry_state,entry_country_id,entry_zone_id"
-        sql_table = "address_book"
+        sql_table = MainForm.TablePrefix & "address_book"
 
         If rbAdrMale.Checked = True Then : entry_gender = "m" : Else : entry_gender = "f" : End If
 

@@ -195,7 +195,7 @@ Public Class CustomersForm
         MainForm.ShowMessages(0, SQL, "Address", 13)
         MainForm.CreateAddressList(MainForm.XMLRes, "Address")
 
-        SQL = "Select customers_info_id,customers_info_date_of_last_logon,customers_info_number_of_logons,customers_info_date_account_created,customers_info_date_account_last_modified,global_product_notifications from " & MainForm.TablePrefix & "customers_info where customers_info_id =  " & addressId
+        SQL = "Select customers_info_id,customers_info_date_of_last_logon,customers_info_number_of_logons,customers_info_date_account_created,customers_info_date_account_last_modified,global_product_notifications from " & MainForm.TablePrefix & "customers_info where customers_info_id =  " & Long.Parse(view.GetRowCellDisplayText(gridView.RowHandle, Me.GridView2.Columns(0))).ToString()
         MainForm.ShowMessages(0, SQL, "CustomersInfo", 6)
         MainForm.CreateCustomersInfoList(MainForm.XMLRes, "CustomersInfo")
 

@@ -88,6 +88,13 @@ Partial Public Class DumpRestore
                 ' text.
                 MySQLDump.DumpText = enc.GetString(strBuf)
                 tmpStream.Close()
+                MainForm.mConnection.UserId = MainForm.user.Trim()
+                MainForm.mConnection.Password = MainForm.pass.Trim()
+                MainForm.mConnection.Host = MainForm.host.Trim()
+                MainForm.mConnection.Port = 3306
+                MainForm.mConnection.Database = MainForm.db.Trim()
+                MySQLDump.Connection = MainForm.mConnection
+                MySQLDump.Restore()
                 StatusBar.Panels(0).Text = "Load complete"
             End If
         End If

@@ -52,7 +52,7 @@ Public Class ListAdditionalFieldsDescr
             'Check for an additional Field to be filled
             If ColName <> "products_id" And ColName <> "language_id" And _
                ColName <> "products_name" And ColName <> "products_description" And _
-               ColName <> "products_url" And ColName <> "products_views" Then
+               ColName <> "products_url" And ColName <> "products_viewed" Then
                 'Additional Field, to be filled by the user
                 lvItem.SubItems.Add(fieldNum).Text = ">>Additional Field<<"
             Else

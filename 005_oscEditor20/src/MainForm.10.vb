@@ -32,9 +32,9 @@ Partial Public Class MainForm : Inherits DevExpress.XtraEditors.XtraForm
         ' so Substring(8) gives "\demo" and TrimStart leaves "demo". Replace removes every ".osc"
         ' in the path, not only the extension.
         appname = openDia.FileName.Replace(".osc", "")
-        lastindex = appname.LastIndexOf("\")
+        lastindex = appname.LastIndexOf(Path.DirectorySeparatorChar)
         appname = appname.Substring(lastindex)
-        appname = appname.TrimStart("\")
+        appname = appname.TrimStart(Path.DirectorySeparatorChar)
         Form.ActiveForm.Text = "Pelmero oscEditor <" + appname + ">"
 
         ' store xml settings registry data

@@ -99,7 +99,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BarButtonItemOrders_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemOrders.ItemClick
-        BarButtonItemCustomersModule.Enabled = False
+        BarButtonItemOrders.Enabled = False
         frmOrders.MdiParent = Me
         frmOrders.Show()
 

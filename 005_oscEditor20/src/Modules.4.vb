@@ -51,7 +51,7 @@ Partial Public Class Modules
                (DescripField <> "products_name") And _
                (DescripField <> "products_description") And _
                (DescripField <> "products_url") And _
-               (DescripField <> "products_views") Then
+               (DescripField <> "products_viewed") Then
                 tbDescrFieldName1.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 2 And _
@@ -60,7 +60,7 @@ Partial Public Class Modules
                (DescripField <> "products_name") And _
                (DescripField <> "products_description") And _
                (DescripField <> "products_url") And _
-               (DescripField <> "products_views") Then
+               (DescripField <> "products_viewed") Then
                 tbDescrFieldName2.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 3 And _
@@ -69,7 +69,7 @@ Partial Public Class Modules
                (DescripField <> "products_name") And _
                (DescripField <> "products_description") And _
                (DescripField <> "products_url") And _
-               (DescripField <> "products_views") Then
+               (DescripField <> "products_viewed") Then
                 tbDescrFieldName3.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 4 And _
@@ -78,7 +78,7 @@ Partial Public Class Modules
                (DescripField <> "products_name") And _
                (DescripField <> "products_description") And _
                (DescripField <> "products_url") And _
-               (DescripField <> "products_views") Then
+               (DescripField <> "products_viewed") Then
                 tbDescrFieldName4.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 5 And _
@@ -86,7 +86,7 @@ Partial Public Class Modules
                   (DescripField <> "language_id") And _
                   (DescripField <> "products_name") And _
                   (DescripField <> "products_url") And _
-                  (DescripField <> "products_views") Then
+                  (DescripField <> "products_viewed") Then
                 tbDescrFieldName5.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 6 And _
@@ -94,7 +94,7 @@ Partial Public Class Modules
              (DescripField <> "language_id") And _
              (DescripField <> "products_name") And _
              (DescripField <> "products_url") And _
-             (DescripField <> "products_views") Then
+             (DescripField <> "products_viewed") Then
                 tbDescrFieldName6.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 7 And _
@@ -102,7 +102,7 @@ Partial Public Class Modules
                 (DescripField <> "language_id") And _
                 (DescripField <> "products_name") And _
                 (DescripField <> "products_url") And _
-                (DescripField <> "products_views") Then
+                (DescripField <> "products_viewed") Then
                 tbDescrFieldName7.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 8 And _
@@ -110,7 +110,7 @@ Partial Public Class Modules
                 (DescripField <> "language_id") And _
                 (DescripField <> "products_name") And _
                 (DescripField <> "products_url") And _
-                (DescripField <> "products_views") Then
+                (DescripField <> "products_viewed") Then
                 tbDescrFieldName8.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 9 And _
@@ -118,7 +118,7 @@ Partial Public Class Modules
                 (DescripField <> "language_id") And _
                 (DescripField <> "products_name") And _
                 (DescripField <> "products_url") And _
-                (DescripField <> "products_views") Then
+                (DescripField <> "products_viewed") Then
                 tbDescrFieldName9.Text = DescripField
                 FieldNumb += 1
             ElseIf FieldNumb = 10 And _
@@ -126,7 +126,7 @@ Partial Public Class Modules
                 (DescripField <> "language_id") And _
                 (DescripField <> "products_name") And _
                 (DescripField <> "products_url") And _
-                (DescripField <> "products_views") Then
+                (DescripField <> "products_viewed") Then
                 tbDescrFieldName10.Text = DescripField
                 FieldNumb += 1
             End If

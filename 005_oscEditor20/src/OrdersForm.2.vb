@@ -230,8 +230,6 @@ Partial Public Class OrdersForm
             End Try
 
             Try
-                Me.ColumnNameSummary(7, "Currency", -1, 150, True)
-                Me.ColumnNameSummary(8, "Currency", -1, 150, True)
             Catch ex As Exception
                 MessageBox.Show("Column Names error summary 2" & ex.Message)
             End Try
@@ -261,7 +259,7 @@ Partial Public Class OrdersForm
                 ' Set the DisplayMember and ValueMember properties
 
                 MyRepositoryLookUp1.DisplayMember = "f2"
-                MyRepositoryLookUp1.ValueMember = "f1"
+                MyRepositoryLookUp1.ValueMember = "f2"
                 ' Assign the repository item to the row.
                 Rowob.RowEdit = MyRepositoryLookUp1
                 MyRepositoryLookUp1.PopulateColumns()
@@ -368,59 +366,57 @@ Partial Public Class OrdersForm
             ValueToUpdate = e.Value ' assign variable
 
             If e.Column.Name = "colf2" Then
-                FieldName = "customers_gender"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_id"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf3" Then
-                FieldName = "customers_firstname"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_name"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf4" Then
-                FieldName = "customers_lastname"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_company"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf5" Then
-                FieldName = "customers_dob"
-                Where = "" & TablePrefix & "customers"
-                Dim myDate As String = CStr(e.Value)
-                ValueToUpdate = ConvertDateToMySQL(myDate)
+                FieldName = "customers_street_address"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf6" Then
-                FieldName = "customers_email_address"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_suburb"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf8" Then
-                FieldName = "customers_telephone"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_postcode"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
 
             If e.Column.Name = "colf9" Then
-                FieldName = "customers_fax"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_state"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
             If e.Column.Name = "colf10" Then
-                FieldName = "customers_password"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_country"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
             If e.Column.Name = "colf11" Then
-                FieldName = "customers_newsletter"
-                Where = "" & TablePrefix & "customers"
+                FieldName = "customers_telephone"
+                Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
@@ -431,7 +427,7 @@ Partial Public Class OrdersForm
         Try
             If FieldName <> "" And customerNo <> "" Then
                 Dim UpdateSQL As String
-                UpdateSQL = "Update " & Where & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where customers_id = " & customerNo & submissionnumber
+                UpdateSQL = "Update " & Where & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where orders_id = " & customerNo & submissionnumber
                 ShowMessages(0, UpdateSQL, "Update", 0)
                 StatusBar1.Text = "Value updated for " & e.Column.Caption & "(" & FieldName & ")"
             Else
@@ -470,58 +466,58 @@ Partial Public Class OrdersForm
             End Try
 
             If e.Row.Name = "rowf3" Then
-                FieldName = "entry_gender"
-                Where = "address_book"
+                FieldName = "customers_name"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf4" Then
-                FieldName = "entry_company"
-                Where = "address_book"
+                FieldName = "customers_company"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf5" Then
-                FieldName = "entry_firstname"
-                Where = "address_book"
+                FieldName = "customers_street_address"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf6" Then
-                FieldName = "entry_lastname"
-                Where = "address_book"
+                FieldName = "customers_suburb"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf7" Then
-                FieldName = "entry_street_address"
-                Where = "address_book"
+                FieldName = "customers_city"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf8" Then
-                FieldName = "entry_suburb"
-                Where = "address_book"
+                FieldName = "customers_postcode"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf9" Then
-                FieldName = "entry_postcode"
-                Where = "address_book"
+                FieldName = "customers_state"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf10" Then
-                FieldName = "entry_city"
-                Where = "address_book"
+                FieldName = "customers_country"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf11" Then
-                FieldName = "entry_state"
-                Where = "address_book"
+                FieldName = "customers_telephone"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf12" Then
-                FieldName = "entry_country_id"
-                Where = "address_book"
+                FieldName = "customers_email_address"
+                Where = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf13" Then
-                FieldName = "entry_zone_id"
-                Where = "address_book"
+                FieldName = "customers_address_format_id"
+                Where = "orders"
                 AptQuotes = "'"
             End If
 
@@ -531,7 +527,7 @@ Partial Public Class OrdersForm
         If FieldName <> "" Then
 
             Try
-                UpdateSQL = "Update " & TablePrefix & Where & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where address_book_id = " & CustomerID & submissionnumber
+                UpdateSQL = "Update " & TablePrefix & Where & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where orders_id = " & CustomerID & submissionnumber
                 ShowMessages(0, UpdateSQL, "Update", 0)
                 StatusBar1.Text = "Values updated (" & FieldName & ")"
             Catch

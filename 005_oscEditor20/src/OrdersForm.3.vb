@@ -44,7 +44,7 @@ Partial Public Class OrdersForm
         bnorderattributes.DataMember = "ProductAttributes"
         Try
             bnorders.Bands.Add(bnorderattributes)
-            myrpt.Bands.Item("DetailsAttributes").Height = 30
+            bnorders.Bands.Item("DetailsAttributes").Height = 30
         Catch ex As Exception
             MessageBox.Show("Add Det Bands: " & ex.Message)
         End Try
@@ -70,12 +70,12 @@ Partial Public Class OrdersForm
 
 
         Try
-            bncustomer.Controls.Add(CreateBoundLabel("Quantity", "OrderedProducts", "f9", 0, 1, 50))
-            bncustomer.Controls.Add(CreateBoundLabel("Model", "OrderedProducts", "f4", 50, 1, 100))
-            bncustomer.Controls.Add(CreateBoundLabel("Product", "OrderedProducts", "f5", 150, 1, 250))
-            bncustomer.Controls.Add(CreateBoundLabel("Tax", "OrderedProducts", "f8", 400, 1, 50))
-            bncustomer.Controls.Add(CreateBoundLabel("Price", "OrderedProducts", "f6", 450, 1, 80))
-            bncustomer.Controls.Add(CreateBoundLabel("TotalPrice", "OrderedProducts", "f7", 530, 1, 80))
+            bndetail.Controls.Add(CreateBoundLabel("Quantity", "OrderedProducts", "f9", 0, 1, 50))
+            bndetail.Controls.Add(CreateBoundLabel("Model", "OrderedProducts", "f4", 50, 1, 100))
+            bndetail.Controls.Add(CreateBoundLabel("Product", "OrderedProducts", "f5", 150, 1, 250))
+            bndetail.Controls.Add(CreateBoundLabel("Tax", "OrderedProducts", "f8", 400, 1, 50))
+            bndetail.Controls.Add(CreateBoundLabel("Price", "OrderedProducts", "f6", 450, 1, 80))
+            bndetail.Controls.Add(CreateBoundLabel("TotalPrice", "OrderedProducts", "f7", 530, 1, 80))
 
         Catch ex As Exception
             MessageBox.Show("Add Labels: " & ex.Message)

@@ -233,7 +233,7 @@ Partial Public Class settings
         End Try
     End Sub
 
-    Private Sub SimpleButton3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SimpleButton3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         If tbPHPpassword.Text <> "" Then
             Dim newsrc As String
             Dim theFile As String = Application.StartupPath
@@ -449,9 +449,10 @@ Partial Public Class settings
 
         If phpURL.Text <> "" And phpURL.Text.EndsWith("phpbridge.php") Then
 
-            ' Set before querying, so bridge calls use the URL as typed. This stays in MainForm
-            ' even if the dialog is then cancelled.
+            ' Set before querying, so the calls go through the bridge at the URL as typed. Both stay
+            ' in MainForm even if the dialog is then cancelled.
             MainForm.url = phpURL.Text
+            MainForm.ConnectionType = "PHP"
             ' Each ShowMessages call leaves its answer in MainForm.XMLRes, so each value must be
             ' copied out before the next call.
             MainForm.ShowMessages(1, "includes/configure.php-DB_DATABASE", "Config", 1)

@@ -25,7 +25,7 @@ namespace DevExpress.XtraBars.Docking
     public class ControlContainer : Panel
     {
         public ControlContainer() { base.Dock = DockStyle.Fill; }
-        public override DockStyle Dock { get => base.Dock; set { } }
+        public override DockStyle Dock { get => base.Dock; set { base.Dock = DockStyle.Fill; } } // an Anchor set before undocks it
     }
 
     /// <summary>A panel docked on its form (as Dock says), or a part of a parent panel: a parent splits its area among its
