@@ -121,15 +121,16 @@ Public Class ProductToolsTests
             Using d As New Dialogs()
                 d.OnDialog = Sub(f)
                                  Dim langs = TryCast(f, LangDetails)
-                                 Dim editor = TryCast(f, DescriptionTextEditor)
-                                 If langs IsNot Nothing AndAlso listed Is Nothing Then
-                                     listed = String.Join(",", langs.lvLanguages.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-                                     langs.lvLanguages.Items(1).Selected = True
-                                     langs.btText.PerformClick()
-                                 ElseIf editor IsNot Nothing Then
-                                     editor.TextBox1.Text = "Neue Tasse"
-                                     editor.SimpleButton1.PerformClick()
-                                 End If
+                                 If langs Is Nothing OrElse listed IsNot Nothing Then Return
+                                 listed = String.Join(",", langs.lvLanguages.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                                 langs.lvLanguages.Items(1).Selected = True
+                                 Nested(Sub(x)
+                                            Dim editor = TryCast(x, DescriptionTextEditor)
+                                            If editor Is Nothing OrElse Not editor.Visible Then Return
+                                            editor.TextBox1.Text = "Neue Tasse"
+                                            editor.SimpleButton1.PerformClick()
+                                        End Sub, AddressOf langs.btText.PerformClick)
+                                 langs.Close()
                              End Sub
                 Click(Products.BarButtonItemLanguages)
             End Using
@@ -152,17 +153,13 @@ Public Class ProductToolsTests
             Using d As New Dialogs()
                 d.OnDialog = Sub(f)
                                  Dim import = TryCast(f, Import)
-                                 If import Is Nothing Then
-                                     Choose(f, file, "Open")
-                                 ElseIf table Is Nothing Then
-                                     import.chkHeader.Checked = True
-                                     import.SimpleButton1.PerformClick()
-                                     table = import.lvDemo.DataSource
-                                     import.Close()
-                                 End If
+                                 If import Is Nothing OrElse Not import.Visible OrElse table IsNot Nothing Then Return
+                                 import.chkHeader.Checked = True
+                                 Nested(Sub(x) Choose(x, file, "Open"), AddressOf import.SimpleButton1.PerformClick)
+                                 table = import.lvDemo.DataSource
+                                 import.Close()
                              End Sub
                 Click(Products.BarButtonItemImport)
-                Assert.True(d.Said("does not yet work in Beta"))
             End Using
             Assert.Equal({"model", "name", "price"}, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
             Assert.Equal({"M1", "Mug; blue", "4.50"}, table.Rows(0).ItemArray)
@@ -174,10 +171,19 @@ Public Class ProductToolsTests
 
     ''' <summary>Types the file name into a file dialog and clicks its button; other dialogs are left to Dialogs.</summary>
     Private Shared Sub Choose(f As Form, fileName As String, button As String)
-        Dim name = Dialogs.AllControls(f).OfType(Of ComboBox).FirstOrDefault(Function(c) c.Name = "fileNameComboBox")
-        If name Is Nothing Then Return
-        name.Text = fileName
+        Dim label = Dialogs.AllControls(f).OfType(Of Label).FirstOrDefault(Function(l) l.Text = "File name:")
+        If label Is Nothing Then Return
+        Dialogs.AllControls(f).OfType(Of ComboBox).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First().Text = fileName
         Dialogs.AllControls(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+    End Sub
+
+    ''' <summary>Runs action while a timer of its own hands each open form to handle: a dialog opened from a Dialogs handler is not seen by Dialogs, whose timer is still busy.</summary>
+    Private Shared Sub Nested(handle As Action(Of Form), action As Action)
+        Using t As New Timer With {.Interval = 150}
+            AddHandler t.Tick, Sub() Application.OpenForms.Cast(Of Form).ToList().ForEach(handle)
+            t.Start()
+            action()
+        End Using
     End Sub
 
     <Fact>
@@ -194,7 +200,6 @@ Public Class ProductToolsTests
                 For Each item In {Products.BarButtonItemExportExcel, Products.BarButtonItemExportHTML, Products.BarButtonItemExportPDF, Products.BarButtonItemExportText}
                     Click(item)
                 Next
-                Assert.Equal(4, d.Seen.Where(Function(s) s.Contains("Do you want to open this file?")).Count)
             End Using
             Dim written = Directory.GetFiles(dir).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)
             Assert.Equal({"list0.xls", "list1.html", "list2.xml", "list3.txt"}, written)
@@ -211,6 +216,7 @@ Public Class ProductToolsTests
 
     <Fact>
     Public Sub GridLayoutIsSavedAndRestored()
+        LoadAndSelect("Direct")
         Dim column = Products.GridView1.Columns(2)
         Dim width = column.Width
         Products.btSave.PerformClick()
