@@ -51,7 +51,7 @@ Public Class DescriptionEditor
         Catch exc As Exception
             MessageBox.Show("Error getting Values for HTML Editor: " & exc.Message)
         End Try
-        MainForm.ds.Tables("Products").Rows(MainForm.RowNbr)(17) = Me.AxHTMLed2.DocumentHTML
+        For Each rowView As Data.DataRowView In updateData : rowView(17) = Me.AxHTMLed2.DocumentHTML : Next
         LangDetails.LanguageDetailsID = 0
         Me.Close()
     End Sub

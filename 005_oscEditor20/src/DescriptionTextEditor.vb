@@ -38,7 +38,7 @@ Public Class DescriptionTextEditor
 			MessageBox.Show("Error getting Values for HTML Editor: " & SystemException.Message)
 		End Try
 
-		MainForm.ds.Tables("Products").Rows(MainForm.RowNbr).Item(17) = TextBox1.Text
+		For Each rowView As DataRowView In dvProducts : rowView.Item(17) = TextBox1.Text : Next
 		LangDetails.LanguageDetailsID = 0
 		Me.Close()
 	End Sub

@@ -35,7 +35,7 @@ Partial Public Class MainForm : Inherits DevExpress.XtraEditors.XtraForm
         lastindex = appname.LastIndexOf(Path.DirectorySeparatorChar)
         appname = appname.Substring(lastindex)
         appname = appname.TrimStart(Path.DirectorySeparatorChar)
-        Form.ActiveForm.Text = "Pelmero oscEditor <" + appname + ">"
+        Me.Text = "Pelmero oscEditor <" + appname + ">"
 
         ' store xml settings registry data
         a.SaveSetting("phpURL", url)

@@ -199,6 +199,7 @@ Partial Public Class MainForm
 	''' </summary>
 	Public Shared Sub CreateOrdersList(ByVal XMLString As String, ByVal root As String)
 		If ds.Tables.Contains(root) Then
+			ds.Relations.Clear()
 			ds.Tables.Remove(root)
 			ds.Tables.Add(root)
 		Else

@@ -389,9 +389,8 @@ Partial Public Class MainForm
 
     Public Shared Function CreateFilteredView(ByVal tbl As DataTable, ByVal filterString As String) As FilteredDataView
         Dim view As FilteredDataView = New FilteredDataView(tbl)
-        ' The filter text is only recorded in the shared filterString. The view is built before it
-        ' is set and is returned without a RowFilter.
         MainForm.filterString = filterString
+        view.RowFilter = filterString
         Return view
     End Function
     Private Sub Grid_DataNavigator1_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs)

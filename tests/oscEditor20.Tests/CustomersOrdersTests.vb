@@ -142,11 +142,15 @@ Public Class CustomersOrdersTests
         MainForm.TablePrefix = "missing_"
         Try
             Using d As New Dialogs
-                AddAnna().Dispose()
+                Try
+                    AddAnna()
+                Catch ex As TargetInvocationException ' the failed INSERT leaves no id to read
+                End Try
             End Using
             Assert.Equal(0L, CLng(Shop.Scalar("select count(*) from customers where customers_lastname='Neu'")))
         Finally
             MainForm.TablePrefix = ""
+            Application.OpenForms.OfType(Of CustomerDetailsForm).ToList().ForEach(Sub(c) c.Dispose())
             Shop.Scalar("delete from customers where customers_lastname='Neu'")
             Shop.Scalar("delete from address_book where entry_street_address='Hauptstr. 5'")
         End Try
@@ -208,7 +212,7 @@ Public Class CustomersOrdersTests
                 f.GridView4.SetRowCellValue(0, f.GridView4.Columns("f3"), "Maximilian Muster")
                 Grid(f.vgOrdersDetails)(1, 6).Value = "Potsdam"
                 Assert.Equal("Maximilian Muster|Potsdam", Shop.Scalar("select concat_ws('|',customers_name,customers_city) from orders where orders_id=1"))
-                Assert.Equal("Max|Berlin", Shop.Scalar("select concat_ws('|',customers_firstname,entry_city) from customers join address_book on address_book_id=1 where customers_id=1"))
+                Assert.Equal("Max|Berlin", Shop.Scalar("select concat_ws('|',c.customers_firstname,a.entry_city) from customers c join address_book a on a.address_book_id=1 where c.customers_id=1"))
             End Using
         Finally
             Shop.Scalar("update orders set customers_name='Max Muster',customers_city='Berlin' where orders_id=1")

@@ -30,7 +30,10 @@ Public Class Dialogs
     End Function
 
     Private Shared Function AllText(f As Form) As IEnumerable(Of String)
-        Return AllControls(f).Select(Function(x) x.Text).Where(Function(t) t <> "")
+        ' Mono draws a message box's text instead of putting it in a control: it is in a private field.
+        Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim boxText = If(field Is Nothing, "", CStr(field.GetValue(f)))
+        Return {boxText}.Concat(AllControls(f).Select(Function(x) x.Text)).Where(Function(t) t <> "")
     End Function
 
     ''' <summary>Runs the message loop for a while, so that shown forms lay out and timers fire.</summary>

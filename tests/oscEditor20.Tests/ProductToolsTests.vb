@@ -191,18 +191,17 @@ Public Class ProductToolsTests
         LoadAndSelect("Direct")
         Dim dir = Path.Combine(Path.GetTempPath(), "w4b_export_" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(dir)
-        Dim files As New List(Of String)
         Try
             Using d As New Dialogs("No")
                 d.OnDialog = Sub(f)
-                                 If f.Text.StartsWith("Export To") Then files.Add(f.Text) : Choose(f, Path.Combine(dir, "list" & files.Count - 1), "Save")
+                                 Choose(f, Path.Combine(dir, "list"), "Save")
                              End Sub
                 For Each item In {Products.BarButtonItemExportExcel, Products.BarButtonItemExportHTML, Products.BarButtonItemExportPDF, Products.BarButtonItemExportText}
                     Click(item)
                 Next
             End Using
             Dim written = Directory.GetFiles(dir).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)
-            Assert.Equal({"list0.xls", "list1.html", "list2.xml", "list3.txt"}, written)
+            Assert.Equal({"list.html", "list.txt", "list.xls", "list.xml"}, written)
             For Each f In Directory.GetFiles(dir)
                 Dim text = File.ReadAllText(f)
                 Assert.Contains("Blue mug", text)

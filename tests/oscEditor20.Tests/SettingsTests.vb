@@ -210,9 +210,9 @@ Public Class SettingsTests
 
     <Theory, InlineData("Direct"), InlineData("PHP")>
     Public Sub AdditionalColumns_AreDiscoveredSavedAndLoadedWithTheProducts(connectionType As String)
-        Shop.Scalar("ALTER TABLE products ADD products_extra1 varchar(32)")
-        Shop.Scalar("ALTER TABLE products_attributes ADD attributes_extra1 varchar(16)")
-        Shop.Scalar("ALTER TABLE products_description ADD products_extra_text varchar(32)")
+        Shop.Scalar("ALTER TABLE products ADD IF NOT EXISTS products_extra1 varchar(32)")
+        Shop.Scalar("ALTER TABLE products_attributes ADD IF NOT EXISTS attributes_extra1 varchar(16)")
+        Shop.Scalar("ALTER TABLE products_description ADD IF NOT EXISTS products_extra_text varchar(32)")
         Shop.Scalar("UPDATE products SET products_extra1 = 'EXTRA-1' WHERE products_id = 1")
         Dim listed As New List(Of String)
         Try
