@@ -33,7 +33,7 @@ Partial Public Class CustomerDetailsForm
         Dim custgender As String = gender
         Dim custfirstname As String = EscapeSql(tbFirstname.Text)
         Dim custlastname As String = EscapeSql(tbLastName.Text)
-        Dim custbirth As String = Format(pdBirth.DateTime, "yyyy-MM-dd")
+        Dim custbirth As String = If(pdBirth.Text = "", "", Format(pdBirth.DateTime, "yyyy-MM-dd"))
         Dim custemail As String = EscapeSql(tbEmail.Text)
         Dim custadrid As String = 0
         ' adrid =0   then when order is done , the adr has two functions:

@@ -10,6 +10,7 @@ Public Class ProductToolsTests
     Private Sub LoadAndSelect(connectionType As String)
         Shop.Use(connectionType)
         Click(Products.BarButtonItemLoadData)
+        MainForm.Language = "1"
         MainForm.SetFilterString("[f1] = '3' and [f19]='1'")
         MainForm.ProductNbr = "2"
         MainForm.RowNbr = Enumerable.Range(0, Products.GridView1.RowCount).First(Function(r) Products.GridView1.GetRowCellDisplayText(r, Products.GridView1.Columns(1)) = "2")
@@ -20,7 +21,7 @@ Public Class ProductToolsTests
     End Sub
 
     Private Shared Function Descr(product As Integer, language As Integer) As String
-        Return CStr(Shop.Scalar("select products_description from products_description where products_id=" & product & " and language_id=" & language))
+        Return CStr(Shop.Scalar("select products_description from products_description where products_id=@p0 and language_id=@p1", product, language))
     End Function
 
     Private Shared Function InMemory(product As Integer, language As Integer) As String
@@ -28,7 +29,7 @@ Public Class ProductToolsTests
     End Function
 
     Private Shared Sub SetDescr(product As Integer, language As Integer, text As String)
-        Shop.Scalar("update products_description set products_description='" & text.Replace("'", "''") & "' where products_id=" & product & " and language_id=" & language)
+        Shop.Scalar("update products_description set products_description=@p2 where products_id=@p0 and language_id=@p1", product, language, text)
     End Sub
 
     <Theory, InlineData("Direct"), InlineData("PHP")>

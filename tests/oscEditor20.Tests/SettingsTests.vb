@@ -9,6 +9,7 @@ Public Class KeepSettings
     Implements IDisposable
     Private ReadOnly Fields As New Dictionary(Of FieldInfo, Object)
     Private ReadOnly Files As New Dictionary(Of String, Byte())
+    Private ReadOnly FormsBefore As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
 
     Public Sub New()
         For Each f In GetType(MainForm).GetFields(BindingFlags.Public Or BindingFlags.Static).Where(Function(x) Not x.IsInitOnly)
@@ -25,7 +26,7 @@ Public Class KeepSettings
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToList() : f.Dispose() : Next
+        For Each f In Application.OpenForms.Cast(Of Form).Except(FormsBefore).ToList() : f.Dispose() : Next
         For Each p In Fields : p.Key.SetValue(Nothing, p.Value) : Next
         For Each p In Files
             If p.Value Is Nothing Then File.Delete(p.Key) Else File.WriteAllBytes(p.Key, p.Value)
@@ -214,7 +215,7 @@ Public Class SettingsTests
         Shop.Scalar("ALTER TABLE products_attributes ADD IF NOT EXISTS attributes_extra1 varchar(16)")
         Shop.Scalar("ALTER TABLE products_description ADD IF NOT EXISTS products_extra_text varchar(32)")
         Shop.Scalar("UPDATE products SET products_extra1 = 'EXTRA-1' WHERE products_id = 1")
-        Dim listed As New List(Of String)
+        Dim listed As New List(Of String), products As New ProductsForm
         Try
             Using d = KeepSettings.Answer("OK", Sub(dlg)
                                                     Dim l = Dialogs.AllControls(dlg).OfType(Of ListView).FirstOrDefault()
@@ -231,13 +232,17 @@ Public Class SettingsTests
                 m.tbfieldcaption1.Text = "Extra" : m.cbfieldactive1.Checked = True
                 m.btSave.PerformClick()
                 Assert.Equal({"products_extra1", "Extra", "True"}, {MainForm.ProductsAddFieldName(0), MainForm.ProductsAddFieldCaption(0), MainForm.a.GetSetting("ProductsAddFieldActive1")})
-                MainForm.frmProductsGrid.LoadData()
+                ' the products window as at the next start: its grid takes the columns of its first load
+                MainForm.frmProductsGrid = products
+                products.LoadData()
                 Assert.Contains(MainForm.ds.Tables("Products").Rows.Cast(Of DataRow), Function(r) r.ItemArray.Contains("EXTRA-1"))
             End Using
         Finally
-            Shop.Scalar("ALTER TABLE products DROP products_extra1")
-            Shop.Scalar("ALTER TABLE products_attributes DROP attributes_extra1")
-            Shop.Scalar("ALTER TABLE products_description DROP products_extra_text")
+            products.Dispose()
+            ' COPY rebuilds the table: MariaDB's instant drop keeps the column's room, and repeated runs outgrow the row size
+            Shop.Scalar("ALTER TABLE products DROP products_extra1, ALGORITHM=COPY")
+            Shop.Scalar("ALTER TABLE products_attributes DROP attributes_extra1, ALGORITHM=COPY")
+            Shop.Scalar("ALTER TABLE products_description DROP products_extra_text, ALGORITHM=COPY")
         End Try
     End Sub
 
@@ -264,6 +269,7 @@ Public Class SettingsTests
             If mail <> "" Then Exit For
             Threading.Thread.Sleep(200)
         Next
+        Assert.NotEqual("", mail)
         ' the attachment, base64 between its headers and the closing boundary
         Dim part = mail.Substring(mail.IndexOf("filename=error.log"))
         part = part.Substring(part.IndexOf(vbLf & vbLf)).Split({"--"}, StringSplitOptions.None)(0)

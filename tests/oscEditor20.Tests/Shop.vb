@@ -30,12 +30,13 @@ Public Module Shop
         MainForm.Language = "1"
     End Sub
 
-    ''' <summary>Runs a query straight on the shop database (not through the program) and gives the first value.</summary>
-    Public Function Scalar(sql As String) As Object
+    ''' <summary>Runs a query straight on the shop database (not through the program) and gives the first value; values bind to @p0, @p1, ...</summary>
+    Public Function Scalar(sql As String, ParamArray values() As Object) As Object
         Using c As New MySqlConnector.MySqlConnection(String.Format("Server={0};Port={1};Database={2};User ID={3};Password={4}",
                 Env("OSC_DB_HOST", "127.0.0.1"), Env("OSC_DB_PORT", "3306"), Env("OSC_DB_NAME", "shop"), Env("OSC_DB_USER", "shop"), Env("OSC_DB_PASS", "shoppass")))
             c.Open()
             Using cmd As New MySqlConnector.MySqlCommand(sql, c)
+                For i = 0 To values.Length - 1 : cmd.Parameters.AddWithValue("@p" & i, values(i)) : Next
                 Return cmd.ExecuteScalar()
             End Using
         End Using

@@ -1,0 +1,304 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraTreeList.Nodes
+Imports DevExpress.XtraVerticalGrid.Rows
+
+''' <summary>Products window: load, browse, rename category, select, edit in grid and detail grid, add, delete, attributes, preview.</summary>
+Public Class ProductsTests
+    Private Products As ProductsForm = MainForm.frmProductsGrid
+
+    ''' <summary>Shows the products window and presses Load Data.</summary>
+    Private Sub Load(connectionType As String)
+        Shop.Use(connectionType)
+        If Not Products.Visible Then Products.Show()
+        Click(Products.BarButtonItemLoadData)
+        Dialogs.Pump(100)
+    End Sub
+
+    Private Shared Sub Click(item As BarItem)
+        GetType(BarItem).GetMethod("OnItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, Nothing)
+    End Sub
+
+    Private Shared Function Q(sql As String) As String
+        Return Convert.ToString(Shop.Scalar(sql))
+    End Function
+
+    Private Shared Function Nodes(c As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return c.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(Nodes(n.Nodes)))
+    End Function
+
+    Private Function Node(category As String) As TreeNode
+        Return Nodes(Products.TreeList1.Nodes).First(Function(n) Convert.ToString(CType(n.Tag, TreeListNode)("f1")) = category)
+    End Function
+
+    ''' <summary>Focuses the category in the tree, then clicks the product's row in the grid.</summary>
+    Private Sub ClickRow(category As String, product As String)
+        Products.TreeList1.SelectedNode = Node(category)
+        Dim view = Products.GridView1
+        Dim row = Enumerable.Range(0, view.RowCount).First(Function(r) view.GetRowCellDisplayText(r, view.Columns(1)) = product)
+        Dim g = Dialogs.AllControls(Products.gcProductList).OfType(Of DataGridView)().First()
+        Dim cell = g.GetCellDisplayRectangle(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, row, False)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)})
+    End Sub
+
+    Private Function Row(product As String) As Integer
+        Return Enumerable.Range(0, Products.GridView1.RowCount).First(Function(r) Products.GridView1.GetRowCellDisplayText(r, Products.GridView1.Columns(1)) = product)
+    End Function
+
+    ''' <summary>Types a value into a row of the detail grid.</summary>
+    Private Sub EditDetail(rowName As String, value As String)
+        Dim g = Dialogs.AllControls(Products.vgProductDetails).OfType(Of DataGridView)().First()
+        g(1, Enumerable.Range(0, g.Rows.Count).First(Function(r) CType(g.Rows(r).Tag, BaseRow).Name = rowName)).Value = value
+    End Sub
+
+    Private Function Detail(rowName As String) As String
+        Return Convert.ToString(Products.vgProductDetails.GetCellValue(Products.vgProductDetails.Rows.First(Function(r) r.Name = rowName), 0))
+    End Function
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub LoadDataFillsTreeGridDetailsAndLookups(connectionType As String)
+        Load(connectionType)
+        Dim join = " from products_description pd join products_to_categories p2c on p2c.products_id = pd.products_id"
+        Assert.Equal(Q("select count(*)" & join), MainForm.ds.Tables("Products").Rows.Count.ToString)
+        Assert.Equal(Q("select count(*)" & join & " where language_id = 1"), Products.GridView1.RowCount.ToString)
+        Assert.Equal("Home", CType(Products.TreeList1.Nodes(0).Tag, TreeListNode)("f3"))
+        Assert.Equal("Kitchen", CType(Products.TreeList1.Nodes(0).Nodes(0).Tag, TreeListNode)("f3"))
+        Assert.Equal(2, CType(Products.luLanguages.Properties.DataSource, DataTable).Rows.Count)
+        Assert.IsType(Of FilteredDataView)(Products.vgProductDetails.DataSource)
+        Assert.True(Products.BarButtonItemAddProduct.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TaxInclusivePricesShowGrossAndWriteNet()
+        MainForm.TaxInc = True
+        Try
+            Load("Direct")
+            Assert.Equal(11.8881D, CDec(MainForm.ds.Tables("Products").Select("f2 = '1'")(0)("f6")))
+            Products.TreeList1.SelectedNode = Node("3")
+            Products.GridView1.SetRowCellValue(Row("1"), Products.GridView1.Columns("f6"), "11.90")
+            Assert.Equal(10D, CDec(Shop.Scalar("select products_price from products where products_id = 1")))
+        Finally
+            MainForm.TaxInc = False
+            Shop.Scalar("update products set products_price = 9.99 where products_id = 1")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BrowseByCategoryLanguageAndShowAll()
+        Load("Direct")
+        Try
+            ClickRow("3", "2")
+            Assert.Equal(2, Products.GridView1.RowCount)
+            Products.luLanguages.EditValue = "2"
+            Assert.Equal("Rote Tasse", Products.GridView1.GetRowCellDisplayText(Row("2"), Products.GridView1.Columns(2)))
+            Assert.Equal("Haus", CType(Products.TreeList1.Nodes(0).Tag, TreeListNode)("f3"))
+            Products.ShowAllProducts.PerformClick()
+            Assert.Equal(3, Products.GridView1.RowCount)
+        Finally
+            Products.luLanguages.EditValue = "1"
+        End Try
+    End Sub
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub RenameCategoryInTree(connectionType As String)
+        Load(connectionType)
+        Try
+            GetType(TreeView).GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Products.TreeList1, {New NodeLabelEditEventArgs(Node("4"), "Novels")})
+            Assert.Equal("Novels", Q("select categories_name from categories_description where categories_id = 4 and language_id = 1"))
+            Assert.Equal("Buecher", Q("select categories_name from categories_description where categories_id = 4 and language_id = 2"))
+        Finally
+            Shop.Scalar("update categories_description set categories_name = 'Books' where categories_id = 4 and language_id = 1")
+        End Try
+    End Sub
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub SelectProductShowsDetailsAndPicture(connectionType As String)
+        Load(connectionType)
+        ClickRow("3", "2")
+        Assert.Equal("2", MainForm.ProductNbr)
+        Assert.True(Products.vgProductDetails.Visible)
+        Assert.Equal("Red mug", Detail("rowf3"))
+        Assert.Equal("MUG-RED", Detail("rowf7"))
+        Assert.NotNull(Products.PictureBox1.Image)
+        Assert.True(Products.BarButtonItemPreview.Enabled)
+    End Sub
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub EditInGridWritesEachColumnToItsTable(connectionType As String)
+        Load(connectionType)
+        Products.TreeList1.SelectedNode = Node("3")
+        Dim view = Products.GridView1
+        Try
+            view.SetRowCellValue(Row("2"), view.Columns("f3"), "Red cup")
+            view.SetRowCellValue(Row("2"), view.Columns("f7"), "MUG-RED-2")
+            view.SetRowCellValue(Row("2"), view.Columns("f11"), "2025-06-07")
+            view.SetRowCellValue(Row("2"), view.Columns("f20"), "8.25")
+            Assert.Equal("Red cup", Q("select products_name from products_description where products_id = 2 and language_id = 1"))
+            Assert.Equal("Rote Tasse", Q("select products_name from products_description where products_id = 2 and language_id = 2"))
+            Assert.Equal("MUG-RED-2", Q("select products_model from products where products_id = 2"))
+            Assert.Equal("2025-06-07", Q("select date_format(products_last_modified, '%Y-%m-%d') from products where products_id = 2"))
+            Assert.Equal(8.25D, CDec(Shop.Scalar("select specials_new_products_price from specials where products_id = 2")))
+            Assert.Equal(2, view.RowCount)
+            Assert.Equal("1", view.GetRowCellDisplayText(Row("2"), view.Columns("f19")))
+        Finally
+            Shop.Scalar("update products_description set products_name = 'Red mug' where products_id = 2 and language_id = 1")
+            Shop.Scalar("update products set products_model = 'MUG-RED', products_last_modified = '2024-03-01 12:00:00' where products_id = 2")
+            Shop.Scalar("update specials set specials_new_products_price = 9.5 where products_id = 2")
+        End Try
+    End Sub
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub EditInDetailGridWritesEachRowToItsTable(connectionType As String)
+        Load(connectionType)
+        ClickRow("3", "1")
+        Try
+            EditDetail("rowf4", "blue.example")
+            EditDetail("rowf11", "2025-07-08")
+            EditDetail("rowf20", "4.5")
+            Assert.Equal("blue.example", Q("select products_url from products_description where products_id = 1 and language_id = 1"))
+            Assert.Equal("", Q("select products_url from products_description where products_id = 1 and language_id = 2"))
+            Assert.Equal("2025-07-08", Q("select date_format(products_last_modified, '%Y-%m-%d') from products where products_id = 1"))
+            Assert.Equal(4.5D, CDec(Shop.Scalar("select specials_new_products_price from specials where products_id = 1")))
+        Finally
+            Shop.Scalar("update products_description set products_url = 'blue-mug.example' where products_id = 1 and language_id = 1")
+            Shop.Scalar("update products set products_last_modified = null where products_id = 1")
+            Shop.Scalar("delete from specials where products_id = 1")
+        End Try
+    End Sub
+
+    ''' <summary>The sixth additional field (detail row f29) is a description field when fewer than six product fields are active.</summary>
+    <Fact>
+    Public Sub DetailGridWritesSixthDescriptionFieldPerLanguage()
+        Dim kept = MainForm.frmProductsGrid, treeBound = MainForm.TreelistLoaded
+        Shop.Scalar("alter table products_description add w1 varchar(32), add w2 varchar(32), add w3 varchar(32), add w4 varchar(32), add w5 varchar(32), add w6 varchar(32)")
+        For i = 0 To 5
+            MainForm.ProductsAddDescrFieldActive(i) = True
+            MainForm.ProductsAddDescrFieldName(i) = "w" & (i + 1)
+        Next
+        MainForm.frmProductsGrid = New ProductsForm ' grids built with the extra columns
+        MainForm.TreelistLoaded = False
+        Products = MainForm.frmProductsGrid
+        Try
+            Load("Direct")
+            ClickRow("3", "1")
+            EditDetail("rowf29", "sixth")
+            Assert.Equal("sixth", Q("select w6 from products_description where products_id = 1 and language_id = 1"))
+            Assert.Equal("", Q("select w6 from products_description where products_id = 1 and language_id = 2"))
+        Finally
+            Array.Clear(MainForm.ProductsAddDescrFieldActive, 0, 6)
+            Array.Clear(MainForm.ProductsAddDescrFieldName, 0, 6)
+            MainForm.frmProductsGrid = kept
+            MainForm.TreelistLoaded = treeBound
+            Products.Dispose()
+            Shop.Scalar("alter table products_description drop w1, drop w2, drop w3, drop w4, drop w5, drop w6")
+        End Try
+    End Sub
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub AddProductWithOneTabPerLanguage(connectionType As String)
+        Load(connectionType)
+        Dim tabs = 0, id = "0"
+        Try
+            Using d As New Dialogs()
+                d.OnDialog = Sub(f)
+                                 Dim p = TryCast(f, ProductDetailsForm)
+                                 If p Is Nothing OrElse tabs > 0 Then Return
+                                 tabs = p.XtraTabControl1.TabPages.Count
+                                 p.tbModel.Text = "NEW-W4A" : p.tbPrice.Text = "12.5" : p.tbQuantity.Text = "3"
+                                 p.luCategory.EditValue = "4"
+                                 For t = 0 To tabs - 1
+                                     p.XtraTabControl1.TabPages(t).Controls(3).Text = "New " & t
+                                 Next
+                                 p.btnAddProduct.PerformClick()
+                                 p.btnCancel.PerformClick()
+                             End Sub
+                Click(Products.BarButtonItemAddProduct)
+            End Using
+            id = Q("select products_id from products where products_model = 'NEW-W4A'")
+            Assert.Equal(2, tabs)
+            Assert.Equal("4", Q("select categories_id from products_to_categories where products_id = " & id))
+            Assert.Equal("New 0,New 1", Q("select group_concat(products_name order by language_id) from products_description where products_id = " & id))
+            Assert.Equal(2, MainForm.ds.Tables("Products").Select("f2 = '" & id & "'").Length)
+        Finally
+            id = Q("select ifnull(max(products_id), 0) from products where products_model = 'NEW-W4A'")
+            For Each t In {"products", "products_to_categories", "products_description"}
+                Shop.Scalar("delete from " & t & " where products_id = " & id)
+            Next
+        End Try
+    End Sub
+
+    Private Shared Function AddDummyProduct(prefix As String) As String
+        Shop.Scalar("insert into " & prefix & "products (products_model, products_price, products_quantity, products_status) values ('DEL-W4A', 1, 1, 1)")
+        Dim id = Q("select max(products_id) from " & prefix & "products")
+        Shop.Scalar("insert into " & prefix & "products_to_categories values (" & id & ", 4)")
+        Shop.Scalar("insert into " & prefix & "products_description (products_id, language_id, products_name) values (" & id & ", 1, 'Delete me'), (" & id & ", 2, 'Weg damit')")
+        Return id
+    End Function
+
+    Private Shared Function Count(prefix As String, id As String) As String
+        Return String.Concat({"products", "products_to_categories", "products_description"}.Select(Function(t) Q("select count(*) from " & prefix & t & " where products_id = " & id)))
+    End Function
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub DeleteProductFromGridNavigator(connectionType As String)
+        Dim id = AddDummyProduct("")
+        Try
+            Load(connectionType)
+            ClickRow("4", id)
+            Using d As New Dialogs("Yes")
+                Products.gcProductList.EmbeddedNavigator.PerformButtonClick(Products.gcProductList.EmbeddedNavigator.Buttons.Remove)
+            End Using
+            Assert.Equal("000", Count("", id))
+            Assert.Empty(MainForm.ds.Tables("Products").Select("f2 = '" & id & "'", "", DataViewRowState.CurrentRows))
+        Finally
+            For Each t In {"products", "products_to_categories", "products_description"}
+                Shop.Scalar("delete from " & t & " where products_id = " & id)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteProductUsesTablePrefix()
+        For Each t In {"products", "products_to_categories", "products_description"}
+            Shop.Scalar("create table w4a_" & t & " as select * from " & t & " where products_id = 3")
+        Next
+        Try
+            Load("Direct")
+            ClickRow("4", "3")
+            MainForm.TablePrefix = "w4a_"
+            Using d As New Dialogs("Yes")
+                Products.gcProductList.EmbeddedNavigator.PerformButtonClick(Products.gcProductList.EmbeddedNavigator.Buttons.Remove)
+            End Using
+            Assert.Equal("000", Count("w4a_", "3"))
+            Assert.Equal("112", Count("", "3"))
+        Finally
+            MainForm.TablePrefix = ""
+            For Each t In {"products", "products_to_categories", "products_description"}
+                Shop.Scalar("drop table if exists w4a_" & t)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PreviewHandsProductPageToTheShell()
+        Load("Direct")
+        ClickRow("3", "2")
+        Dim dir = Path.Combine(Path.GetTempPath(), "w4a_" & Guid.NewGuid.ToString("N"))
+        Dim page = Path.Combine(dir, "product_info.php?products_id=2"), opened = Path.Combine(dir, "opened")
+        Directory.CreateDirectory(dir)
+        Try
+            File.WriteAllText(page, "#!/bin/sh" & vbLf & "echo ""$0"" > '" & opened & "'" & vbLf)
+            Process.Start("chmod", "+x """ & page & """").WaitForExit()
+            MainForm.URLCatalog = dir
+            Click(Products.BarButtonItemPreview)
+            For i = 1 To 50
+                If File.Exists(opened) AndAlso File.ReadAllText(opened).Trim() <> "" Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal(page, File.ReadAllText(opened).Trim())
+        Finally
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+End Class
