@@ -12,24 +12,14 @@ Public Class StartTests
         Return m
     End Function
 
-    ''' <summary>A Dialogs that also records each message box's text (Mono draws it, no control holds it).</summary>
-    Private Shared Function Answer(Optional onForm As Action(Of Form) = Nothing) As Dialogs
-        Dim d As New Dialogs("OK")
-        d.OnDialog = Sub(f)
-                         Dim t = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                         If t IsNot Nothing Then d.Seen.Add(CStr(t.GetValue(f)))
-                         If onForm IsNot Nothing Then onForm(f)
-                     End Sub
-        Return d
-    End Function
-
     <Fact> Public Sub LicenceIsRefusedAndAnUnlockKeyDoesNotPassIt()
         Dim m = Unbuilt(), saved = MainForm.license
         Try
             MainForm.license = CType(ComponentModel.LicenseManager.Validate(GetType(MainForm), m), Manco.Licensing.License)
             Assert.False(MainForm.license.IsValid)
             Assert.Contains("no licence can be validated", MainForm.license.IllegalValidator)
-            Using d = Answer(Sub(f) If TypeOf f Is registration Then CType(f, registration).tbKey.Text = "ABCD-1234-EFGH"), demo As New DemoScreen
+            Using d As New Dialogs("OK"), demo As New DemoScreen
+                d.OnDialog = Sub(f) If TypeOf f Is registration Then CType(f, registration).tbKey.Text = "ABCD-1234-EFGH"
                 demo.Show()
                 demo.SimpleButtonRegister.PerformClick()
                 Assert.True(d.Said("Enter your unlock key"))
@@ -54,20 +44,23 @@ Public Class StartTests
         ' The settings live in SelectLanguage's own isolated store: read them through it, to put them back after.
         Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance, ui = Thread.CurrentThread.CurrentUICulture, before As New SelectLanguage
         GetType(SelectLanguage).GetMethod("LoadSettings", flags).Invoke(before, Nothing)
+        ' A choice other than the stored one, so that only a saved choice can be read back.
+        Dim pick = If(CType(GetType(SelectLanguage).GetField("SelectedCulture", flags).GetValue(before), CultureInfo).Name = "de", "en", "de")
         Try
-            Using d = Answer(Sub(f)
+            Using d As New Dialogs("OK")
+                d.OnDialog = Sub(f)
                                  Dim s = TryCast(f, SelectLanguage)
                                  If s Is Nothing Then Return
-                                 s.lstCultures.SelectedItem = s.lstCultures.Items.Cast(Of CultureInfo).First(Function(c) c.Name = "de")
+                                 s.lstCultures.SelectedItem = s.lstCultures.Items.Cast(Of CultureInfo).First(Function(c) c.Name = pick)
                                  s.rbSelected.Checked = True
-                             End Sub)
+                             End Sub
                 Using s As New SelectLanguage : s.LoadSettingsAndShow(True) : End Using
                 Assert.True(d.Said("The settings have been saved."))
                 Dim shown = d.Seen.Count
                 Thread.CurrentThread.CurrentUICulture = CultureInfo.InvariantCulture
                 Using s As New SelectLanguage : s.LoadSettingsAndShow(False) : End Using
                 Assert.Equal(shown, d.Seen.Count)
-                Assert.Equal("de", Thread.CurrentThread.CurrentUICulture.Name)
+                Assert.Equal(pick, Thread.CurrentThread.CurrentUICulture.Name)
             End Using
         Finally
             Thread.CurrentThread.CurrentUICulture = ui
@@ -88,7 +81,7 @@ Public Class StartTests
                 d.OnDialog = Sub(f)
                                  If Not TypeOf f Is ExceptionDialog OrElse thanked Then Return
                                  ' The thank-you box opens inside this tick: a second Dialogs answers it.
-                                 Using inner = Answer()
+                                 Using inner As New Dialogs("OK")
                                      CType(f, ExceptionDialog).btReport.PerformClick()
                                      thanked = inner.Said("Thank you for your help")
                                  End Using
@@ -118,7 +111,7 @@ Public Class StartTests
         Dim was = {MainForm.ISDemo, MainForm.Expired, MainForm.Licensed}, wasDays = MainForm.DaysLeft
         MainForm.ISDemo = demo : MainForm.DaysLeft = days : MainForm.Expired = expired : MainForm.Licensed = licensed
         Try
-            Using d = Answer(), s As New DemoScreen
+            Using d As New Dialogs("OK"), s As New DemoScreen
                 s.Show()
                 Dialogs.Pump(100)
                 Assert.True(MainForm.DemoScreenOpen)
