@@ -302,8 +302,8 @@ Public Class ProductDetailsForm
             Dim prodTable As DataTable
             prodTable = MainForm.ds.Tables("Products")
             Dim row1 As DataRow
-            ' This adds one in-memory Products row per language, all sharing MainForm.LastInsertID
-            ' in f2. cnt follows the same row order as countTabs above.
+            ' This adds one in-memory Products row per language, all sharing the new product's id
+            ' (MyLastInsertID) in f2. cnt follows the same row order as countTabs above.
             For Each row1 In MainForm.ds.Tables("Languages").Rows()
 
                 cTable = "" & MainForm.TablePrefix & "products_description"
@@ -323,7 +323,7 @@ Public Class ProductDetailsForm
                 Dim newrow As DataRow = prodTable.NewRow()
 
                 newrow("f1") = MainForm.CategoryNbr
-                newrow("f2") = MainForm.LastInsertID
+                newrow("f2") = MyLastInsertID
                 newrow("f3") = Names(cnt)
                 newrow("f4") = Url(cnt)
                 newrow("f5") = 0

@@ -43,9 +43,10 @@ Partial Public Class ProductsForm
         strSQL = strSQL & TablePrefix & "specials.status, "
         strSQL = strSQL & TablePrefix & "specials.specials_id "
 
-        ' The count is reset before the list is rebuilt, so a reload does not append names after
+        ' The counts are reset before the lists are rebuilt, so a reload does not append names after
         ' those from the last load.
         MainForm.AddFieldsRefCount = 0
+        MainForm.AddDescrFieldsRefCount = 0
         ' Slots 0 to 9 are checked in order and only active, named slots are added. The next free
         ' index is AddFieldsRefCount, so if slots 0 and 3 are active their columns sit at
         ' positions 23 and 24.

@@ -50,7 +50,7 @@ Partial Public Class ProductsForm
                 Try
                     sImagepath = Application.StartupPath
                     sImagepath = sImagepath & "\images\" & imagename
-                    imageObject = System.Drawing.Image.FromFile(sImagepath)
+                    imageObject = System.Drawing.Image.FromFile(sImagepath.Replace("\", IO.Path.DirectorySeparatorChar)) ' the picture library takes the path as written
                 Catch
                 End Try
 
@@ -247,19 +247,19 @@ Partial Public Class ProductsForm
                     ' The product row is deleted first, then its category links, then its
                     ' descriptions. An exception stops the remaining deletes without a message,
                     ' and the status caption then shows the last table that succeeded.
-                    tablename = "products"
+                    tablename = MainForm.TablePrefix & "products"
                     idfield = "products_id"
                     update_sql = "delete from " & tablename & " where " & idfield & " = " & productId
                     MainForm.ShowMessages(0, update_sql, "Update", 0)
                     Me.StatusBar1.Caption = "Product deleted - table product"
 
-                    tablename = "products_to_categories"
+                    tablename = MainForm.TablePrefix & "products_to_categories"
                     idfield = "products_id"
                     update_sql = "delete from " & tablename & " where " & idfield & " = " & productId
                     MainForm.ShowMessages(0, update_sql, "Update", 0)
                     Me.StatusBar1.Caption = "Product deleted - table product to categories"
 
-                    tablename = "products_description"
+                    tablename = MainForm.TablePrefix & "products_description"
                     idfield = "products_id"
                     update_sql = "delete from " & tablename & " where " & idfield & " = " & productId
                     MainForm.ShowMessages(0, update_sql, "Update", 0)
@@ -279,7 +279,7 @@ Partial Public Class ProductsForm
                 Try
                     ' Every local row with this product number is marked deleted, which is one row
                     ' per language.
-                    For Each r In MainForm.ds.Tables("products").Rows
+                    For Each r In MainForm.ds.Tables("products").Select()
                         If r("f2") = MainForm.ProductNbr Then
                             r.Delete()
                         End If

@@ -148,7 +148,7 @@ Partial Public Class ProductsForm
 
             'ProductsLastModified
             If e.Column.Name = "colf11" Then
-                temp2 = "products_date_modified"
+                temp2 = "products_last_modified"
                 Dim strDate As String
                 strDate = CType(e.Value, String)
                 temp5 = ConvertDateToMySQL(strDate)
@@ -226,7 +226,7 @@ Partial Public Class ProductsForm
                 temp12 = "" & TablePrefix & "specials"
                 temp3 = ""
                 temp4 = ""
-                UpdateGC("Products", "f2", strProductID, "f19", CType(e.Value, String))
+                UpdateGC("Products", "f2", strProductID, "f20", CType(e.Value, String))
 
                 temp5 = FixNumber(temp5)
                 If TaxInc = True Then

@@ -133,7 +133,7 @@ Partial Public Class ProductsForm
                 UpdateGC("Products", "f2", ProductNbr, "f10", fName)
             End If
             If e.Row.Name = "rowf11" Then
-                bindWhere = "products_date_modified"
+                bindWhere = "products_last_modified"
                 newvalue = fName
                 fName = ConvertDateToMySQL(newvalue)
                 tName = "" + MainForm.TablePrefix + "products"
@@ -582,6 +582,8 @@ Partial Public Class ProductsForm
                 bindEnd = "'"
                 bindStart = ""
             End If
+            ' A description extra (counter raised above) lives per language in products_description.
+            If MainForm.AddDescrFieldsRefCountCounter > 0 Then tName = "" + MainForm.TablePrefix + "products_description" : bindStart = " and language_id=" & MainForm.Language
 
             ' bindWhere is still Nothing when the row name matched no branch or a numeric check
             ' failed. In Visual Basic, Nothing compares equal to "", so those cases end here with

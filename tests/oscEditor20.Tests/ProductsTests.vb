@@ -6,7 +6,13 @@ Imports DevExpress.XtraVerticalGrid.Rows
 
 ''' <summary>Products window: load, browse, rename category, select, edit in grid and detail grid, add, delete, attributes, preview.</summary>
 Public Class ProductsTests
+    Implements IDisposable
     Private Products As ProductsForm = MainForm.frmProductsGrid
+    Private ReadOnly Answers As New Dialogs("Yes")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answers.Dispose()
+    End Sub
 
     ''' <summary>Shows the products window and presses Load Data.</summary>
     Private Sub Load(connectionType As String)
@@ -32,14 +38,16 @@ Public Class ProductsTests
         Return Nodes(Products.TreeList1.Nodes).First(Function(n) Convert.ToString(CType(n.Tag, TreeListNode)("f1")) = category)
     End Function
 
+    Private Shared Sub MouseDownOn(grid As DevExpress.XtraGrid.GridControl, row As Integer)
+        Dim g = Dialogs.AllControls(grid).OfType(Of DataGridView)().First()
+        Dim cell = g.GetCellDisplayRectangle(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, row, False)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)})
+    End Sub
+
     ''' <summary>Focuses the category in the tree, then clicks the product's row in the grid.</summary>
     Private Sub ClickRow(category As String, product As String)
         Products.TreeList1.SelectedNode = Node(category)
-        Dim view = Products.GridView1
-        Dim row = Enumerable.Range(0, view.RowCount).First(Function(r) view.GetRowCellDisplayText(r, view.Columns(1)) = product)
-        Dim g = Dialogs.AllControls(Products.gcProductList).OfType(Of DataGridView)().First()
-        Dim cell = g.GetCellDisplayRectangle(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, row, False)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 2, cell.Y + 2, 0)})
+        MouseDownOn(Products.gcProductList, Row(product))
     End Sub
 
     Private Function Row(product As String) As Integer
@@ -200,21 +208,19 @@ Public Class ProductsTests
         Load(connectionType)
         Dim tabs = 0, id = "0"
         Try
-            Using d As New Dialogs()
-                d.OnDialog = Sub(f)
-                                 Dim p = TryCast(f, ProductDetailsForm)
-                                 If p Is Nothing OrElse tabs > 0 Then Return
-                                 tabs = p.XtraTabControl1.TabPages.Count
-                                 p.tbModel.Text = "NEW-W4A" : p.tbPrice.Text = "12.5" : p.tbQuantity.Text = "3"
-                                 p.luCategory.EditValue = "4"
-                                 For t = 0 To tabs - 1
-                                     p.XtraTabControl1.TabPages(t).Controls(3).Text = "New " & t
-                                 Next
-                                 p.btnAddProduct.PerformClick()
-                                 p.btnCancel.PerformClick()
-                             End Sub
-                Click(Products.BarButtonItemAddProduct)
-            End Using
+            Answers.OnDialog = Sub(f)
+                Dim p = TryCast(f, ProductDetailsForm)
+                If p Is Nothing OrElse tabs > 0 Then Return
+                tabs = p.XtraTabControl1.TabPages.Count
+                p.tbModel.Text = "NEW-W4A" : p.tbPrice.Text = "12.5" : p.tbQuantity.Text = "3"
+                p.luCategory.EditValue = "4"
+                For t = 0 To tabs - 1
+                    p.XtraTabControl1.TabPages(t).Controls(3).Text = "New " & t
+                Next
+                p.btnAddProduct.PerformClick()
+                p.btnCancel.PerformClick()
+            End Sub
+            Click(Products.BarButtonItemAddProduct)
             id = Q("select products_id from products where products_model = 'NEW-W4A'")
             Assert.Equal(2, tabs)
             Assert.Equal("4", Q("select categories_id from products_to_categories where products_id = " & id))
@@ -246,9 +252,7 @@ Public Class ProductsTests
         Try
             Load(connectionType)
             ClickRow("4", id)
-            Using d As New Dialogs("Yes")
-                Products.gcProductList.EmbeddedNavigator.PerformButtonClick(Products.gcProductList.EmbeddedNavigator.Buttons.Remove)
-            End Using
+            Products.gcProductList.EmbeddedNavigator.PerformButtonClick(Products.gcProductList.EmbeddedNavigator.Buttons.Remove)
             Assert.Equal("000", Count("", id))
             Assert.Empty(MainForm.ds.Tables("Products").Select("f2 = '" & id & "'", "", DataViewRowState.CurrentRows))
         Finally
@@ -267,9 +271,7 @@ Public Class ProductsTests
             Load("Direct")
             ClickRow("4", "3")
             MainForm.TablePrefix = "w4a_"
-            Using d As New Dialogs("Yes")
-                Products.gcProductList.EmbeddedNavigator.PerformButtonClick(Products.gcProductList.EmbeddedNavigator.Buttons.Remove)
-            End Using
+            Products.gcProductList.EmbeddedNavigator.PerformButtonClick(Products.gcProductList.EmbeddedNavigator.Buttons.Remove)
             Assert.Equal("000", Count("w4a_", "3"))
             Assert.Equal("112", Count("", "3"))
         Finally
@@ -277,6 +279,42 @@ Public Class ProductsTests
             For Each t In {"products", "products_to_categories", "products_description"}
                 Shop.Scalar("drop table if exists w4a_" & t)
             Next
+        End Try
+    End Sub
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub AttributesAddEditDeleteAndCopy(connectionType As String)
+        Load(connectionType)
+        ClickRow("3", "1")
+        Dim before = Q("select max(products_attributes_id) from products_attributes")
+        Dim shown = -1, added = "", edited = "", left = ""
+        Try
+            Answers.OnDialog = Sub(f)
+                Dim a = TryCast(f, ProductsAttributes)
+                If a Is Nothing OrElse shown >= 0 Then Return
+                shown = a.GridView1.RowCount
+                Dim nav = a.gcProductsAttributes.EmbeddedNavigator, view = a.GridView1
+                nav.PerformButtonClick(nav.Buttons.Append)
+                added = Q("select max(products_attributes_id) from products_attributes")
+                view.SetRowCellValue(view.RowCount - 1, view.Columns("f3"), 2)
+                view.SetRowCellValue(view.RowCount - 1, view.Columns("f5"), "3.25")
+                edited = Q("select concat(products_id, '/', options_id, '/', options_values_price) from products_attributes where products_attributes_id = " & added)
+                MouseDownOn(a.gcProductsAttributes, view.RowCount - 1)
+                Using nested As New Dialogs("Yes") ' this test's own answers wait for this handler to end
+                    nav.PerformButtonClick(nav.Buttons.Remove)
+                End Using
+                left = Q("select count(*) from products_attributes where products_attributes_id = " & added)
+                a.LookUpEditProducts.EditValue = "2"
+                a.btCopy.PerformClick()
+                a.SimpleButton1.PerformClick()
+            End Sub
+            Click(Products.BarButtonItemAttributes)
+            Assert.Equal(2, shown)
+            Assert.Equal("1/2/3.2500", edited)
+            Assert.Equal("0", left)
+            Assert.Equal("1,1:1,2", Q("select group_concat(options_id, ',', options_values_id order by options_values_id separator ':') from products_attributes where products_id = 2"))
+        Finally
+            Shop.Scalar("delete from products_attributes where products_attributes_id > " & before)
         End Try
     End Sub
 
