@@ -78,11 +78,7 @@ namespace DevExpress.XtraBars.Docking
         protected override void OnLayout(LayoutEventArgs e)
         {
             List<DockPanel> parts = Controls.OfType<DockPanel>().ToList();
-            if (parts.Count == 0)
-            {
-                if (Padding.Top != Header) Padding = new Padding(0, Header, 0, 0); // form scaling may shrink it: contents stay below the caption
-                base.OnLayout(e); return;
-            }
+            if (parts.Count == 0) { base.OnLayout(e); return; }
             bool down = Vertical;
             Rectangle r = ClientRectangle;
             float total = parts.Sum(p => p.Weight(down)), at = 0;
