@@ -155,7 +155,7 @@ Partial Public Class ProductsForm
     Private Sub TreeList1_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTreeList.CellValueChangedEventArgs) Handles TreeList1.CellValueChanged
         Cursor.Current = Cursors.WaitCursor
         Dim fieldSql As String = "categories_name"
-        Dim tableSql As String = "categories_description"
+        Dim tableSql As String = MainForm.TablePrefix & "categories_description"
         Dim sql As String
         Dim delimeter As String = "'"
         Dim append As String = " and language_id=" & MainForm.Language

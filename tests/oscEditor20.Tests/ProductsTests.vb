@@ -282,6 +282,21 @@ Public Class ProductsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub RenameCategoryUsesTablePrefix()
+        Shop.Scalar("create table w4a_categories_description as select * from categories_description where categories_id = 4")
+        Try
+            Load("Direct")
+            MainForm.TablePrefix = "w4a_"
+            GetType(TreeView).GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Products.TreeList1, {New NodeLabelEditEventArgs(Node("4"), "Novels")})
+            Assert.Equal("Novels", Q("select categories_name from w4a_categories_description where categories_id = 4 and language_id = 1"))
+            Assert.Equal("Books", Q("select categories_name from categories_description where categories_id = 4 and language_id = 1"))
+        Finally
+            MainForm.TablePrefix = ""
+            Shop.Scalar("drop table if exists w4a_categories_description")
+        End Try
+    End Sub
+
     <Theory, InlineData("Direct"), InlineData("PHP")>
     Public Sub AttributesAddEditDeleteAndCopy(connectionType As String)
         Load(connectionType)

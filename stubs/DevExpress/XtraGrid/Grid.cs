@@ -104,9 +104,10 @@ namespace DevExpress.XtraGrid {
 				if (e.Button.ButtonType == NavigatorButtonType.Remove && row != null && row.Row.RowState != DataRowState.Deleted && row.Row.RowState != DataRowState.Detached) row.Delete();
 				var list = List as DataView;
 				if (e.Button.ButtonType == NavigatorButtonType.Append && list != null) {
-					DataRow added = list.Table.NewRow();
-					list.Table.Rows.Add(added);
-					View?.OnInitNewRow(list.Cast<DataRowView>().TakeWhile(v => v.Row != added).Count());
+					// A pending new row stays in the list (whatever its filter) while InitNewRow fills it.
+					DataRowView added = list.AddNew();
+					View?.OnInitNewRow(list.Count - 1);
+					if (added.IsNew) added.EndEdit();
 				}
 			};
 		}
@@ -234,9 +235,11 @@ namespace DevExpress.XtraGrid.Views.Base {
 			var row = GetRow(rowHandle) as DataRowView;
 			if (row == null || column == null) return;
 			// The row keeps its place in a filtered list until the handlers have run; the focused row until the grid is idle.
-			row.BeginEdit();
+			bool pending = row.IsNew; // a new row is committed by the one who added it
+			if (!pending) row.BeginEdit();
 			row[column.FieldName] = value ?? DBNull.Value;
 			OnCellValueChanged(rowHandle, column, value);
+			if (pending) return;
 			if (Grid != null && Grid.IsHandleCreated && Grid.CurrentCellAddress.Y == rowHandle) Grid.BeginInvoke((Action)row.EndEdit);
 			else row.EndEdit();
 		}
