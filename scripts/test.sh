@@ -11,8 +11,9 @@ trap 'kill $XPID 2>/dev/null; bash scripts/services.sh stop' EXIT
 export DISPLAY=:97
 sleep 1
 RUNNER="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-mono "$RUNNER" tests/Parts.Tests/bin/Release/net48/Parts.Tests.dll tests/oscEditor20.Tests/bin/Release/net48/oscEditor20.Tests.dll \
+timeout 1500 mono "$RUNNER" tests/Parts.Tests/bin/Release/net48/Parts.Tests.dll tests/oscEditor20.Tests/bin/Release/net48/oscEditor20.Tests.dll \
   -parallel none -nologo 2>&1 | tee /tmp/osc-test.log
 rc=${PIPESTATUS[0]}
-awk '/Total: [0-9]+, Errors: /{gsub(",","");for(i=1;i<=NF;i++){if($i=="Total:")t+=$(i+1);if($i=="Failed:")f+=$(i+1);if($i=="Errors:")e+=$(i+1);if($i=="Skipped:")s+=$(i+1)}} END{printf "%d passed, %d failed\n",t-f-s,f+e}' /tmp/osc-test.log
+kill $XPID 2>/dev/null; bash scripts/services.sh stop >/dev/null; trap - EXIT
+awk '/Total: +[0-9]+, Errors: /{gsub(",","");for(i=1;i<=NF;i++){if($i=="Total:")t+=$(i+1);if($i=="Failed:")f+=$(i+1);if($i=="Errors:")e+=$(i+1);if($i=="Skipped:")s+=$(i+1)}} END{printf "%d passed, %d failed\n",t-f-s,f+e}' /tmp/osc-test.log
 exit $rc
