@@ -39,7 +39,6 @@ Partial Public Class OrdersForm
 
         ShowMessages(0, SQL, "Orders", 42)
 
-        ds.Relations.Clear() ' the Orders table cannot be replaced while an order's details relate to it
         CreateOrdersList(XMLRes, "Orders")
 
         StatusBar1.Text = ml_string(867, "Orders Loaded")

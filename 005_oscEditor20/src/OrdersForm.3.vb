@@ -179,7 +179,6 @@ Partial Public Class OrdersForm
 
         Try
             MainForm.ShowMessages(0, Me.SQL, "Orders", 42)
-            MainForm.ds.Relations.Clear() ' the Orders table cannot be replaced while an order's details relate to it
             MainForm.CreateOrdersList(MainForm.XMLRes, "Orders")
             StatusBar1.Text = MLString.ml_string(741, "Customers Loaded")
             CustomersLoaded = True
