@@ -18,7 +18,7 @@ run() { # name port command...
 start() {
   mkdir -p "$OSC_RUN_DIR"
   # The shop folder is served from a fresh copy, so that uploads and edits never touch the repository.
-  alive web || { rm -rf "$WWW"; cp -r "$OSC_ROOT/stubs/shop/www" "$WWW"; }
+  rm -rf "$WWW"; cp -r "$OSC_ROOT/stubs/shop/www" "$WWW"
   mysqladmin ping >/dev/null 2>&1 || service mariadb start >/dev/null
   for _ in $(seq 50); do mysqladmin ping >/dev/null 2>&1 && break; sleep 0.2; done
   # The shop's own server mode: MySQL before 5.7 (the shop's and the program's era) ran non-strict, truncating
