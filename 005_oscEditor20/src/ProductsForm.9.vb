@@ -418,7 +418,6 @@ Partial Public Class ProductsForm
             AxFTP.UserName = MainForm.FTPUser
             AxFTP.Password = MainForm.FTPPassword
             If AxFTP.connect() = True Then
-                AxFTP.SetCurrDirectory(MainForm.FTPImages)
                 If AxFTP.PutFileProgress(imageName.Replace("\", "/"), MainForm.CurrentImagePath) = True Then StatusBar1.Caption = "Image uploaded: " & imageName
                 AxFTP.Disconnect()
             Else

@@ -8,14 +8,12 @@ Public Class UnhandledExceptionManager
     Public Shared _strExceptionType As String = ""
     Public Shared _strException As String = ""
     Public Shared _blnLogToEmailOK As Boolean
-    Private Shared _blnConsoleApp As Boolean
 
     ''' <summary>
     ''' Hooks the Windows Forms thread's and the application domain's unhandled-exception events.
-    ''' With blnConsoleApp the report goes to the console instead of the dialog.
+    ''' The program is a windowed application and passes False for blnConsoleApp.
     ''' </summary>
     Public Shared Sub [AddHandler](ByVal blnConsoleApp As Boolean)
-        _blnConsoleApp = blnConsoleApp
         RemoveHandler Application.ThreadException, AddressOf ThreadExceptionHandler
         AddHandler Application.ThreadException, AddressOf ThreadExceptionHandler
         RemoveHandler AppDomain.CurrentDomain.UnhandledException, AddressOf UnhandledExceptionHandler
@@ -38,10 +36,6 @@ Public Class UnhandledExceptionManager
             Writer.WriteError("Unhandled exception: " & _strException)
         Catch
         End Try
-        If _blnConsoleApp Then
-            Console.WriteLine(_strException)
-            Exit Sub
-        End If
         Dim dialog As New ExceptionDialog
         dialog.ErrorBox.Text = ex.Message
         dialog.txtMore.Text = _strException

@@ -1,6 +1,5 @@
 // Stand-in for the SimpleMail library (SMTPClient, SMTPMailMessage): hands on to System.Net.Mail.
 using System;
-using System.Configuration;
 using System.IO;
 using System.Net.Mail;
 
@@ -15,14 +14,12 @@ namespace SimpleMail
         public string AttachmentPath { get; set; } = "";
     }
 
-    /// <summary>The program names no mail server: host and port come from the setting SmtpHost/SmtpPort
-    /// (appSettings, or the environment variables OSC_SMTP_HOST/OSC_SMTP_PORT), default 127.0.0.1:2525.</summary>
+    /// <summary>The program names no mail server: host and port come from the environment variables
+    /// OSC_SMTP_HOST/OSC_SMTP_PORT, default 127.0.0.1:2525.</summary>
     public class SMTPClient
     {
-        public string Host { get; set; } = Setting("SmtpHost", "OSC_SMTP_HOST") ?? "127.0.0.1";
-        public int Port { get; set; } = int.Parse(Setting("SmtpPort", "OSC_SMTP_PORT") ?? "2525");
-
-        static string Setting(string key, string env) => ConfigurationManager.AppSettings[key] ?? Environment.GetEnvironmentVariable(env);
+        readonly string Host = Environment.GetEnvironmentVariable("OSC_SMTP_HOST") ?? "127.0.0.1";
+        readonly int Port = int.Parse(Environment.GetEnvironmentVariable("OSC_SMTP_PORT") ?? "2525");
 
         public void SendMail(SMTPMailMessage message)
         {

@@ -11,15 +11,14 @@ using DevExpress.XtraEditors.Repository;
 namespace DevExpress.XtraEditors {
 	public class XtraForm : Form { }
 
-	/// <summary>A control with a tooltip, a tooltip title and icon, shown by its ToolTipController (else the default one).</summary>
+	/// <summary>A control with a tooltip and a tooltip title, shown by its ToolTipController (else the default one).</summary>
 	public class BaseControl : Control {
 		string toolTip, toolTipTitle;
-		ToolTipIconType toolTipIconType;
 		ToolTipController toolTipController;
 		ToolTipController Controller { get { return toolTipController ?? ToolTipController.Shared; } }
 		public string ToolTip { get { return toolTip; } set { toolTip = value; Controller.SetToolTip(this, value); } }
 		public string ToolTipTitle { get { return toolTipTitle; } set { toolTipTitle = value; Controller.SetTitle(this, value); } }
-		public ToolTipIconType ToolTipIconType { get { return toolTipIconType; } set { toolTipIconType = value; Controller.SetToolTipIconType(this, value); } }
+		public ToolTipIconType ToolTipIconType { get; set; }
 		public ToolTipController ToolTipController {
 			get { return toolTipController; }
 			set {
@@ -27,7 +26,6 @@ namespace DevExpress.XtraEditors {
 				toolTipController = value;
 				Controller.SetTitle(this, toolTipTitle);
 				Controller.SetToolTip(this, toolTip);
-				Controller.SetToolTipIconType(this, toolTipIconType);
 			}
 		}
 		/// <summary>Focuses the inner box of an editor or button (the outer control takes no focus itself).</summary>
@@ -105,7 +103,7 @@ namespace DevExpress.XtraEditors {
 	public class TextEdit : BaseEdit {
 		protected readonly TextBox box;
 		public TextEdit() : this(new RepositoryItemTextEdit()) { }
-		protected internal TextEdit(RepositoryItem properties) : base(properties) {
+		protected TextEdit(RepositoryItem properties) : base(properties) {
 			box = CreateBox();
 			box.TextChanged += (s, e) => SetValueFromInner(box.Text);
 			AddInner(box);
@@ -121,26 +119,26 @@ namespace DevExpress.XtraEditors {
 
 	public class MemoEdit : TextEdit {
 		public MemoEdit() : this(new RepositoryItemMemoEdit()) { }
-		protected internal MemoEdit(RepositoryItem properties) : base(properties) { }
+		protected MemoEdit(RepositoryItem properties) : base(properties) { }
 		protected override TextBox CreateBox() { return new TextBox { Multiline = true, AcceptsReturn = true, ScrollBars = ScrollBars.Vertical, WordWrap = true }; }
 		public new RepositoryItemMemoEdit Properties { get { return base.Properties as RepositoryItemMemoEdit; } }
 	}
 
 	public class MemoExEdit : MemoEdit {
 		public MemoExEdit() : this(new RepositoryItemMemoExEdit()) { }
-		protected internal MemoExEdit(RepositoryItem properties) : base(properties) { }
+		protected MemoExEdit(RepositoryItem properties) : base(properties) { }
 		public new RepositoryItemMemoExEdit Properties { get { return (RepositoryItemMemoExEdit)((BaseEdit)this).Properties; } }
 	}
 
 	/// <summary>A text box whose text is a link; double-click opens it.</summary>
 	public class HyperLinkEdit : TextEdit {
 		public HyperLinkEdit() : this(new RepositoryItemHyperLinkEdit()) { }
-		protected internal HyperLinkEdit(RepositoryItem properties) : base(properties) {
+		protected HyperLinkEdit(RepositoryItem properties) : base(properties) {
 			box.ForeColor = Color.Blue;
 			box.DoubleClick += (s, e) => OpenLink();
 		}
 		public new RepositoryItemHyperLinkEdit Properties { get { return (RepositoryItemHyperLinkEdit)base.Properties; } }
-		public void OpenLink() {
+		void OpenLink() {
 			if (box.Text.Trim().Length == 0) return;
 			try { System.Diagnostics.Process.Start(box.Text.Trim()); } catch (Exception) { }
 		}
@@ -149,7 +147,7 @@ namespace DevExpress.XtraEditors {
 	public class CheckEdit : BaseEdit {
 		readonly CheckBox check = new CheckBox();
 		public CheckEdit() : this(new RepositoryItemCheckEdit()) { }
-		protected internal CheckEdit(RepositoryItem properties) : base(properties) {
+		protected CheckEdit(RepositoryItem properties) : base(properties) {
 			check.CheckedChanged += (s, e) => {
 				if (updating) return;
 				SetValueFromInner(Properties.GetValue(check.Checked));
@@ -185,7 +183,7 @@ namespace DevExpress.XtraEditors {
 		IBindingList boundList;
 		bool dirty;
 		public LookUpEdit() : this(new RepositoryItemLookUpEdit()) { }
-		protected internal LookUpEdit(RepositoryItem properties) : base(properties) {
+		protected LookUpEdit(RepositoryItem properties) : base(properties) {
 			combo.SelectedIndexChanged += (s, e) => { if (!updating && combo.SelectedItem != null) SetValueFromInner(((Item)combo.SelectedItem).Value); };
 			combo.KeyDown += (s, e) => {
 				if (e.KeyCode == Keys.Delete && Properties.AllowNullInput == DefaultBoolean.True) EditValue = null;
@@ -230,7 +228,7 @@ namespace DevExpress.XtraEditors {
 	public class DateEdit : BaseEdit {
 		readonly DateTimePicker picker = new DateTimePicker { Format = DateTimePickerFormat.Custom };
 		public DateEdit() : this(new RepositoryItemDateEdit()) { }
-		protected internal DateEdit(RepositoryItem properties) : base(properties) {
+		protected DateEdit(RepositoryItem properties) : base(properties) {
 			picker.ValueChanged += (s, e) => PickerChanged();
 			picker.CloseUp += (s, e) => PickerChanged();
 			picker.KeyDown += (s, e) => { if (e.KeyCode == Keys.Delete) EditValue = null; };
@@ -260,7 +258,7 @@ namespace DevExpress.XtraEditors {
 	public class SpinEdit : BaseEdit {
 		readonly NumericUpDown spin = new NumericUpDown { Minimum = -1000000000, Maximum = 1000000000 };
 		public SpinEdit() : this(new RepositoryItemSpinEdit()) { }
-		protected internal SpinEdit(RepositoryItem properties) : base(properties) {
+		protected SpinEdit(RepositoryItem properties) : base(properties) {
 			spin.ValueChanged += (s, e) => SetValueFromInner(spin.Value);
 			AddInner(spin);
 			Size = new Size(100, spin.PreferredHeight);
@@ -283,7 +281,7 @@ namespace DevExpress.XtraEditors {
 	public class ImageEdit : BaseEdit {
 		readonly PictureBox picture = new PictureBox { BorderStyle = BorderStyle.FixedSingle };
 		public ImageEdit() : this(new RepositoryItemImageEdit()) { }
-		protected internal ImageEdit(RepositoryItem properties) : base(properties) {
+		protected ImageEdit(RepositoryItem properties) : base(properties) {
 			AddInner(picture);
 			RefreshEditor();
 			picture.ContextMenu = new ContextMenu(new[] {
@@ -292,7 +290,7 @@ namespace DevExpress.XtraEditors {
 		}
 		/// <summary>Raised when the user loads or pastes a picture, not when code sets Image/EditValue.</summary>
 		public event EventHandler Modified;
-		public void SetByUser(Image image) { EditValue = image; Modified?.Invoke(this, EventArgs.Empty); }
+		void SetByUser(Image image) { EditValue = image; Modified?.Invoke(this, EventArgs.Empty); }
 		public new RepositoryItemImageEdit Properties { get { return (RepositoryItemImageEdit)base.Properties; } }
 		public Image Image { get { return RepositoryItemImageEdit.ToImage(EditValue); } set { EditValue = value; } }
 		protected override void UpdateInner() {
@@ -306,7 +304,7 @@ namespace DevExpress.XtraEditors {
 	public class ProgressBarControl : BaseEdit {
 		readonly ProgressBar bar = new ProgressBar();
 		public ProgressBarControl() : this(new RepositoryItemProgressBar()) { }
-		protected internal ProgressBarControl(RepositoryItem properties) : base(properties) { AddInner(bar); }
+		protected ProgressBarControl(RepositoryItem properties) : base(properties) { AddInner(bar); }
 		public new RepositoryItemProgressBar Properties { get { return (RepositoryItemProgressBar)base.Properties; } }
 		public int Position { get { return bar.Value; } set { EditValue = value; } }
 		protected override void UpdateInner() {
@@ -367,8 +365,8 @@ namespace DevExpress.XtraEditors {
 		protected override void OnTextChanged(EventArgs e) { Invalidate(); base.OnTextChanged(e); }
 	}
 
-	public enum NavigatorButtonType { Custom, Append, Remove }
-	public enum NavigatorButtonsTextLocation { None, Begin, Center, End }
+	public enum NavigatorButtonType { Append, Remove }
+	public enum NavigatorButtonsTextLocation { None }
 	public delegate void NavigatorButtonClickEventHandler(object sender, NavigatorButtonClickEventArgs e);
 	public class NavigatorButtonClickEventArgs : EventArgs {
 		public NavigatorButtonClickEventArgs(NavigatorButton button) { Button = button; }

@@ -12,8 +12,8 @@ using DevExpress.XtraEditors.Controls;
 using DevExpress.XtraEditors.Mask;
 
 namespace DevExpress.XtraEditors.Mask {
-	public enum AutoCompleteType { Default, None, Strong, Optimistic }
-	public enum MaskType { None, DateTime, Numeric, RegEx, Regular, Simple }
+	public enum AutoCompleteType { Default }
+	public enum MaskType { None }
 	/// <summary>Mask settings: held; DateEdit uses EditMask as its date format.</summary>
 	public class MaskProperties {
 		public AutoCompleteType AutoComplete { get; set; }
@@ -29,24 +29,21 @@ namespace DevExpress.XtraEditors.Mask {
 }
 
 namespace DevExpress.XtraEditors.Controls {
-	public enum BorderStyles { Default, NoBorder, Simple, Flat, HotFlat, UltraFlat, Style3D, Office2003 }
-	public enum ButtonPredefines { Glyph, Combo, DropDown, Ellipsis }
-	public enum PictureSizeMode { Clip, Stretch, Zoom, Squeeze }
-	public enum SearchMode { OnlyInPopup, AutoComplete, AutoFilter }
-	public enum TextEditStyles { Standard, DisableTextEditor, HideTextEditor }
+	public enum BorderStyles { Default }
+	public enum ButtonPredefines { Combo }
+	public enum PictureSizeMode { Clip, Stretch, Zoom }
+	public enum SearchMode { AutoComplete }
+	public enum TextEditStyles { Standard }
 
+	/// <summary>Only listed: the editors show no buttons of their own.</summary>
 	public class EditorButton {
-		public EditorButton() { }
-		public EditorButton(ButtonPredefines kind) { Kind = kind; }
-		public ButtonPredefines Kind { get; set; }
+		public EditorButton(ButtonPredefines kind) { }
 	}
 	public class EditorButtonCollection : Collection<EditorButton> {
 		public void AddRange(EditorButton[] buttons) { if (buttons != null) foreach (EditorButton b in buttons) Add(b); }
 	}
 	/// <summary>A column of a lookup's popup list.</summary>
 	public class LookUpColumnInfo {
-		public LookUpColumnInfo() { }
-		public LookUpColumnInfo(string fieldName) : this(fieldName, fieldName, 0) { }
 		public LookUpColumnInfo(string fieldName, string caption, int width) { FieldName = fieldName; Caption = caption; Width = width; }
 		public string FieldName { get; set; }
 		public string Caption { get; set; }
@@ -61,8 +58,8 @@ namespace DevExpress.XtraEditors.Controls {
 
 namespace DevExpress.XtraEditors.Repository {
 	/// <summary>
-	/// The settings of an editor kind. Grids hold one per column/row and call CreateEditor() to get a
-	/// configured editor control for a cell, and GetDisplayText(value) for the text a cell shows.
+	/// The settings of an editor kind, shared by the editors built on it. Grids hold one per column/row and
+	/// call GetDisplayText(value) for the text a cell shows.
 	/// </summary>
 	public class RepositoryItem : Component, ISupportInitialize {
 		string nullText;
@@ -73,10 +70,6 @@ namespace DevExpress.XtraEditors.Repository {
 		/// <summary>Raised when a setting changes; the editors built on this item refresh.</summary>
 		public event EventHandler PropertiesChanged;
 		protected void OnPropertiesChanged() { PropertiesChanged?.Invoke(this, EventArgs.Empty); }
-		/// <summary>The editor's name, e.g. "LookUpEdit".</summary>
-		public virtual string EditorTypeName { get { return GetType().Name.Substring("RepositoryItem".Length); } }
-		/// <summary>A new editor control of this item's kind that uses this item's settings.</summary>
-		public virtual BaseEdit CreateEditor() { return new TextEdit(this); }
 		public virtual string GetDisplayText(object value) { return value == null || value is DBNull ? "" : Convert.ToString(value); }
 		public void BeginInit() { }
 		public void EndInit() { OnPropertiesChanged(); }
@@ -94,26 +87,18 @@ namespace DevExpress.XtraEditors.Repository {
 		readonly MaskProperties mask = new MaskProperties();
 		public FormatInfo DisplayFormat { get { return displayFormat; } }
 		public MaskProperties Mask { get { return mask; } }
-		public override BaseEdit CreateEditor() { return new TextEdit(this); }
 		public override string GetDisplayText(object value) { return displayFormat.GetDisplayText(value); }
 	}
-	public class RepositoryItemMemoEdit : RepositoryItemTextEdit {
-		public override BaseEdit CreateEditor() { return new MemoEdit(this); }
-	}
+	public class RepositoryItemMemoEdit : RepositoryItemTextEdit { }
 	public class RepositoryItemButtonEdit : RepositoryItemTextEdit {
 		readonly EditorButtonCollection buttons = new EditorButtonCollection();
 		TextEditStyles textEditStyle;
 		public EditorButtonCollection Buttons { get { return buttons; } }
 		public TextEditStyles TextEditStyle { get { return textEditStyle; } set { textEditStyle = value; OnPropertiesChanged(); } }
 	}
-	public class RepositoryItemMemoExEdit : RepositoryItemButtonEdit {
-		public override BaseEdit CreateEditor() { return new MemoExEdit(this); }
-	}
-	public class RepositoryItemHyperLinkEdit : RepositoryItemButtonEdit {
-		public override BaseEdit CreateEditor() { return new HyperLinkEdit(this); }
-	}
+	public class RepositoryItemMemoExEdit : RepositoryItemButtonEdit { }
+	public class RepositoryItemHyperLinkEdit : RepositoryItemButtonEdit { }
 	public class RepositoryItemDateEdit : RepositoryItemButtonEdit {
-		public override BaseEdit CreateEditor() { return new DateEdit(this); }
 		/// <summary>The date format: the mask's EditMask, else the short date ("d").</summary>
 		public string DateFormat { get { return string.IsNullOrEmpty(Mask.EditMask) ? "d" : Mask.EditMask; } }
 		public static object ToDate(object value) {
@@ -130,12 +115,10 @@ namespace DevExpress.XtraEditors.Repository {
 	public class RepositoryItemSpinEdit : RepositoryItemButtonEdit {
 		decimal increment = 1;
 		public decimal Increment { get { return increment; } set { increment = value; OnPropertiesChanged(); } }
-		public override BaseEdit CreateEditor() { return new SpinEdit(this); }
 	}
 	public class RepositoryItemImageEdit : RepositoryItemButtonEdit {
 		PictureSizeMode sizeMode;
 		public PictureSizeMode SizeMode { get { return sizeMode; } set { sizeMode = value; OnPropertiesChanged(); } }
-		public override BaseEdit CreateEditor() { return new ImageEdit(this); }
 		public override string GetDisplayText(object value) { return ""; }
 		/// <summary>An image from an Image or from image file bytes; null otherwise.</summary>
 		public static Image ToImage(object value) {
@@ -145,16 +128,13 @@ namespace DevExpress.XtraEditors.Repository {
 			try { return Image.FromStream(new System.IO.MemoryStream(b)); } catch (ArgumentException) { return null; }
 		}
 	}
-	public class RepositoryItemProgressBar : RepositoryItem {
-		public override BaseEdit CreateEditor() { return new ProgressBarControl(this); }
-	}
+	public class RepositoryItemProgressBar : RepositoryItem { }
 	public class RepositoryItemCheckEdit : RepositoryItem {
 		string caption;
 		public string Caption { get { return caption; } set { caption = value; OnPropertiesChanged(); } }
 		/// <summary>The values a checked/unchecked editor holds; null means true/false.</summary>
 		public object ValueChecked { get; set; }
 		public object ValueUnchecked { get; set; }
-		public override BaseEdit CreateEditor() { return new CheckEdit(this); }
 		public bool IsChecked(object value) {
 			if (ValueChecked != null) return ValuesEqual(value, ValueChecked);
 			if (value is bool) return (bool)value;
@@ -182,7 +162,6 @@ namespace DevExpress.XtraEditors.Repository {
 		public int AutoSearchColumnIndex { get; set; }
 		public int PopupWidth { get; set; }
 		public SearchMode SearchMode { get; set; }
-		public override BaseEdit CreateEditor() { return new LookUpEdit(this); }
 
 		/// <summary>The rows as a list (a DataTable gives its DefaultView); null when there is no source.</summary>
 		public IList GetList() { return dataSource == null ? null : ListBindingHelper.GetList(dataSource) as IList; }
@@ -237,6 +216,5 @@ namespace DevExpress.XtraEditors.Repository {
 			Add(item);
 			return item;
 		}
-		public void AddRange(RepositoryItem[] items) { if (items != null) foreach (RepositoryItem i in items) Add(i); }
 	}
 }

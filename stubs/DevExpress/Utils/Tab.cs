@@ -8,11 +8,11 @@ using DevExpress.Utils;
 using DevExpress.XtraEditors.Controls;
 
 namespace DevExpress.XtraTab {
-	public enum TabButtonShowMode { Default, Always, Never, WhenNeeded }
-	[Flags] public enum TabButtons { None = 0, Prev = 1, Next = 2, Close = 4, Default = 8 }
-	public enum TabHeaderLocation { Top, Bottom, Left, Right }
-	public enum TabOrientation { Default, Horizontal, Vertical }
-	public enum TabPageImagePosition { None, Near, Far, Center }
+	public enum TabButtonShowMode { Default }
+	public enum TabButtons { None }
+	public enum TabHeaderLocation { Top }
+	public enum TabOrientation { Default }
+	public enum TabPageImagePosition { None }
 
 	/// <summary>A page: a panel whose Text is its header caption.</summary>
 	public class XtraTabPage : Panel {
@@ -40,7 +40,6 @@ namespace DevExpress.XtraTab {
 	/// <summary>
 	/// Shows one page at a time below a row of headers. Clicking a header (or the Left/Right keys while the
 	/// control has focus) selects its page; SelectedTabPage/SelectedTabPageIndex select from code.
-	/// SelectedPageChanged follows every change of page.
 	/// </summary>
 	public class XtraTabControl : Control, ISupportInitialize {
 		readonly XtraTabPageCollection pages;
@@ -70,14 +69,12 @@ namespace DevExpress.XtraTab {
 		/// <summary>False hides the header row.</summary>
 		public DefaultBoolean ShowTabHeader { get { return showTabHeader; } set { showTabHeader = value; PagesChanged(); } }
 		public XtraTabPageCollection TabPages { get { return pages; } }
-		public event EventHandler SelectedPageChanged;
 		public XtraTabPage SelectedTabPage {
 			get { return selected; }
 			set {
 				if (value == selected) return;
 				selected = value;
 				PagesChanged();
-				SelectedPageChanged?.Invoke(this, EventArgs.Empty);
 			}
 		}
 		public int SelectedTabPageIndex {

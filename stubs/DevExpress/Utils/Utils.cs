@@ -10,9 +10,9 @@ using DevExpress.Utils.Drawing;
 
 namespace DevExpress.Utils {
 	// True comes first, so a value missing from the resources reads as True.
-	public enum DefaultBoolean { True, False, Default }
-	public enum FormatType { None, Numeric, DateTime, Custom }
-	public enum ToolTipIconType { None, Application, Asterisk, Error, Exclamation, Hand, Information, Question, Warning, WinLogo }
+	public enum DefaultBoolean { True, False }
+	public enum FormatType { None, Numeric, DateTime }
+	public enum ToolTipIconType { None }
 
 	public class AppearanceOptions {
 		internal AppearanceObject owner;
@@ -91,7 +91,7 @@ namespace DevExpress.Utils {
 					DateTime t;
 					if (value is DateTime) return ((DateTime)value).ToString(FormatString);
 					if (DateTime.TryParse(value as string, out t)) return t.ToString(FormatString);
-				} else if (FormatType == FormatType.Custom && value is IFormattable) return ((IFormattable)value).ToString(FormatString, null);
+				}
 			}
 			return Convert.ToString(value);
 		}
@@ -102,7 +102,6 @@ namespace DevExpress.Utils {
 		internal static readonly ToolTipController Shared = new ToolTipController();
 		readonly ToolTip tip = new ToolTip { ShowAlways = true };
 		readonly Dictionary<Control, string[]> texts = new Dictionary<Control, string[]>();
-		readonly Dictionary<Control, ToolTipIconType> icons = new Dictionary<Control, ToolTipIconType>();
 		public ToolTipController() { }
 		public ToolTipController(IContainer container) : this() { container?.Add(this); }
 		string[] Entry(Control c) {
@@ -112,9 +111,8 @@ namespace DevExpress.Utils {
 		}
 		public void SetTitle(Control control, string title) { if (control == null) return; Entry(control)[0] = title; Apply(control); }
 		public void SetToolTip(Control control, string text) { if (control == null) return; Entry(control)[1] = text; Apply(control); }
-		public void SetToolTipIconType(Control control, ToolTipIconType type) { if (control != null) icons[control] = type; }
-		public ToolTipIconType GetToolTipIconType(Control control) { ToolTipIconType t; icons.TryGetValue(control, out t); return t; }
-		public string GetToolTip(Control control) { return control != null && texts.ContainsKey(control) ? texts[control][1] : null; }
+		/// <summary>Held nowhere: the tooltips show no icon.</summary>
+		public void SetToolTipIconType(Control control, ToolTipIconType type) { }
 		void Apply(Control control) {
 			string[] e = Entry(control);
 			string text = string.IsNullOrEmpty(e[1]) ? "" : string.IsNullOrEmpty(e[0]) ? e[1] : e[0] + Environment.NewLine + e[1];
@@ -130,8 +128,7 @@ namespace DevExpress.Utils {
 
 	/// <summary>A form's default tooltip controller: the one every control without its own controller uses.</summary>
 	public class DefaultToolTipController : Component {
-		public DefaultToolTipController() { }
-		public DefaultToolTipController(IContainer container) : this() { container?.Add(this); }
+		public DefaultToolTipController(IContainer container) { container?.Add(this); }
 		public ToolTipController DefaultController { get { return ToolTipController.Shared; } }
 		public void SetTitle(Control control, string title) { DefaultController.SetTitle(control, title); }
 		public void SetToolTip(Control control, string text) { DefaultController.SetToolTip(control, text); }
@@ -142,15 +139,12 @@ namespace DevExpress.Utils {
 namespace DevExpress.Utils.Drawing {
 	/// <summary>Graphics of one paint pass, with the paint arguments (clip rectangle) it came from.</summary>
 	public class GraphicsCache : IDisposable {
-		public GraphicsCache(Graphics graphics) : this(new PaintEventArgs(graphics, Rectangle.Round(graphics.VisibleClipBounds))) { }
-		public GraphicsCache(PaintEventArgs e) { PaintArgs = e; }
+		public GraphicsCache(Graphics graphics) { PaintArgs = new PaintEventArgs(graphics, Rectangle.Round(graphics.VisibleClipBounds)); }
 		public PaintEventArgs PaintArgs { get; }
 		public Graphics Graphics { get { return PaintArgs.Graphics; } }
 		public void Dispose() { }
 	}
 	public class ObjectInfoArgs {
-		public ObjectInfoArgs() { }
-		public ObjectInfoArgs(GraphicsCache cache) { Cache = cache; }
 		public GraphicsCache Cache { get; set; }
 		public virtual Rectangle Bounds { get; set; }
 	}
@@ -162,8 +156,7 @@ namespace DevExpress.Utils.Drawing {
 namespace DevExpress.LookAndFeel {
 	/// <summary>Holds the application's look-and-feel; the stand-in draws every control in the plain WinForms style.</summary>
 	public class DefaultLookAndFeel : Component {
-		public DefaultLookAndFeel() { }
-		public DefaultLookAndFeel(IContainer container) : this() { container?.Add(this); }
+		public DefaultLookAndFeel(IContainer container) { container?.Add(this); }
 	}
 }
 

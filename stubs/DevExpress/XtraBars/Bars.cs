@@ -8,8 +8,8 @@ using System.Windows.Forms;
 
 namespace DevExpress.XtraBars
 {
-    public enum BarDockStyle { None, Left, Top, Right, Bottom, Standalone }
-    [Flags] public enum BarCanDockStyle { Floating = 1, Left = 2, Top = 4, Right = 8, Bottom = 16, Standalone = 32, All = 63 }
+    public enum BarDockStyle { Top, Bottom }
+    [Flags] public enum BarCanDockStyle { Bottom = 16, All = 63 }
 
     public delegate void ItemClickEventHandler(object sender, ItemClickEventArgs e);
 

@@ -216,7 +216,6 @@ namespace DevExpress.XtraGrid.Views.Base {
 
 	/// <summary>A view of rows in columns. A row handle is the row's position in the grid's list; negative handles are no row.</summary>
 	public abstract class ColumnView : BaseView {
-		public const int InvalidRowHandle = int.MinValue;
 		protected ColumnView() { Columns = new GridColumnCollection(this); }
 		public GridColumnCollection Columns { get; }
 		public event EventHandler<CellValueChangedEventArgs> CellValueChanged;
@@ -304,7 +303,7 @@ namespace DevExpress.XtraGrid.Views.Base {
 }
 
 namespace DevExpress.XtraGrid.Views.Grid {
-	public enum NewItemRowPosition { None, Top, Bottom }
+	public enum NewItemRowPosition { Bottom }
 	public class InitNewRowEventArgs : EventArgs {
 		public InitNewRowEventArgs(int rowHandle) { RowHandle = rowHandle; }
 		public int RowHandle { get; }
@@ -372,7 +371,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
 
 namespace DevExpress.XtraGrid.Views.Grid.ViewInfo {
 	public class GridHitInfo {
-		public int RowHandle { get; internal set; } = Views.Base.ColumnView.InvalidRowHandle;
+		public int RowHandle { get; internal set; } = int.MinValue;
 	}
 }
 

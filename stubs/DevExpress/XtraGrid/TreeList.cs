@@ -13,8 +13,8 @@ using DevExpress.XtraTreeList.Columns;
 using DevExpress.XtraTreeList.Nodes;
 
 namespace DevExpress.XtraTreeList {
-	public enum ScrollVisibility { Never, Always, Auto }
-	public enum ShowButtonModeEnum { ShowAlways, ShowForFocusedRow, ShowForFocusedCell, ShowOnlyInEditor }
+	public enum ScrollVisibility { Never }
+	public enum ShowButtonModeEnum { ShowAlways }
 	public class TreeListOptionsBehavior {
 		internal TreeList Tree;
 		/// <summary>True lets the user drag nodes (the data of a drag is the TreeListNode).</summary>
@@ -26,9 +26,7 @@ namespace DevExpress.XtraTreeList {
 		public TreeListNode Node { get; }
 	}
 	public class BeforeFocusNodeEventArgs : NodeEventArgs {
-		public BeforeFocusNodeEventArgs(TreeListNode oldNode, TreeListNode node) : base(node) { OldNode = oldNode; }
-		public TreeListNode OldNode { get; }
-		public bool CanFocus { get; set; } = true;
+		public BeforeFocusNodeEventArgs(TreeListNode node) : base(node) { }
 	}
 	public class CellValueChangedEventArgs : NodeEventArgs {
 		public CellValueChangedEventArgs(TreeListNode node, TreeListColumn column, object value) : base(node) { Column = column; Value = value; }
@@ -129,9 +127,7 @@ namespace DevExpress.XtraTreeList {
 
 		protected override void OnBeforeSelect(TreeViewCancelEventArgs e) {
 			base.OnBeforeSelect(e);
-			var args = new BeforeFocusNodeEventArgs(Node(SelectedNode), Node(e.Node));
-			BeforeFocusNode?.Invoke(this, args);
-			e.Cancel |= !args.CanFocus;
+			BeforeFocusNode?.Invoke(this, new BeforeFocusNodeEventArgs(Node(e.Node)));
 		}
 		protected override void OnAfterSelect(TreeViewEventArgs e) {
 			base.OnAfterSelect(e);

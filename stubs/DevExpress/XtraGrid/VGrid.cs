@@ -15,10 +15,10 @@ using DevExpress.XtraVerticalGrid.Events;
 using DevExpress.XtraVerticalGrid.Rows;
 
 namespace DevExpress.XtraVerticalGrid {
-	public enum LayoutViewStyle { SingleRecordView, MultiRecordView, BandsView }
-	public enum ScrollVisibility { Never, Always, Auto }
-	public enum ShowButtonModeEnum { ShowAlways, ShowForFocusedRow, ShowForFocusedCell, ShowOnlyInEditor }
-	public enum TreeButtonStyle { Default, ExplorerBar, TreeView }
+	public enum LayoutViewStyle { SingleRecordView }
+	public enum ScrollVisibility { Never }
+	public enum ShowButtonModeEnum { ShowAlways }
+	public enum TreeButtonStyle { Default }
 	public class VGridOptionsBehavior { public bool UseEnterAsTab { get; set; } }
 	public class VGridOptionsView {
 		public bool AutoScaleBands { get; set; }
