@@ -1,6 +1,7 @@
 <?php
 // phpbridge.php: runs the editor's SQL on the shop's database and answers in XML. The editor writes its
-// password into the line that checks $acc (settings, PHP tab) before it uploads this file.
+// password into the line that checks $acc (settings, PHP tab) before it uploads this file. A wrong or
+// missing password gets an empty answer, which the editor takes as "no connection".
 $acc = isset($_POST['acc']) ? $_POST['acc'] : '';
 If($acc == 'CHANGE ME')
 {
@@ -32,4 +33,3 @@ If($acc == 'CHANGE ME')
     }
     echo '</NewDataSet>';
 }
-else echo 'error: wrong bridge password';

@@ -42,8 +42,8 @@ Partial Public Class settings
 
     
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click
-        ' Closes without SaveSettings. Auto-config may already have changed MainForm.url, and a
-        ' script upload MainForm.phpPassword; closing does not undo either.
+        ' Closes without SaveSettings. Auto-config or Check may already have changed MainForm.url, and a
+        ' script upload or Check MainForm.phpPassword; closing does not undo either.
         Me.Close()
     End Sub
  
@@ -474,11 +474,7 @@ Partial Public Class settings
                 tbImagesFolder.Text = tbURLCatalog.Text & "/" & MainForm.XMLRes
                 tbURLcss.Text = tbURLCatalog.Text & "/stylesheet.css"
             Else
-                'create warning message    
-                MessageBox.Show(ml_string(815, "No connection to osCommerce shop. Please check the following:") _
-                                                    & ControlChars.CrLf & ml_string(816, "-Password to phpscript: is it correct? Have you uploaded the script after changing/entering the password?") & ControlChars.CrLf _
-                                                    & ml_string(817, "-Have you uploaded the script by clicking on the 'Upload' button?") & ControlChars.CrLf _
-                                                    & ml_string(818, "-Check the URL to the script. Copy the URL to your browser - you should see a blank, white page. "))
+                ShowBridgeHelp()
             End If
             
         Else
@@ -729,7 +725,24 @@ Partial Public Class settings
     End Sub
 
     Private Sub SimpleButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckPHPBridge.Click
+        ' As auto-configure: URL, password and connection type stay in MainForm even if the dialog is cancelled.
+        MainForm.url = phpURL.Text
+        MainForm.phpPassword = tbPHPpassword.Text
+        MainForm.ConnectionType = "PHP"
+        MainForm.ShowMessages(1, "includes/configure.php-DB_DATABASE", "Config", 1)
+        If MainForm.XMLRes <> "" Then
+            MessageBox.Show(ml_string(813, "Connection to phpbridge.php successful"))
+        Else
+            ShowBridgeHelp()
+        End If
+    End Sub
 
+    Private Sub ShowBridgeHelp()
+        'create warning message    
+        MessageBox.Show(ml_string(815, "No connection to osCommerce shop. Please check the following:") _
+                                            & ControlChars.CrLf & ml_string(816, "-Password to phpscript: is it correct? Have you uploaded the script after changing/entering the password?") & ControlChars.CrLf _
+                                            & ml_string(817, "-Have you uploaded the script by clicking on the 'Upload' button?") & ControlChars.CrLf _
+                                            & ml_string(818, "-Check the URL to the script. Copy the URL to your browser - you should see a blank, white page. "))
     End Sub
 
     Private Sub SimpleButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSQL.Click

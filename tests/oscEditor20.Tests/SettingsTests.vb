@@ -290,18 +290,35 @@ Public Class SettingsTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub AutoConfigure_FillsTheFieldsFromTheShopsConfigureThroughTheBridge()
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub AutoConfigure_FillsTheFieldsFromTheShopsConfigureThroughTheBridge(passwordStored As Boolean)
         Using d = KeepSettings.Answer()
             ' a first set-up: the bridge is chosen in the dialog, no connection type is stored yet
             Dim f = OpenSettings("Direct")
             MainForm.ConnectionType = ""
+            If Not passwordStored Then MainForm.phpPassword = ""
             f.btnConnectionPHP.Checked = True
             f.MySQLDatabase.Text = "" : f.MySQLHost.Text = "" : f.tbURLWebsite.Text = ""
             f.btnAutoConfig.PerformClick()
+            If Not passwordStored Then
+                Assert.True(d.Said("Have you uploaded the script after changing/entering the password?"))
+                Assert.Equal({"", "", ""}, {f.MySQLDatabase.Text, f.MySQLHost.Text, f.tbURLWebsite.Text})
+                Return
+            End If
             Assert.Empty(d.Seen)
             Assert.Equal({"shop", "shoppass", "shop", "127.0.0.1", "http://127.0.0.1:8088", "http://127.0.0.1:8088/catalog", "http://127.0.0.1:8088/catalog/images/", "http://127.0.0.1:8088/catalog/stylesheet.css"},
                          {f.MySQLDatabase.Text, f.MySQLPassword.Text, f.MySQLUser.Text, f.MySQLHost.Text, f.tbURLWebsite.Text, f.tbURLCatalog.Text, f.tbImagesFolder.Text, f.tbURLcss.Text})
+        End Using
+    End Sub
+
+    <Theory, InlineData(True), InlineData(False)>
+    Public Sub CheckButton_AsksTheBridgeAtTheTypedUrlWithTheTypedPassword(rightPassword As Boolean)
+        Using d = KeepSettings.Answer()
+            Dim f = OpenSettings("PHP")
+            f.tbPHPpassword.Text = If(rightPassword, MainForm.phpPassword, "wrong")
+            MainForm.url = "" : MainForm.phpPassword = "" : MainForm.ConnectionType = "Direct"
+            f.btnCheckPHPBridge.PerformClick()
+            Assert.True(d.Said(If(rightPassword, "Connection to phpbridge.php successful", "Have you uploaded the script")))
         End Using
     End Sub
 
