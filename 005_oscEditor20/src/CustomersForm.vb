@@ -39,15 +39,19 @@ Public Class CustomersForm
     ' Close button
     ' get the system menu
     Dim lHMenu As Integer
-    lHMenu = GetSystemMenu(Me.Handle.ToInt32, 0)
+    Try
+      lHMenu = GetSystemMenu(Me.Handle.ToInt32, 0)
 
-    ' remove the close button - you could also remove 
-    ' the maximize or minimize
-    RemoveMenu(lHMenu, SC_CLOSE, MF_BYCOMMAND)
+      ' remove the close button - you could also remove 
+      ' the maximize or minimize
+      RemoveMenu(lHMenu, SC_CLOSE, MF_BYCOMMAND)
 
-    ' call this API to redraw the border
-    ' (otherwise the menu item will still appear)
-    DrawMenuBar(Me.Handle.ToInt32)
+      ' call this API to redraw the border
+      ' (otherwise the menu item will still appear)
+      DrawMenuBar(Me.Handle.ToInt32)
+    Catch
+      ' user32 is Windows-only; elsewhere the close button stays.
+    End Try
 
   End Sub
 

@@ -322,7 +322,7 @@ Public Class ProductDetailsForm
 
                 Dim newrow As DataRow = prodTable.NewRow()
 
-                newrow("f1") = MainForm.CategoryNbr
+                newrow("f1") = category
                 newrow("f2") = MyLastInsertID
                 newrow("f3") = Names(cnt)
                 newrow("f4") = Url(cnt)

@@ -35,15 +35,19 @@ Inherits DevExpress.XtraEditors.XtraForm
 	''' </summary>
 	Private Sub frmDDName_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 		Dim iMenu As Integer
-		' A bRevert of 0 returns the window's own copy of the system menu, so removing an item
-		' affects only this form.
-		iMenu = GetSystemMenu(Me.Handle.ToInt32, 0)
+		Try
+			' A bRevert of 0 returns the window's own copy of the system menu, so removing an item
+			' affects only this form.
+			iMenu = GetSystemMenu(Me.Handle.ToInt32, 0)
 
-		' A wFlags of 0 (MF_BYCOMMAND) treats SC_CLOSE as a command ID, not a position, which
-		' greys out the title-bar close button.
-		Call RemoveMenu(iMenu, SC_CLOSE, 0)
-		' Redraws the title bar so the disabled close button shows at once.
-		Call DrawMenuBar(Me.Handle.ToInt32)
+			' A wFlags of 0 (MF_BYCOMMAND) treats SC_CLOSE as a command ID, not a position, which
+			' greys out the title-bar close button.
+			Call RemoveMenu(iMenu, SC_CLOSE, 0)
+			' Redraws the title bar so the disabled close button shows at once.
+			Call DrawMenuBar(Me.Handle.ToInt32)
+		Catch
+			' user32 is Windows-only; elsewhere the close button stays.
+		End Try
 	End Sub
 #End Region
 

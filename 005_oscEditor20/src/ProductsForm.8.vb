@@ -232,7 +232,7 @@ Partial Public Class ProductsForm
                     End If
                     ' This update is keyed by specials_id. bindWhere stays set, so the general
                     ' update below also runs against the specials table, keyed by products_id and
-                    ' with fName as the value.
+                    ' with the same value.
                     sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(newvalueh) & " where specials_id = " & SpecialNbr & bindStart
                     MainForm.ShowMessages(0, sql_query1, "Update", 0)
                     StatusBar1.Caption = "Value Special Price updated."
@@ -590,10 +590,10 @@ Partial Public Class ProductsForm
             ' "Nothing updated." and no statement is built.
             If bindWhere <> "" Then
                 Try
-                    ' With TaxInc set, the price written to products is newvalueh, the result of
-                    ' CalculateGrossPrice, while the product list got fName. Both went through
+                    ' With TaxInc set, the price or special price written is newvalueh, the result
+                    ' of CalculateGrossPrice, while the product list got fName. Both went through
                     ' FixNumber.
-                    If MainForm.TaxInc And e.Row.Name = "rowf6" Then
+                    If MainForm.TaxInc And (e.Row.Name = "rowf6" Or e.Row.Name = "rowf20") Then
                         'value is already converted above with pseudo number update
                         sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(newvalueh) & " where products_id = " & ProductNbr & bindStart
 

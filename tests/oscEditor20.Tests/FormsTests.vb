@@ -47,4 +47,37 @@ Public Class FormsTests
         End Try
         Assert.True(failed.Count = 0, String.Join(vbLf, failed))
     End Sub
+
+    ''' <summary>Modules → products, customers, orders, then switching between them, with the program's exception handler.
+    ''' MainForm's constructor runs the licence check: only Form's runs here, on an unconstructed MainForm.</summary>
+    <Fact> Public Sub ModuleWindowsOpenAndSwitchWithoutTheExceptionDialog()
+        Dim m = CType(Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(MainForm)), MainForm)
+        GetType(Form).GetConstructor(Type.EmptyTypes).Invoke(m, Nothing)
+        m.IsMdiContainer = True
+        m.BarButtonItemProductsModule = New DevExpress.XtraBars.BarButtonItem
+        m.BarButtonItemCustomersModule = New DevExpress.XtraBars.BarButtonItem
+        m.BarButtonItemOrders = New DevExpress.XtraBars.BarButtonItem
+        Dim kept As Form() = {MainForm.frmProductsGrid, MainForm.frmCustomers, MainForm.frmOrders}
+        MainForm.frmProductsGrid = New ProductsForm : MainForm.frmCustomers = New CustomersForm : MainForm.frmOrders = New OrdersForm
+        Dim windows As Form() = {MainForm.frmProductsGrid, MainForm.frmCustomers, MainForm.frmOrders}
+        Dim handler = CType([Delegate].CreateDelegate(GetType(ThreadExceptionEventHandler), GetType(UnhandledExceptionManager).GetMethod("ThreadExceptionHandler", BindingFlags.NonPublic Or BindingFlags.Static)), ThreadExceptionEventHandler)
+        UnhandledExceptionManager.AddHandler(False)
+        Try
+            Using d As New Dialogs("OK")
+                m.Show()
+                For Each item In {"BarButtonItem4_ItemClick_1", "BarButtonItemCustomersModule_ItemClick", "BarButtonItemOrders_ItemClick"}
+                    GetType(MainForm).GetMethod(item, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {Nothing, Nothing})
+                    Dialogs.Pump(200)
+                Next
+                For Each w In windows : w.Activate() : Dialogs.Pump(200) : Next
+                Assert.True(windows.All(Function(w) w.MdiParent Is m))
+                Assert.False(d.Seen.Any(Function(s) s.StartsWith("Error:")), String.Join(vbLf, d.Seen))
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, handler
+            For Each w In windows : w.Dispose() : Next
+            m.Dispose()
+            MainForm.frmProductsGrid = CType(kept(0), ProductsForm) : MainForm.frmCustomers = CType(kept(1), CustomersForm) : MainForm.frmOrders = CType(kept(2), OrdersForm)
+        End Try
+    End Sub
 End Class

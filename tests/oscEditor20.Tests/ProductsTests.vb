@@ -86,9 +86,13 @@ Public Class ProductsTests
             Products.TreeList1.SelectedNode = Node("3")
             Products.GridView1.SetRowCellValue(Row("1"), Products.GridView1.Columns("f6"), "11.90")
             Assert.Equal(10D, CDec(Shop.Scalar("select products_price from products where products_id = 1")))
+            ClickRow("3", "1")
+            EditDetail("rowf20", "11.90")
+            Assert.Equal(10D, CDec(Shop.Scalar("select specials_new_products_price from specials where products_id = 1")))
         Finally
             MainForm.TaxInc = False
             Shop.Scalar("update products set products_price = 9.99 where products_id = 1")
+            Shop.Scalar("delete from specials where products_id = 1")
         End Try
     End Sub
 
@@ -220,12 +224,13 @@ Public Class ProductsTests
                 p.btnAddProduct.PerformClick()
                 p.btnCancel.PerformClick()
             End Sub
+            Products.TreeList1.SelectedNode = Node("3")
             Click(Products.BarButtonItemAddProduct)
             id = Q("select products_id from products where products_model = 'NEW-W4A'")
             Assert.Equal(2, tabs)
             Assert.Equal("4", Q("select categories_id from products_to_categories where products_id = " & id))
             Assert.Equal("New 0,New 1", Q("select group_concat(products_name order by language_id) from products_description where products_id = " & id))
-            Assert.Equal(2, MainForm.ds.Tables("Products").Select("f2 = '" & id & "'").Length)
+            Assert.Equal(2, MainForm.ds.Tables("Products").Select("f2 = '" & id & "' and f1 = '4'").Length)
         Finally
             id = Q("select ifnull(max(products_id), 0) from products where products_model = 'NEW-W4A'")
             For Each t In {"products", "products_to_categories", "products_description"}
