@@ -18,9 +18,13 @@ Partial Public Class OrdersForm
     Private Const SC_CLOSE As Integer = &HF060
 
     Private Sub frmDDName_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Dim hMenu As Integer = GetSystemMenu(Me.Handle.ToInt32, 0)
-        RemoveMenu(hMenu, SC_CLOSE, 0)
-        DrawMenuBar(Me.Handle.ToInt32)
+        Try
+            Dim hMenu As Integer = GetSystemMenu(Me.Handle.ToInt32, 0)
+            RemoveMenu(hMenu, SC_CLOSE, 0)
+            DrawMenuBar(Me.Handle.ToInt32)
+        Catch
+            ' user32 is Windows-only; elsewhere the close button stays.
+        End Try
     End Sub
 
     Private Sub DockPanelLanguage_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -151,7 +155,8 @@ Partial Public Class OrdersForm
                 MessageBox.Show("error getting details " & ex.Message)
             End Try
 
-            vgOrdersDetails.DataSource = ds.Tables("Orders")
+            vgOrdersDetails.DataSource = CreateFilteredView(ds.Tables("Orders"), "")
+            SetFilterStringOrders("[f1] = '" & CustomerID & "'")
             vgOrdersDetails.Refresh()
 
             Try
@@ -207,12 +212,13 @@ Partial Public Class OrdersForm
 
                 Me.ColumnNameProducts(1, "ID", -1, 150, True)
                 Me.ColumnNameProducts(2, "ID2", -1, 150, True)
-                Me.ColumnNameProducts(3, "ID3", -1, 150, True)
-                Me.ColumnNameProducts(4, "Model", 5, 150, True)
-                Me.ColumnNameProducts(5, "Title", 8, 150, True)
-                Me.ColumnNameProducts(6, "Price", 10, 150, True)
-                Me.ColumnNameProducts(7, "Final Price", 12, 150, True)
-                Me.ColumnNameProducts(8, "Tax", 14, 150, True)
+                Me.ColumnNameProducts(9, "ID3", -1, 150, True)
+                Me.ColumnNameProducts(3, "Model", 5, 150, True)
+                Me.ColumnNameProducts(4, "Title", 8, 150, True)
+                Me.ColumnNameProducts(5, "Price", 10, 150, True)
+                Me.ColumnNameProducts(6, "Final Price", 12, 150, True)
+                Me.ColumnNameProducts(7, "Tax", 14, 150, True)
+                Me.ColumnNameProducts(8, "Quantity", 16, 150, True)
             Catch ex As Exception
                 MessageBox.Show("Column Names products error " & ex.Message)
             End Try
@@ -395,6 +401,12 @@ Partial Public Class OrdersForm
                 AptQuotes = "'"
             End If
 
+            If e.Column.Name = "colf7" Then
+                FieldName = "customers_city"
+                Where = "" & TablePrefix & "orders"
+                AptQuotes = "'"
+            End If
+
             If e.Column.Name = "colf8" Then
                 FieldName = "customers_postcode"
                 Where = "" & TablePrefix & "orders"
@@ -416,6 +428,12 @@ Partial Public Class OrdersForm
             End If
             If e.Column.Name = "colf11" Then
                 FieldName = "customers_telephone"
+                Where = "" & TablePrefix & "orders"
+                AptQuotes = "'"
+                submissionnumber = ""
+            End If
+            If e.Column.Name = "colf12" Then
+                FieldName = "customers_email_address"
                 Where = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""

@@ -180,11 +180,11 @@ Public Class CustomersOrdersTests
         End Using
     End Sub
 
-    Private Shared Function ShowOrder(d As Dialogs) As OrdersForm
+    Private Shared Function ShowOrder(d As Dialogs, Optional row As Integer = 0) As OrdersForm
         Dim f = Shown(MainForm.frmOrders)
         f.btShowAll.PerformClick()
         Dim seen = d.Seen.Count
-        ClickRow(f, f.gcOrders, 0)
+        ClickRow(f, f.gcOrders, row)
         Dialogs.Pump(300)
         Assert.Equal(seen, d.Seen.Count) ' no error box
         Return f
@@ -210,12 +210,29 @@ Public Class CustomersOrdersTests
             Using d As New Dialogs
                 Dim f = ShowOrder(d)
                 f.GridView4.SetRowCellValue(0, f.GridView4.Columns("f3"), "Maximilian Muster")
-                Grid(f.vgOrdersDetails)(1, 6).Value = "Potsdam"
-                Assert.Equal("Maximilian Muster|Potsdam", Shop.Scalar("select concat_ws('|',customers_name,customers_city) from orders where orders_id=1"))
+                f.GridView4.SetRowCellValue(0, f.GridView4.Columns("f7"), "Potsdam")
+                f.GridView4.SetRowCellValue(0, f.GridView4.Columns("f12"), "maxi@shop.example")
+                Assert.Equal("Maximilian Muster|Potsdam|maxi@shop.example", Shop.Scalar("select concat_ws('|',customers_name,customers_city,customers_email_address) from orders where orders_id=1"))
                 Assert.Equal("Max|Berlin", Shop.Scalar("select concat_ws('|',c.customers_firstname,a.entry_city) from customers c join address_book a on a.address_book_id=1 where c.customers_id=1"))
             End Using
         Finally
-            Shop.Scalar("update orders set customers_name='Max Muster',customers_city='Berlin' where orders_id=1")
+            Shop.Scalar("update orders set customers_name='Max Muster',customers_city='Berlin',customers_email_address='max@shop.example' where orders_id=1")
+        End Try
+    End Sub
+
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub DetailsGridShowsAndEditsTheClickedOrder(ct As String)
+        Shop.Use(ct)
+        Shop.Scalar("insert into orders (orders_id, customers_name, customers_city, customers_country) values (2, 'Erika Muster', 'Hamburg', 'Germany')")
+        Try
+            Using d As New Dialogs
+                Dim f = ShowOrder(d, 1)
+                Assert.Equal("2", Grid(f.vgOrdersDetails)(1, 0).FormattedValue)
+                Grid(f.vgOrdersDetails)(1, 6).Value = "Potsdam"
+                Assert.Equal("Berlin|Potsdam", Shop.Scalar("select group_concat(customers_city order by orders_id separator '|') from orders"))
+            End Using
+        Finally
+            Shop.Scalar("delete from orders where orders_id = 2")
         End Try
     End Sub
 
