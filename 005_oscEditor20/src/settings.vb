@@ -725,7 +725,7 @@ Partial Public Class settings
     End Sub
 
     Private Sub SimpleButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckPHPBridge.Click
-        ' As auto-configure: URL, password and connection type stay in MainForm even if the dialog is cancelled.
+        ' URL, password and connection type stay in MainForm even if the dialog is cancelled, as auto-configure's do.
         MainForm.url = phpURL.Text
         MainForm.phpPassword = tbPHPpassword.Text
         MainForm.ConnectionType = "PHP"
