@@ -93,7 +93,7 @@ namespace landeDex {
 			{
 				// tmpCount is read before RemoveAt, and the loop stops right after a removal, so
 				// the index shift never affects the walk.
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < tmpCount)
 				{
@@ -162,7 +162,7 @@ namespace landeDex {
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < tmpCount)
 				{
@@ -225,7 +225,7 @@ namespace landeDex {
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < tmpCount)
 				{
@@ -288,7 +288,7 @@ namespace landeDex {
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < tmpCount)
 				{
@@ -351,7 +351,7 @@ namespace landeDex {
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < tmpCount)
 				{
@@ -414,7 +414,7 @@ namespace landeDex {
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < tmpCount)
 				{
@@ -477,7 +477,7 @@ namespace landeDex {
 			System.Threading.Monitor.Enter(this);
 			try
 			{
-				int tmpCount = m_aEventSinkHelpers.Count;
+				int tmpCount = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
 				int i = 0;
 				if (0 < tmpCount)
 				{
