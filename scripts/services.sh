@@ -35,7 +35,7 @@ SQL
   mysql -uroot "$OSC_DB_NAME" <"$OSC_ROOT/stubs/shop/shop.sql"
 
   # The bridge as the program would upload it: its password line patched.
-  sed "s/^.*If(\$acc ==.*\$/If(\$acc == '$OSC_BRIDGE_PASS')/" "$OSC_ROOT/005_oscEditor20/phpbridge.php" >"$WWW/catalog/phpbridge.php"
+  sed "s/^.*If(\$acc ==.*\$/If(\$acc == '$OSC_BRIDGE_PASS')/" "$OSC_ROOT/oscEditor20/phpbridge.php" >"$WWW/catalog/phpbridge.php"
   cp "$OSC_ROOT/stubs/updates/version.txt" "$OSC_UPDATE_VERSION_FILE"
   grep -q "osc-services" /etc/hosts || echo "$HOSTS_LINE" >>/etc/hosts
 

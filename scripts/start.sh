@@ -4,7 +4,7 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
-EXE=005_oscEditor20/src/bin/Release/net48/oscEditor20.exe
+EXE=oscEditor20/src/bin/Release/net48/oscEditor20.exe
 [ -f "$EXE" ] || dotnet build oscEditor.sln -c Release -nologo -v q || exit 1
 bash scripts/services.sh start || exit 1
 if [ -z "${DISPLAY:-}" ]; then
