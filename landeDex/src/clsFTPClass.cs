@@ -41,7 +41,7 @@ namespace landeDex {
         public virtual object PingHost([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.Optional()] [System.Runtime.InteropServices.DefaultParameterValue("")] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string HostName, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.Optional()] [System.Runtime.InteropServices.DefaultParameterValue(100)] ref int Timeout) => throw NotJoined();
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809363)]
-        public virtual bool IsConnected() => E.IsConnected;
+        public virtual bool IsConnected() => engine.IsConnected;
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809364)]
         public virtual void CancelTransfer() => throw NotJoined();
@@ -60,11 +60,11 @@ namespace landeDex {
 
         [System.Runtime.InteropServices.DispIdAttribute(1745027084)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
-        public virtual int get_FTPPort() => E.Port;
+        public virtual int get_FTPPort() => engine.Port;
 
         [System.Runtime.InteropServices.DispIdAttribute(1745027084)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
-        public virtual void set_FTPPort([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] ref int p0) => E.Port = p0;
+        public virtual void set_FTPPort([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] ref int p0) => engine.Port = p0;
 
         [System.Runtime.InteropServices.DispIdAttribute(1745027083)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
@@ -86,7 +86,7 @@ namespace landeDex {
         public virtual bool GetDirectoryListing([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sFilter) => List(sFilter);
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809368)]
-        public virtual bool Disconnect() => E.Disconnect();
+        public virtual bool Disconnect() => engine.Disconnect();
 
         /// <summary>
         /// The COM CURRENCY value arrives as a decimal that holds a whole byte count; for example,
@@ -94,19 +94,19 @@ namespace landeDex {
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809370)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Currency)]
-        public virtual decimal GetRemoteFileSize([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sFile) => E.Size(sFile);
+        public virtual decimal GetRemoteFileSize([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sFile) => engine.Size(sFile);
 
         /// <summary>
         /// The local path comes first, the reverse of PutFileProgress.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809372)]
-        public virtual bool GetFileProgress([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sLocal, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sRemote) => E.Download(sLocal, sRemote);
+        public virtual bool GetFileProgress([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sLocal, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sRemote) => engine.Download(sLocal, sRemote);
 
         /// <summary>
         /// The remote path comes first, the reverse of GetFileProgress.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809373)]
-        public virtual bool PutFileProgress([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sRemote, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sLocal) => E.Upload(sLocal, sRemote);
+        public virtual bool PutFileProgress([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sRemote, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sLocal) => engine.Upload(sLocal, sRemote);
 
         [System.Runtime.InteropServices.DispIdAttribute(1745027080)]
         [System.Runtime.CompilerServices.SpecialNameAttribute()]
@@ -121,29 +121,29 @@ namespace landeDex {
         /// The lowercase name must stay as it is to match the type library.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809374)]
-        public virtual bool connect() => E.Connect();
+        public virtual bool connect() => engine.Connect();
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809375)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
-        public virtual string GetCurrDirectory() => E.Pwd();
+        public virtual string GetCurrDirectory() => engine.Pwd();
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809376)]
-        public virtual bool SetCurrDirectory([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sDir) => E.Cd(sDir);
+        public virtual bool SetCurrDirectory([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sDir) => engine.Cd(sDir);
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809377)]
-        public virtual bool DeleteFile([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sRemote) => E.Delete(sRemote);
+        public virtual bool DeleteFile([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sRemote) => engine.Delete(sRemote);
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809378)]
-        public virtual bool CreateDirectory([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sDirectory) => E.MkDir(sDirectory);
+        public virtual bool CreateDirectory([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sDirectory) => engine.MkDir(sDirectory);
 
         [System.Runtime.InteropServices.DispIdAttribute(1610809379)]
-        public virtual bool RemoveDirectory([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sDirectory) => E.RmDir(sDirectory);
+        public virtual bool RemoveDirectory([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sDirectory) => engine.RmDir(sDirectory);
 
         /// <summary>
         /// The existing name comes before the new name, and both may be written back by the native
         /// side.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809380)]
-        public virtual bool RenameFile([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sExisting, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sNewName) => E.Rename(sExisting, sNewName);
+        public virtual bool RenameFile([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sExisting, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sNewName) => engine.Rename(sExisting, sNewName);
     }
 }

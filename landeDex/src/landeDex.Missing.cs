@@ -71,7 +71,7 @@ namespace landeDex {
     /// run through it, and its events come back as the component's events. LicName/LicKey are only held.
     /// </summary>
     public partial class clsFTPClass {
-        readonly FtpEngine E = new FtpEngine();
+        readonly FtpEngine engine = new FtpEngine();
         public event __clsFTP_FTPEventEventHandler FTPEvent;
         public event __clsFTP_GetPutSuccessEventHandler GetPutSuccess;
         public event __clsFTP_DisconnectedEventHandler Disconnected;
@@ -81,19 +81,19 @@ namespace landeDex {
         public event __clsFTP_TransferProgressEventHandler TransferProgress;
 
         public clsFTPClass() {
-            E.Message += m => FTPEvent?.Invoke(ref m);
-            E.Transferred += () => GetPutSuccess?.Invoke();
-            E.Connected += () => Connected?.Invoke();
-            E.Disconnected += () => Disconnected?.Invoke();
-            E.Error += (n, d) => FTPError?.Invoke(ref n, ref d);
-            E.Progress += (n, t) => TransferProgress?.Invoke(ref n, ref t);
+            engine.Message += m => FTPEvent?.Invoke(ref m);
+            engine.Transferred += () => GetPutSuccess?.Invoke();
+            engine.Connected += () => Connected?.Invoke();
+            engine.Disconnected += () => Disconnected?.Invoke();
+            engine.Error += (n, d) => FTPError?.Invoke(ref n, ref d);
+            engine.Progress += (n, t) => TransferProgress?.Invoke(ref n, ref t);
         }
 
-        public string Host { get => E.Host; set => E.Host = value; }
-        public string InitDir { get => E.InitDir; set => E.InitDir = value; }
-        public string UserName { get => E.UserName; set => E.UserName = value; }
-        public string Password { get => E.Password; set => E.Password = value; }
-        public bool Passive { get => E.Passive; set => E.Passive = value; }
+        public string Host { get => engine.Host; set => engine.Host = value; }
+        public string InitDir { get => engine.InitDir; set => engine.InitDir = value; }
+        public string UserName { get => engine.UserName; set => engine.UserName = value; }
+        public string Password { get => engine.Password; set => engine.Password = value; }
+        public bool Passive { get => engine.Passive; set => engine.Passive = value; }
         public string LicName { get; set; }
         public string LicKey { get; set; }
         /// <summary>The listing that the last successful GetDirectoryListing read (1-based Item).</summary>
@@ -103,7 +103,7 @@ namespace landeDex {
         static Exception NotJoined() => new NotSupportedException("Not joined to the FTP stand-in");
 
         bool List(string filter) {
-            var items = E.List(filter);
+            var items = engine.List(filter);
             if (items == null) return false;
             DirectoryList = new clsDirectoryListClass { items = items.Select(i => new DirectoryItem(i.Name, i.Type == FluentFTP.FtpObjectType.Directory, i.Size, i.Modified)).ToArray() };
             return true;
