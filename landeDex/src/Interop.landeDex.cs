@@ -48,7 +48,7 @@ namespace landeDex {
 			// new Guid(byte[]) throws unless the array is exactly 16 bytes long.
 			tmpGUID = new Guid(tmpBytes);
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tmp);
-			m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint) tmp;
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
 		
@@ -100,7 +100,7 @@ namespace landeDex {
 					do 
 					{
 						__clsFTP_SinkHelper tmpSinkHelper = (__clsFTP_SinkHelper) m_aEventSinkHelpers[i];
-						if (tmpSinkHelper.m_FTPEventDelegate != null && tmpSinkHelper.m_FTPEventDelegate.Equals(eventDelegate) == true)
+						if (tmpSinkHelper.m_FTPEventDelegate != null && tmpSinkHelper.m_FTPEventDelegate.Equals(eventDelegate))
 						{
 							m_aEventSinkHelpers.RemoveAt(i);
 							m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
@@ -169,7 +169,7 @@ namespace landeDex {
 					do 
 					{
 						__clsFTP_SinkHelper tmpSinkHelper = (__clsFTP_SinkHelper) m_aEventSinkHelpers[i];
-						if (tmpSinkHelper.m_GetPutSuccessDelegate != null && tmpSinkHelper.m_GetPutSuccessDelegate.Equals(eventDelegate) == true)
+						if (tmpSinkHelper.m_GetPutSuccessDelegate != null && tmpSinkHelper.m_GetPutSuccessDelegate.Equals(eventDelegate))
 						{
 							m_aEventSinkHelpers.RemoveAt(i);
 							m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
@@ -232,7 +232,7 @@ namespace landeDex {
 					do 
 					{
 						__clsFTP_SinkHelper tmpSinkHelper = (__clsFTP_SinkHelper) m_aEventSinkHelpers[i];
-						if (tmpSinkHelper.m_DisconnectedDelegate != null && tmpSinkHelper.m_DisconnectedDelegate.Equals(eventDelegate) == true)
+						if (tmpSinkHelper.m_DisconnectedDelegate != null && tmpSinkHelper.m_DisconnectedDelegate.Equals(eventDelegate))
 						{
 							m_aEventSinkHelpers.RemoveAt(i);
 							m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
@@ -295,7 +295,7 @@ namespace landeDex {
 					do 
 					{
 						__clsFTP_SinkHelper tmpSinkHelper = (__clsFTP_SinkHelper) m_aEventSinkHelpers[i];
-						if (tmpSinkHelper.m_ConnectedDelegate != null && tmpSinkHelper.m_ConnectedDelegate.Equals(eventDelegate) == true)
+						if (tmpSinkHelper.m_ConnectedDelegate != null && tmpSinkHelper.m_ConnectedDelegate.Equals(eventDelegate))
 						{
 							m_aEventSinkHelpers.RemoveAt(i);
 							m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
@@ -358,7 +358,7 @@ namespace landeDex {
 					do 
 					{
 						__clsFTP_SinkHelper tmpSinkHelper = (__clsFTP_SinkHelper) m_aEventSinkHelpers[i];
-						if (tmpSinkHelper.m_FTPErrorDelegate != null && tmpSinkHelper.m_FTPErrorDelegate.Equals(eventDelegate) == true)
+						if (tmpSinkHelper.m_FTPErrorDelegate != null && tmpSinkHelper.m_FTPErrorDelegate.Equals(eventDelegate))
 						{
 							m_aEventSinkHelpers.RemoveAt(i);
 							m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
@@ -421,7 +421,7 @@ namespace landeDex {
 					do 
 					{
 						__clsFTP_SinkHelper tmpSinkHelper = (__clsFTP_SinkHelper) m_aEventSinkHelpers[i];
-						if (tmpSinkHelper.m_CancelledDelegate != null && tmpSinkHelper.m_CancelledDelegate.Equals(eventDelegate) == true)
+						if (tmpSinkHelper.m_CancelledDelegate != null && tmpSinkHelper.m_CancelledDelegate.Equals(eventDelegate))
 						{
 							m_aEventSinkHelpers.RemoveAt(i);
 							m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
@@ -484,7 +484,7 @@ namespace landeDex {
 					do 
 					{
 						__clsFTP_SinkHelper tmpSinkHelper = (__clsFTP_SinkHelper) m_aEventSinkHelpers[i];
-						if (tmpSinkHelper.m_TransferProgressDelegate != null && tmpSinkHelper.m_TransferProgressDelegate.Equals(eventDelegate) == true)
+						if (tmpSinkHelper.m_TransferProgressDelegate != null && tmpSinkHelper.m_TransferProgressDelegate.Equals(eventDelegate))
 						{
 							m_aEventSinkHelpers.RemoveAt(i);
 							m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
