@@ -20,7 +20,7 @@ Partial Public Class OrdersForm
     Private Sub frmDDName_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Try
             Dim hMenu As Integer = GetSystemMenu(Me.Handle.ToInt32, 0)
-            RemoveMenu(hMenu, SC_CLOSE, 0)
+            RemoveMenu(hMenu, SC_CLOSE, MF_BYCOMMAND)
             DrawMenuBar(Me.Handle.ToInt32)
         Catch
             ' user32 is Windows-only; elsewhere the close button stays.

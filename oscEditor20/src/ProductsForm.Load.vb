@@ -42,7 +42,7 @@ Inherits DevExpress.XtraEditors.XtraForm
 
 			' A wFlags of 0 (MF_BYCOMMAND) treats SC_CLOSE as a command ID, not a position, which
 			' greys out the title-bar close button.
-			Call RemoveMenu(iMenu, SC_CLOSE, 0)
+			Call RemoveMenu(iMenu, SC_CLOSE, MF_BYCOMMAND)
 			' Redraws the title bar so the disabled close button shows at once.
 			Call DrawMenuBar(Me.Handle.ToInt32)
 		Catch
