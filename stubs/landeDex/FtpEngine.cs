@@ -9,7 +9,7 @@ namespace landeDex.Engine
 {
     /// <summary>
     /// One FTP session. Host may carry the port ("host:port"), else Port is used. Each operation
-    /// returns false (or -1 / "") on failure and reports the error through Error instead of throwing.
+    /// returns false (or -1, "", or null for List) on failure and reports the error through Error instead of throwing.
     /// </summary>
     public class FtpEngine
     {
@@ -20,20 +20,20 @@ namespace landeDex.Engine
         public event Action<int, int> Progress;
         public event Action<int, string> Error;
         public event Action<string> Message;
-        FtpClient c;
+        FtpClient client;
 
-        public bool IsConnected => c != null && c.IsConnected;
+        public bool IsConnected => client != null && client.IsConnected;
 
         public bool Connect()
         {
-            if (c != null) Disconnect();
+            if (client != null) Disconnect();
             string h = (Host ?? "").Trim();
             int port = Port, i = h.LastIndexOf(':');
             if (i > 0 && int.TryParse(h.Substring(i + 1), out int p)) { port = p; h = h.Substring(0, i); }
-            c = new FtpClient(h, UserName ?? "", Password ?? "", port);
-            c.Config.DataConnectionType = Passive ? FtpDataConnectionType.AutoPassive : FtpDataConnectionType.AutoActive;
-            c.LegacyLogger = (level, text) => Message?.Invoke(text);
-            if (!Do(() => c.Connect())) { c.Dispose(); c = null; return false; }
+            client = new FtpClient(h, UserName ?? "", Password ?? "", port);
+            client.Config.DataConnectionType = Passive ? FtpDataConnectionType.AutoPassive : FtpDataConnectionType.AutoActive;
+            client.LegacyLogger = (level, text) => Message?.Invoke(text);
+            if (!Do(() => client.Connect())) { client.Dispose(); client = null; return false; }
             Connected?.Invoke();
             if (!string.IsNullOrEmpty(InitDir)) Cd(InitDir);
             return true;
@@ -41,10 +41,10 @@ namespace landeDex.Engine
 
         public bool Disconnect()
         {
-            if (c == null) return false;
-            bool ok = Do(() => c.Disconnect());
-            c.Dispose();
-            c = null;
+            if (client == null) return false;
+            bool ok = Do(() => client.Disconnect());
+            client.Dispose();
+            client = null;
             Disconnected?.Invoke();
             return ok;
         }
@@ -86,7 +86,7 @@ namespace landeDex.Engine
 
         static void Check(FtpStatus s, string file) { if (s == FtpStatus.Failed) throw new IOException("Transfer failed: " + file); }
 
-        bool Op(Action<FtpClient> a) => c == null ? Fail(new InvalidOperationException("Not connected")) : Do(() => a(c));
+        bool Op(Action<FtpClient> a) => client == null ? Fail(new InvalidOperationException("Not connected")) : Do(() => a(client));
 
         bool Do(Action a)
         {
