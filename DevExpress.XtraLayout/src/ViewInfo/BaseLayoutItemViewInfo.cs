@@ -32,9 +32,9 @@ namespace DevExpress.XtraLayout.ViewInfo {
 		/// <summary>The padded rectangle: a caption strip TextSize wide on its left, the client area on the rest.</summary>
 		protected virtual void CalculateRegionsCore() {
 			Rectangle r = new Rectangle(Padding.Left, Padding.Top, owner.Width - Padding.Width, owner.Height - Padding.Height);
-			int text = Math.Max(0, Math.Min(owner.TextSize.Width, r.Width));
-			TextArea = new Rectangle(r.X, r.Y, text, r.Height);
-			ClientArea = Rectangle.FromLTRB(r.X + text, r.Y, r.Right, r.Bottom);
+			int textWidth = Math.Max(0, Math.Min(owner.TextSize.Width, r.Width));
+			TextArea = new Rectangle(r.X, r.Y, textWidth, r.Height);
+			ClientArea = Rectangle.FromLTRB(r.X + textWidth, r.Y, r.Right, r.Bottom);
 		}
 	}
 }

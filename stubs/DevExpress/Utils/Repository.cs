@@ -143,8 +143,7 @@ namespace DevExpress.XtraEditors.Repository {
 			return s == "1" || string.Equals(s, "true", StringComparison.OrdinalIgnoreCase);
 		}
 		public object GetValue(bool check) {
-			object v = check ? ValueChecked : ValueUnchecked;
-			return v ?? check;
+			return (check ? ValueChecked : ValueUnchecked) ?? check;
 		}
 		public override string GetDisplayText(object value) { return IsChecked(value) ? "Checked" : "Unchecked"; }
 	}

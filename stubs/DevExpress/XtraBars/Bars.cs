@@ -170,8 +170,7 @@ namespace DevExpress.XtraBars
                 v.DropDownItems.Clear();
                 foreach (Form child in form.MdiChildren)
                 {
-                    Form f = child;
-                    v.DropDownItems.Add(new ToolStripMenuItem(f.Text, null, (o, a) => f.Activate()) { Checked = f == form.ActiveMdiChild });
+                    v.DropDownItems.Add(new ToolStripMenuItem(child.Text, null, (o, a) => child.Activate()) { Checked = child == form.ActiveMdiChild });
                 }
             };
             return v;

@@ -106,7 +106,7 @@ namespace DevExpress.XtraGrid.Export
 
         public override void ExportTo(bool showProgress)
         {
-            var cols = view.Columns.Cast<GridColumn>().Where(c => c.Visible && c.VisibleIndex >= 0).OrderBy(c => c.VisibleIndex).ToArray();
+            var cols = view.Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex).ToArray();
             var rows = Enumerable.Range(0, view.RowCount).Select(r => cols.Select(c => view.GetRowCellDisplayText(r, c) ?? "").ToArray()).ToList();
             if (showProgress) OnProgress(ExportPhase.Link);
             provider.Export(cols.Select(c => c.FieldName).ToArray(), cols.Select(c => string.IsNullOrEmpty(c.Caption) ? c.FieldName : c.Caption).ToArray(), rows);
