@@ -32,9 +32,8 @@ namespace landeDex {
     public partial class clsFTPClass : _clsFTP, clsFTP, __clsFTP_Event {
 
         /// <summary>
-        /// These members must keep the same dispatch ids and signatures as _clsFTP, because the
-        /// runtime forwards each call to the COM object. Changing one side alone breaks the binding
-        /// at run time, not at compile time.
+        /// These members keep the same dispatch ids and signatures as _clsFTP; each one the program
+        /// calls runs through the managed FTP engine.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809362)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct)]
@@ -140,8 +139,7 @@ namespace landeDex {
         public virtual bool RemoveDirectory([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sDirectory) => engine.RmDir(sDirectory);
 
         /// <summary>
-        /// The existing name comes before the new name, and both may be written back by the native
-        /// side.
+        /// The existing name comes before the new name.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(1610809380)]
         public virtual bool RenameFile([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sExisting, [System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.Out()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string sNewName) => engine.Rename(sExisting, sNewName);

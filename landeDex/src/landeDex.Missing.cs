@@ -3,7 +3,7 @@ namespace landeDex {
     using System.Linq;
     using landeDex.Engine;
 
-    /// <summary>Interfaces, delegates and the sink helper that the declarations above name.</summary>
+    /// <summary>Interfaces, delegates and the sink helper that the other interop files of this namespace name.</summary>
     public interface clsFTP : _clsFTP, __clsFTP_Event { }
     public interface _clsDirectoryList { clsDirectoryItem Item(ref object Index); int Count(); }
     public interface clsDirectoryList : _clsDirectoryList { }

@@ -1,6 +1,6 @@
 namespace lorbeVia
 {
-    /// <summary>Coclass interfaces, event interfaces, enums and delegates that the declarations above name.</summary>
+    /// <summary>Coclass interfaces, event interfaces, enums and delegates that the other interop files of this namespace name.</summary>
     public interface HTMLed : _HTMLed, __HTMLed_Event { }
     /// <summary>The editor's events reach managed code through an __HTMLed sink (AxHTMLedEventMulticaster); HTMLedClass declares none.</summary>
     public interface __HTMLed_Event { }
