@@ -235,11 +235,6 @@ Partial Public Class OrdersForm
                 MessageBox.Show("Column Names error summary " & ex.Message)
             End Try
 
-            Try
-            Catch ex As Exception
-                MessageBox.Show("Column Names error summary 2" & ex.Message)
-            End Try
-
         End If
     End Sub
 
