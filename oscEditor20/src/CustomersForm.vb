@@ -31,7 +31,7 @@ Public Class CustomersForm
     InitializeComponent()
   End Sub
 
-  Private Sub frmDDName_Activated( _
+  Private Sub CustomersForm_Activated( _
       ByVal sender As Object, _
       ByVal e As System.EventArgs) _
       Handles MyBase.Activated

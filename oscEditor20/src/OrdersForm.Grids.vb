@@ -17,7 +17,7 @@ Partial Public Class OrdersForm
 
     Private Const SC_CLOSE As Integer = &HF060
 
-    Private Sub frmDDName_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub OrdersForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Try
             Dim hMenu As Integer = GetSystemMenu(Me.Handle.ToInt32, 0)
             RemoveMenu(hMenu, SC_CLOSE, MF_BYCOMMAND)

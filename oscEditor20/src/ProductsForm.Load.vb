@@ -33,7 +33,7 @@ Inherits DevExpress.XtraEditors.XtraForm
 	''' Runs on every activation, not just once, so the Close entry is removed again whenever the
 	''' form regains focus; a repeat removal of an absent item has no effect.
 	''' </summary>
-	Private Sub frmDDName_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+	Private Sub ProductsForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 		Dim iMenu As Integer
 		Try
 			' A bRevert of 0 returns the window's own copy of the system menu, so removing an item
