@@ -43,7 +43,7 @@ Public Class DescriptionTextEditor
 		Me.Close()
 	End Sub
 
-	Private Sub DescriptionEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub DescriptionTextEditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		' Create a view from a table
 		Dim dvProducts As New DataView(MainForm.ds.Tables("Products"))
 

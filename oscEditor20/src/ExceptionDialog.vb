@@ -79,7 +79,7 @@ Friend Class ExceptionDialog
         Me.DialogResult = DetermineDialogResult(btn3.Text)
     End Sub
 
-    Private Sub UserErrorDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ExceptionDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting TopMost on and then off brings the dialog to the front once without keeping it
         ' above other windows.
         Me.TopMost = True
