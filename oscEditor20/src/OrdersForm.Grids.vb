@@ -88,7 +88,7 @@ Partial Public Class OrdersForm
     Private Sub GridView2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles gcOrders.MouseDown
         Dim View As ColumnView
         Dim hi As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo
-        Dim CustomerID As String
+        Dim OrderID As String
         Dim myPoint As Point = New Point(e.X, e.Y)
         Dim strEmailAddress As String = ""
 
@@ -98,7 +98,7 @@ Partial Public Class OrdersForm
 
         If hi.RowHandle.ToString >= 0 Then
             Try
-                CustomerID = View.GetRowCellDisplayText(hi.RowHandle, Me.GridView4.Columns(0))
+                OrderID = View.GetRowCellDisplayText(hi.RowHandle, Me.GridView4.Columns(0))
             Catch ex As Exception
                 MessageBox.Show("error getting address id: " & ex.Message)
             End Try
@@ -120,13 +120,13 @@ Partial Public Class OrdersForm
                 End Try
 
                 SQL = "Select orders_products_id,orders_id,products_id,products_model,products_name,products_price,final_price,products_tax,products_quantity " & _
-                "from " & TablePrefix & "orders_products where orders_id =  " & CustomerID
+                "from " & TablePrefix & "orders_products where orders_id =  " & OrderID
 
                 ShowMessages(0, SQL, "OrderedProducts", 9)
                 CreateOrderedProductsList(XMLRes, "OrderedProducts")
 
                 SQL = "Select orders_products_attributes_id, orders_id, orders_products_id, products_options, products_options_values, options_values_price, price_prefix" & _
-                " from " & TablePrefix & "orders_products_attributes where orders_id =  " & CustomerID
+                " from " & TablePrefix & "orders_products_attributes where orders_id =  " & OrderID
                 ShowMessages(0, SQL, "OrderedAttributes", 7)
                 CreateOrderedAttributesList(XMLRes, "OrderedAttributes")
 
@@ -143,7 +143,7 @@ Partial Public Class OrdersForm
                     MessageBox.Show("RelAttrib:" & ex.Message)
                 End Try
 
-                SQL = "Select orders_total_id, orders_id, title, text, value, class, sort_order from " & TablePrefix & "orders_total where orders_id =  " & CustomerID
+                SQL = "Select orders_total_id, orders_id, title, text, value, class, sort_order from " & TablePrefix & "orders_total where orders_id =  " & OrderID
                 ShowMessages(0, SQL, "OrderedSummary", 7)
                 CreateOrderedSummaryList(XMLRes, "OrderedSummary")
 
@@ -156,7 +156,7 @@ Partial Public Class OrdersForm
             End Try
 
             vgOrdersDetails.DataSource = CreateFilteredView(ds.Tables("Orders"), "")
-            SetFilterStringOrders("[f1] = '" & CustomerID & "'")
+            SetFilterStringOrders("[f1] = '" & OrderID & "'")
             vgOrdersDetails.Refresh()
 
             Try
@@ -357,79 +357,79 @@ Partial Public Class OrdersForm
         Dim submissionnumber As String
         Dim ValueToUpdate As String
         Dim AptQuotes As String
-        Dim Where As String
-        Dim customerNo As String
+        Dim TableName As String
+        Dim orderNo As String
         If InsertingNewRow = False Then
             With GridView4
-                customerNo = CStr(.GetRowCellValue(e.RowHandle, .Columns(0)))
+                orderNo = CStr(.GetRowCellValue(e.RowHandle, .Columns(0)))
             End With
             StatusBar1.Text = "Updating Values..."
             ValueToUpdate = e.Value ' assign variable
 
             If e.Column.Name = "colf2" Then
                 FieldName = "customers_id"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf3" Then
                 FieldName = "customers_name"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf4" Then
                 FieldName = "customers_company"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf5" Then
                 FieldName = "customers_street_address"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf6" Then
                 FieldName = "customers_suburb"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf7" Then
                 FieldName = "customers_city"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
             End If
 
             If e.Column.Name = "colf8" Then
                 FieldName = "customers_postcode"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
 
             If e.Column.Name = "colf9" Then
                 FieldName = "customers_state"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
             If e.Column.Name = "colf10" Then
                 FieldName = "customers_country"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
             If e.Column.Name = "colf11" Then
                 FieldName = "customers_telephone"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
             If e.Column.Name = "colf12" Then
                 FieldName = "customers_email_address"
-                Where = "" & TablePrefix & "orders"
+                TableName = "" & TablePrefix & "orders"
                 AptQuotes = "'"
                 submissionnumber = ""
             End If
@@ -438,9 +438,9 @@ Partial Public Class OrdersForm
         End If
 
         Try
-            If FieldName <> "" And customerNo <> "" Then
+            If FieldName <> "" And orderNo <> "" Then
                 Dim UpdateSQL As String
-                UpdateSQL = "Update " & Where & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where orders_id = " & customerNo & submissionnumber
+                UpdateSQL = "Update " & TableName & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where orders_id = " & orderNo & submissionnumber
                 ShowMessages(0, UpdateSQL, "Update", 0)
                 StatusBar1.Text = "Value updated for " & e.Column.Caption & "(" & FieldName & ")"
             Else
@@ -456,8 +456,8 @@ Partial Public Class OrdersForm
         Dim UpdateSQL As String
         Dim FieldName As String
         Dim submissionnumber As String
-        Dim Where As String
-        Dim CustomerID As String
+        Dim TableName As String
+        Dim OrderID As String
         Dim ValueToUpdate As String
         Dim AptQuotes As String
         If InsertingNewRow = False Then
@@ -473,64 +473,64 @@ Partial Public Class OrdersForm
 
             Try
                 Row = vgOrdersDetails.GetFirst()
-                CustomerID = CStr(Convert.ToInt16(vgOrdersDetails.GetCellValue(Row, 0)))
+                OrderID = CStr(Convert.ToInt16(vgOrdersDetails.GetCellValue(Row, 0)))
             Catch ex As Exception
                 MessageBox.Show("CustNbr Error:" & ex.Message)
             End Try
 
             If e.Row.Name = "rowf3" Then
                 FieldName = "customers_name"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf4" Then
                 FieldName = "customers_company"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf5" Then
                 FieldName = "customers_street_address"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf6" Then
                 FieldName = "customers_suburb"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf7" Then
                 FieldName = "customers_city"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf8" Then
                 FieldName = "customers_postcode"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf9" Then
                 FieldName = "customers_state"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf10" Then
                 FieldName = "customers_country"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf11" Then
                 FieldName = "customers_telephone"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf12" Then
                 FieldName = "customers_email_address"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
             If e.Row.Name = "rowf13" Then
                 FieldName = "customers_address_format_id"
-                Where = "orders"
+                TableName = "orders"
                 AptQuotes = "'"
             End If
 
@@ -540,7 +540,7 @@ Partial Public Class OrdersForm
         If FieldName <> "" Then
 
             Try
-                UpdateSQL = "Update " & TablePrefix & Where & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where orders_id = " & CustomerID & submissionnumber
+                UpdateSQL = "Update " & TablePrefix & TableName & " SET " & FieldName & " = " & AptQuotes & Replace(Replace(ValueToUpdate, "\", "\\"), "'", "''") & AptQuotes & " where orders_id = " & OrderID & submissionnumber
                 ShowMessages(0, UpdateSQL, "Update", 0)
                 StatusBar1.Text = "Values updated (" & FieldName & ")"
             Catch
