@@ -137,11 +137,11 @@ Partial Public Class ProductsForm
     ''' another item.
     ''' </summary>
     Public Function ColumnEditor(ByVal ColNbr As Integer, ByVal Caption As String, ByVal Visible As Integer, ByVal Width As Integer)
-        Dim CustomerGridView As New DevExpress.XtraGrid.Views.Grid.GridView
-        CustomerGridView = CType(Me.gcProductList.Views(0), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim ProductGridView As New DevExpress.XtraGrid.Views.Grid.GridView
+        ProductGridView = CType(Me.gcProductList.Views(0), DevExpress.XtraGrid.Views.Grid.GridView)
 
         Dim GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
-        GridColumn1 = CustomerGridView.Columns(ColNbr)
+        GridColumn1 = ProductGridView.Columns(ColNbr)
 
         ' IndexOf returns 0 for a match at the start, so only captions with "ate" after the first
         ' character are logged, for example "Category" at index 1. This is console output only.
@@ -150,26 +150,26 @@ Partial Public Class ProductsForm
         End If
 
         If GridColumn1.Name = "colf1" Then
-            Dim LookupLanguage As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
-            LookupLanguage = CType(MainForm.frmProductsGrid.vgProductDetails.RepositoryItems.Add("LookUpEdit"), RepositoryItemLookUpEdit)
+            Dim LookupCategory As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+            LookupCategory = CType(MainForm.frmProductsGrid.vgProductDetails.RepositoryItems.Add("LookUpEdit"), RepositoryItemLookUpEdit)
             Dim dv As New DataView
             ' This lookup is bound to the whole Categories table, unlike detail row 0, which
             ' filters by language. Names from every language can appear here.
-            LookupLanguage.DataSource = MainForm.ds.Tables("Categories")
-            LookupLanguage.DisplayMember = "f3"
-            LookupLanguage.ValueMember = "f1"
-            GridColumn1.ColumnEdit = LookupLanguage
-            LookupLanguage.PopulateColumns()
+            LookupCategory.DataSource = MainForm.ds.Tables("Categories")
+            LookupCategory.DisplayMember = "f3"
+            LookupCategory.ValueMember = "f1"
+            GridColumn1.ColumnEdit = LookupCategory
+            LookupCategory.PopulateColumns()
             ' The loop runs backwards so that removing a column does not shift the indices still
             ' to be visited. For columns f1, f2, f3, f4 it removes f4, f2 and f1, leaving f3 at
             ' index 0.
-            For index As Integer = (LookupLanguage.Columns.Count - 1) To 0 Step -1
-                If LookupLanguage.Columns.Item(index).FieldName <> "f3" Then
+            For index As Integer = (LookupCategory.Columns.Count - 1) To 0 Step -1
+                If LookupCategory.Columns.Item(index).FieldName <> "f3" Then
                     ' Errors in this loop go only to the console, so a failed removal leaves the
                     ' extra column in the dropdown without any message.
                     Try
-                        LookupLanguage.Columns.Remove(LookupLanguage.Columns.Item(index))
-                        Console.Write(Chr(13) + Chr(10) + " removed: " + CStr(index) + " name " + LookupLanguage.Columns.Item(index).FieldName)
+                        LookupCategory.Columns.Remove(LookupCategory.Columns.Item(index))
+                        Console.Write(Chr(13) + Chr(10) + " removed: " + CStr(index) + " name " + LookupCategory.Columns.Item(index).FieldName)
                     Catch ex As Exception
                         Console.Write(Chr(13) + Chr(10) + CStr(index) + " " + ex.Message)
                     End Try
@@ -272,10 +272,10 @@ Partial Public Class ProductsForm
     ''' hides the column.
     ''' </summary>
     Public Function ColumnName(ByVal ColNbr As Integer, ByVal Caption As String, ByVal Visible As Integer, ByVal Width As Integer)
-        Dim CustomerGridView As New DevExpress.XtraGrid.Views.Grid.GridView
-        CustomerGridView = CType(Me.gcProductList.Views(0), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim ProductGridView As New DevExpress.XtraGrid.Views.Grid.GridView
+        ProductGridView = CType(Me.gcProductList.Views(0), DevExpress.XtraGrid.Views.Grid.GridView)
         Dim GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
-        GridColumn1 = CustomerGridView.Columns(ColNbr)
+        GridColumn1 = ProductGridView.Columns(ColNbr)
 
         Try
             GridColumn1.Caption = Caption
@@ -292,11 +292,11 @@ Partial Public Class ProductsForm
     ''' number.
     ''' </summary>
     Public Function ColumnName(ByVal ColNbr As Integer, ByVal Caption As String, ByVal Visible As Integer, ByVal Width As Integer, ByVal Editable As Boolean)
-        Dim CustomerGridView As New DevExpress.XtraGrid.Views.Grid.GridView
-        CustomerGridView = CType(Me.gcProductList.Views(0), DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim ProductGridView As New DevExpress.XtraGrid.Views.Grid.GridView
+        ProductGridView = CType(Me.gcProductList.Views(0), DevExpress.XtraGrid.Views.Grid.GridView)
 
         Dim GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
-        GridColumn1 = CustomerGridView.Columns(ColNbr)
+        GridColumn1 = ProductGridView.Columns(ColNbr)
 
         Try
             GridColumn1.Caption = Caption
