@@ -174,19 +174,19 @@ Public Class CustomersForm
     Dim ValuetoConvert As String
 
     Dim view As DevExpress.XtraGrid.Views.Base.ColumnView
-    Dim gridView As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = New DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo()
+    Dim hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = New DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo()
 
     view = Me.gcCustomers.MainView
-    gridView = Me.GridView2.CalcHitInfo(New System.Drawing.Point(e.X, e.Y))
+    hitInfo = Me.GridView2.CalcHitInfo(New System.Drawing.Point(e.X, e.Y))
 
     Dim custnbr As String
 
-    If gridView.RowHandle.ToString >= 0 Then
+    If hitInfo.RowHandle.ToString >= 0 Then
 
       MainForm.frmCustomers.vgCustomersDetails.Visible = True
 
       Try
-        custnbr = view.GetRowCellDisplayText(gridView.RowHandle, Me.GridView2.Columns(6))
+        custnbr = view.GetRowCellDisplayText(hitInfo.RowHandle, Me.GridView2.Columns(6))
       Catch ex As Exception
         MessageBox.Show("error getting address id: " & ex.Message)
       End Try
@@ -199,7 +199,7 @@ Public Class CustomersForm
         MainForm.ShowMessages(0, SQL, "Address", 13)
         MainForm.CreateAddressList(MainForm.XMLRes, "Address")
 
-        SQL = "Select customers_info_id,customers_info_date_of_last_logon,customers_info_number_of_logons,customers_info_date_account_created,customers_info_date_account_last_modified,global_product_notifications from " & MainForm.TablePrefix & "customers_info where customers_info_id =  " & Long.Parse(view.GetRowCellDisplayText(gridView.RowHandle, Me.GridView2.Columns(0))).ToString()
+        SQL = "Select customers_info_id,customers_info_date_of_last_logon,customers_info_number_of_logons,customers_info_date_account_created,customers_info_date_account_last_modified,global_product_notifications from " & MainForm.TablePrefix & "customers_info where customers_info_id =  " & Long.Parse(view.GetRowCellDisplayText(hitInfo.RowHandle, Me.GridView2.Columns(0))).ToString()
         MainForm.ShowMessages(0, SQL, "CustomersInfo", 6)
         MainForm.CreateCustomersInfoList(MainForm.XMLRes, "CustomersInfo")
 
@@ -345,8 +345,8 @@ Public Class CustomersForm
     Dim NewValue As String
     If MainForm.InsertingNewRow = False Then
 
-      View = CType(GridView2, DevExpress.XtraGrid.Views.Grid.GridView)
-      CustomerId = CType(CType(GridView2, DevExpress.XtraGrid.Views.Grid.GridView).GetRowCellValue(e.RowHandle, View.Columns(0)), String)
+      View = GridView2
+      CustomerId = CType(GridView2.GetRowCellValue(e.RowHandle, View.Columns(0)), String)
 
       View = Nothing
       StatusBar1.Caption = "Updating Values..."
