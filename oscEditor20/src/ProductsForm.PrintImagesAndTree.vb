@@ -310,7 +310,7 @@ Partial Public Class ProductsForm
     Private Sub ExportTo(ByVal provider As IExportProvider)
         Dim saveCursor As Cursor = Cursor.Current
         Cursor.Current = Cursors.WaitCursor
-        Dim link As BaseExportLink = CType(GridView1.CreateExportLink(provider), BaseExportLink)
+        Dim link As BaseExportLink = GridView1.CreateExportLink(provider)
         CType(link, GridViewExportLink).ExpandAll = False
         AddHandler link.Progress, AddressOf Export_Progerss
         link.ExportTo(True)
@@ -318,17 +318,17 @@ Partial Public Class ProductsForm
     End Sub
 
     Private Function ShowSaveFileDialog(ByVal title As String, ByVal filter As String) As String
-        Dim fileName As New SaveFileDialog()
+        Dim saveDialog As New SaveFileDialog()
         Dim sTitle As String = Application.ProductName
         Dim n As Integer = sTitle.LastIndexOf(".") + 1
         If n > 0 Then
             sTitle = sTitle.Substring(n, sTitle.Length - n)
         End If
-        fileName.Title = "Export To " & title
-        fileName.FileName = sTitle
-        fileName.Filter = filter
-        If (fileName.ShowDialog() = DialogResult.OK) Then
-            Return fileName.FileName
+        saveDialog.Title = "Export To " & title
+        saveDialog.FileName = sTitle
+        saveDialog.Filter = filter
+        If (saveDialog.ShowDialog() = DialogResult.OK) Then
+            Return saveDialog.FileName
         End If
         Return ""
     End Function
