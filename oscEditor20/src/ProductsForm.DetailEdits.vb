@@ -591,8 +591,8 @@ Partial Public Class ProductsForm
             If bindWhere <> "" Then
                 Try
                     ' With TaxInc set, the price or special price written is newvalueh, the result
-                    ' of CalculateGrossPrice, while the product list got fName. Both went through
-                    ' FixNumber.
+                    ' of CalculateGrossPrice after FixNumber, while the product list got fName after
+                    ' FixNumber (rowf6) or the value as typed (rowf20).
                     If MainForm.TaxInc And (e.Row.Name = "rowf6" Or e.Row.Name = "rowf20") Then
                         'value is already converted above with pseudo number update
                         sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(newvalueh) & " where products_id = " & ProductNbr & bindStart

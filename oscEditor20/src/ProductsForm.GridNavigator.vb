@@ -117,9 +117,10 @@ Partial Public Class ProductsForm
                 RowName(21, ResMgr.getstring(MLString.ml_string(802, "SpecialStatus")), 18)
                 RowName(22, ResMgr.getstring("SpecialID"), 18)
 
-                ' Extra fields take the positions after the 22 fixed ones. An inactive or unnamed
-                ' field takes no position. For example, with only product fields 0 and 2 active,
-                ' they get rows 23 and 24, and the first active description field gets 25.
+                ' Extra fields take the positions after the 23 fixed ones (rows 0 to 22). An
+                ' inactive or unnamed field takes no position. For example, with only product
+                ' fields 0 and 2 active, they get rows 23 and 24, and the first active description
+                ' field gets 25.
                 Dim inc As Integer = 23
                 If MainForm.ProductsAddFieldActive(0) And MainForm.ProductsAddFieldName(0) <> "" Then
                     RowName(inc, MainForm.ProductsAddFieldCaption(0), 18)
