@@ -4,7 +4,7 @@ Partial Public Class Modules
     Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click
         Dim ArrBuff As String
         Dim tblDscrStr As String
-        Dim UsingThisTbl As Integer
+        Dim rowIndex As Integer
         Dim ColumnName As String
         Dim k As Integer
         Dim DescripField As String
@@ -30,14 +30,14 @@ Partial Public Class Modules
         FieldNumb = 1
         ' Rows are visited in the order the column list gives them, so box order follows the
         ' column order of products_description.
-        For UsingThisTbl = 0 To MainForm.ds.Tables("DescriptionDefinitions").Rows.Count - 1
+        For rowIndex = 0 To MainForm.ds.Tables("DescriptionDefinitions").Rows.Count - 1
 
             ArrBuff = ""
             ColumnName = ""
             Try
                 ' The SHOW COLUMNS result has one row per column, with the column name in the
                 ' first field.
-                DescripField = MainForm.ds.Tables("DescriptionDefinitions").Rows(UsingThisTbl)(0).ToString
+                DescripField = MainForm.ds.Tables("DescriptionDefinitions").Rows(rowIndex)(0).ToString
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
@@ -130,7 +130,7 @@ Partial Public Class Modules
                 tbDescrFieldName10.Text = DescripField
                 FieldNumb += 1
             End If
-        Next UsingThisTbl
+        Next rowIndex
 
     End Sub
 

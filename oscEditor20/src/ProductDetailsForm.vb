@@ -159,7 +159,7 @@ Public Class ProductDetailsForm
         Dim cField As String
         Dim cValue As String
         Dim paramName As String
-        Dim paramList As String
+        Dim insertSql As String
         Dim categoryTable As String
 
         cField = "products_model,products_weight,products_status,products_price,products_quantity,manufacturers_id, products_tax_class_id"
@@ -208,10 +208,10 @@ Public Class ProductDetailsForm
         cValue = "'" & EscapeSql(Model) & "'," & Weight & "," & Status & "," & Price & "," & Quantity & "," & Manufacturer & "," & TaxClass
 
         Try
-            paramList = "INSERT INTO " & cTable & " (" & cField & ") VALUES (" & cValue & ")"
-            Console.Write(vbCrLf & paramList)
+            insertSql = "INSERT INTO " & cTable & " (" & cField & ") VALUES (" & cValue & ")"
+            Console.Write(vbCrLf & insertSql)
 
-            MainForm.ShowMessages(0, paramList, "insert", 0)
+            MainForm.ShowMessages(0, insertSql, "insert", 0)
 
         Catch ex As Exception
             MessageBox.Show("Error insert part 1:" & ex.Message)
@@ -235,10 +235,10 @@ Public Class ProductDetailsForm
             category = CInt(MainForm.CategoryNbr)
         End If
         Try
-            paramList = "INSERT INTO " & cTable & " (" & cField & ") VALUES (" & MyLastInsertID & "," & category & ")"
-            Console.Write(vbCrLf & "SQL Prod to Cat: " & paramList)
+            insertSql = "INSERT INTO " & cTable & " (" & cField & ") VALUES (" & MyLastInsertID & "," & category & ")"
+            Console.Write(vbCrLf & "SQL Prod to Cat: " & insertSql)
 
-            MainForm.ShowMessages(0, paramList, "insert", 0)
+            MainForm.ShowMessages(0, insertSql, "insert", 0)
 
         Catch ex As Exception
             MessageBox.Show("Error ins Prod to Cat:" & ex.Message)
@@ -287,10 +287,10 @@ Public Class ProductDetailsForm
                 MessageBox.Show("Error insert part 5:" & ex.Message)
             End Try
             Try
-                paramList = "INSERT INTO " & cTable & " (" & cField & ") VALUES (" & cValue & ")"
-                Console.Write(vbCrLf & "SQL Prod Details Lang: " & row1("f1") & " " & paramList)
+                insertSql = "INSERT INTO " & cTable & " (" & cField & ") VALUES (" & cValue & ")"
+                Console.Write(vbCrLf & "SQL Prod Details Lang: " & row1("f1") & " " & insertSql)
 
-                MainForm.ShowMessages(0, paramList, "insert", 0)
+                MainForm.ShowMessages(0, insertSql, "insert", 0)
 
             Catch ex As Exception
                 MessageBox.Show("Error insert part Language Details:" & ex.Message)

@@ -14,13 +14,13 @@ Partial Public Class ProductsForm
         Dim bindWhere As String, fName As String, tName As String, bindEnd As String, bindStart As String
         Dim sql_query1 As String, ProductNbr, SpecialNbr As String
         Dim newvalue As String, newvalueh As String
-        Dim row As Integer
+        Dim taxClassId As Integer
 
         With GridView1
             Try
                 ' Column 14 of the current list row is passed to CalculateGrossPrice. If it cannot
-                ' be read, the exception is swallowed and row stays 0.
-                row = CType(.GetRowCellValue(MainForm.RowNbr, .Columns(14)), Integer)
+                ' be read, the exception is swallowed and taxClassId stays 0.
+                taxClassId = CType(.GetRowCellValue(MainForm.RowNbr, .Columns(14)), Integer)
             Catch ex As Exception
             End Try
         End With
@@ -88,7 +88,7 @@ Partial Public Class ProductsForm
                     UpdateGC("Products", "f2", ProductNbr, "f6", fName)
                     If MainForm.TaxInc Then
                         'since price excl tax has been changed, calculate and update to gross price also
-                        newvalueh = MainForm.CalculateGrossPrice(CType(e.Value, Decimal), row)
+                        newvalueh = MainForm.CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
                         newvalueh = MainForm.FixNumber(newvalueh)
                     End If
                 Else
@@ -225,7 +225,7 @@ Partial Public Class ProductsForm
                     'convert to gross
                     If MainForm.TaxInc Then
                         'since price excl tax has been changed, calculate and update to gross price also
-                        newvalueh = MainForm.CalculateGrossPrice(CType(e.Value, Decimal), row)
+                        newvalueh = MainForm.CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
                         newvalueh = MainForm.FixNumber(newvalueh)
                     Else
                         newvalueh = MainForm.FixNumber(fName)

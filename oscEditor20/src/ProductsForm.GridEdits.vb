@@ -28,10 +28,10 @@ Partial Public Class ProductsForm
 
         Cursor.Current = Cursors.WaitCursor
 
-        Dim strTaxIncrease As Integer
+        Dim taxClassId As Integer
 
         Try
-            strTaxIncrease = CType(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(14)), Integer)
+            taxClassId = CType(GridView1.GetRowCellValue(e.RowHandle, GridView1.Columns(14)), Integer)
         Catch ex As Exception
         End Try
         
@@ -93,7 +93,7 @@ Partial Public Class ProductsForm
 
                     temp5 = FixNumber(temp5)
                     If TaxInc = True Then
-                        temp5 = CalculateGrossPrice(CType(e.Value, Decimal), strTaxIncrease)
+                        temp5 = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
                         temp5 = FixNumber(temp5)
                     End If
                 Else
@@ -230,7 +230,7 @@ Partial Public Class ProductsForm
 
                 temp5 = FixNumber(temp5)
                 If TaxInc = True Then
-                    temp5 = CalculateGrossPrice(CType(e.Value, Decimal), strTaxIncrease)
+                    temp5 = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
                     temp5 = FixNumber(temp5)
                 End If
 
