@@ -33,11 +33,9 @@ Partial Public Class MainForm
         If Column.Name = "colf1" Then
             Dim cb As RepositoryItemLookUpEdit = frmProductsGrid.vgProductDetails.RepositoryItems.Add("LookUpEdit")
             Dim view As DataView = New DataView()
-            Dim firstview As DataView
             ' Only categories whose f4 equals the current Language are offered, sorted by f3. The
             ' shared DataViewCategories is replaced on every call, so the last caller's view wins.
-            firstview = New DataView(ds.Tables("Categories"), "f4 = '" & Language & "'", "f3", DataViewRowState.CurrentRows)
-            DataViewCategories = firstview
+            DataViewCategories = New DataView(ds.Tables("Categories"), "f4 = '" & Language & "'", "f3", DataViewRowState.CurrentRows)
             cb.DataSource = DataViewCategories
             cb.DisplayMember = "f3"
             cb.ValueMember = "f1"
@@ -310,9 +308,7 @@ Partial Public Class MainForm
             If RowNbr = 0 Then
                 Dim cb As RepositoryItemLookUpEdit = frmProductsGrid.vgProductDetails.RepositoryItems.Add("LookUpEdit")
                 Dim view As DataView = New DataView()
-                Dim firstview As DataView
-                firstview = New DataView(ds.Tables("Categories"), "f4 = '" & Language & "'", "f3", DataViewRowState.CurrentRows)
-                DataViewCategories = firstview
+                DataViewCategories = New DataView(ds.Tables("Categories"), "f4 = '" & Language & "'", "f3", DataViewRowState.CurrentRows)
                 cb.DataSource = DataViewCategories
                 cb.DisplayMember = "f3"
                 cb.ValueMember = "f1"

@@ -9,8 +9,6 @@ Partial Public Class MainForm
         Dim mySQLQuery As CoreLab.MySql.MySqlCommand
         Dim queryTable As CoreLab.MySql.MySqlDataTable
 
-        Dim strSQL As String
-
         Dim RevCon As Integer = 3
         Console.Write(vbNewLine & "Show MySQL")
 
@@ -67,8 +65,7 @@ Partial Public Class MainForm
         End Try
 
 
-        strSQL = SQL
-        mySQLQuery = New CoreLab.MySql.MySqlCommand(strSQL)
+        mySQLQuery = New CoreLab.MySql.MySqlCommand(SQL)
         queryTable = New CoreLab.MySql.MySqlDataTable(mySQLQuery, mConnection)
 
         queryTable.StartRecord = 0

@@ -413,14 +413,13 @@ Partial Public Class ProductsForm
             If RowNbr = 0 Then
                 Dim LookupCategory As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
                 LookupCategory = CType(MainForm.frmProductsGrid.vgProductDetails.RepositoryItems.Add("LookUpEdit"), DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit)
-                Dim SelCategory As DataView, dv As New DataView
+                Dim dv As New DataView
                 ' Only categories whose f4 matches the current language are shown, sorted by name.
                 ' The view is built when this runs, so a later language change is not reflected
                 ' until row 0 is set up again.
-                SelCategory = New DataView(MainForm.ds.Tables("Categories"), "f4 = '" + MainForm.Language + "'", "f3", DataViewRowState.CurrentRows)
                 ' This is kept in the shared field, so every ProductsForm sees the same view, and
                 ' each setup of row 0 replaces it.
-                DataViewCategories = SelCategory
+                DataViewCategories = New DataView(MainForm.ds.Tables("Categories"), "f4 = '" + MainForm.Language + "'", "f3", DataViewRowState.CurrentRows)
                 LookupCategory.DataSource = DataViewCategories
                 LookupCategory.DisplayMember = "f3"
                 LookupCategory.ValueMember = "f1"

@@ -57,8 +57,6 @@ Public Class SelectLanguage
                FileMode.Open, isoStore))
             Dim xmlSettings As New XmlTextReader(settingsReader)
             While xmlSettings.Read()
-                Dim cult As CultureInfo
-                Dim cultName As String
                 Select Case xmlSettings.Name
                     Case "StartupMode"
                         ' Non-numeric content makes Integer.Parse throw, and nothing here catches
@@ -66,10 +64,8 @@ Public Class SelectLanguage
                         StartupMode = CType(Integer.Parse(xmlSettings.ReadString()), _
                            enumStartupMode)
                     Case "Culture"
-                        cultName = xmlSettings.ReadString()
                         ' An unknown culture name throws here as well.
-                        cult = New System.Globalization.CultureInfo(cultName)
-                        SelectedCulture = cult
+                        SelectedCulture = New System.Globalization.CultureInfo(xmlSettings.ReadString())
                 End Select
             End While
             xmlSettings.Close()
