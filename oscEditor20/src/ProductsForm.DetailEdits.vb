@@ -11,7 +11,7 @@ Imports DevExpress.XtraGrid.Views.Base
 Partial Public Class ProductsForm
     Inherits DevExpress.XtraEditors.XtraForm
     Private Sub vgProductDetails_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraVerticalGrid.Events.CellValueChangedEventArgs) Handles vgProductDetails.CellValueChanged
-        Dim bindWhere As String, fName As String, tName As String, bindEnd As String, bindStart As String
+        Dim dbColumn As String, dbValue As String, tName As String, sqlQuote As String, languageClause As String
         Dim sql_query1 As String, ProductNbr, SpecialNbr As String
         Dim newvalue As String, newvalueh As String
         Dim taxClassId As Integer
@@ -39,9 +39,9 @@ Partial Public Class ProductsForm
                 End Try
             End With
             Try
-                ' fName holds the new cell value. Later branches may replace it with a fixed
+                ' dbValue holds the new cell value. Later branches may replace it with a fixed
                 ' number or a converted date before it is written.
-                fName = e.Value
+                dbValue = e.Value
             Catch ex As Exception
                 MessageBox.Show("No ValueToUpdate Error:" + ex.Message)
             End Try
@@ -52,40 +52,40 @@ Partial Public Class ProductsForm
             End Try
 
             If e.Row.Name = "rowf1" Then
-                bindWhere = "categories_id"
+                dbColumn = "categories_id"
                 ' The where clause uses only products_id, so every category row of this product is
                 ' set to the new category.
                 tName = "" + MainForm.TablePrefix + "products_to_categories"
-                bindEnd = ""
-                UpdateGC("Products", "f2", ProductNbr, "f1", fName)
+                sqlQuote = ""
+                UpdateGC("Products", "f2", ProductNbr, "f1", dbValue)
             End If
 
             If e.Row.Name = "rowf3" Then
-                bindWhere = "products_name"
+                dbColumn = "products_name"
                 tName = "" + MainForm.TablePrefix + "products_description"
-                bindEnd = "'"
+                sqlQuote = "'"
                 ' products_description holds one row per language, and this filter limits the
                 ' update to the language being edited.
-                bindStart = " and language_id=" & MainForm.Language
+                languageClause = " and language_id=" & MainForm.Language
             End If
             If e.Row.Name = "rowf4" Then
-                bindWhere = "products_url"
+                dbColumn = "products_url"
                 tName = "" + MainForm.TablePrefix + "products_description"
-                bindEnd = "'"
-                bindStart = " and language_id=" & MainForm.Language
+                sqlQuote = "'"
+                languageClause = " and language_id=" & MainForm.Language
             End If
 
             If e.Row.Name = "rowf6" Then
-                ' A non-numeric price leaves bindWhere unset and skips UpdateGC, so neither the
+                ' A non-numeric price leaves dbColumn unset and skips UpdateGC, so neither the
                 ' list nor the database changes.
                 If IsNumeric(e.Value) Then
-                    bindWhere = "products_price"
+                    dbColumn = "products_price"
                     tName = "" + MainForm.TablePrefix + "products"
                     gcProductList.Refresh()
                     ' FixNumber runs before UpdateGC, so the list and the database get the same
                     ' formatted string.
-                    fName = MainForm.FixNumber(fName)
-                    UpdateGC("Products", "f2", ProductNbr, "f6", fName)
+                    dbValue = MainForm.FixNumber(dbValue)
+                    UpdateGC("Products", "f2", ProductNbr, "f6", dbValue)
                     If MainForm.TaxInc Then
                         'since price excl tax has been changed, calculate and update to gross price also
                         newvalueh = MainForm.CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
@@ -98,67 +98,67 @@ Partial Public Class ProductsForm
             End If
 
             If e.Row.Name = "rowf7" Then
-                bindWhere = "products_model"
+                dbColumn = "products_model"
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                UpdateGC("Products", "f2", ProductNbr, "f7", fName)
+                sqlQuote = "'"
+                UpdateGC("Products", "f2", ProductNbr, "f7", dbValue)
             End If
 
             If e.Row.Name = "rowf8" Then
-                bindWhere = "products_image"
+                dbColumn = "products_image"
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                UpdateGC("Products", "f2", ProductNbr, "f8", fName)
+                sqlQuote = "'"
+                UpdateGC("Products", "f2", ProductNbr, "f8", dbValue)
             End If
 
             If e.Row.Name = "rowf9" Then
                 If IsNumeric(e.Value) Then
-                    bindWhere = "products_quantity"
+                    dbColumn = "products_quantity"
                     tName = "" + MainForm.TablePrefix + "products"
-                    UpdateGC("Products", "f2", ProductNbr, "f9", fName)
+                    UpdateGC("Products", "f2", ProductNbr, "f9", dbValue)
                 Else
                     MessageBox.Show(MLString.ml_string(227, "Quantity has to be numeric"))
                 End If
             End If
 
             If e.Row.Name = "rowf10" Then
-                bindWhere = "products_date_added"
-                newvalue = fName
+                dbColumn = "products_date_added"
+                newvalue = dbValue
                 ' The date is converted before both UpdateGC and the SQL, so the list update
                 ' receives the converted string too.
-                fName = ConvertDateToMySQL(newvalue)
+                dbValue = ConvertDateToMySQL(newvalue)
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
-                UpdateGC("Products", "f2", ProductNbr, "f10", fName)
+                sqlQuote = "'"
+                languageClause = ""
+                UpdateGC("Products", "f2", ProductNbr, "f10", dbValue)
             End If
             If e.Row.Name = "rowf11" Then
-                bindWhere = "products_last_modified"
-                newvalue = fName
-                fName = ConvertDateToMySQL(newvalue)
+                dbColumn = "products_last_modified"
+                newvalue = dbValue
+                dbValue = ConvertDateToMySQL(newvalue)
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
-                UpdateGC("Products", "f2", ProductNbr, "f11", fName)
+                sqlQuote = "'"
+                languageClause = ""
+                UpdateGC("Products", "f2", ProductNbr, "f11", dbValue)
             End If
 
             If e.Row.Name = "rowf12" Then
-                bindWhere = "products_date_available"
-                newvalue = fName
-                fName = ConvertDateToMySQL(newvalue)
+                dbColumn = "products_date_available"
+                newvalue = dbValue
+                dbValue = ConvertDateToMySQL(newvalue)
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
-                UpdateGC("Products", "f2", ProductNbr, "f12", fName)
+                sqlQuote = "'"
+                languageClause = ""
+                UpdateGC("Products", "f2", ProductNbr, "f12", dbValue)
             End If
 
             If e.Row.Name = "rowf13" Then
                 If IsNumeric(e.Value) Then
-                    bindWhere = "products_weight"
+                    dbColumn = "products_weight"
                     tName = "" + MainForm.TablePrefix + "products"
-                    bindEnd = ""
-                    bindStart = ""
-                    UpdateGC("Products", "f2", ProductNbr, "f13", fName)
+                    sqlQuote = ""
+                    languageClause = ""
+                    UpdateGC("Products", "f2", ProductNbr, "f13", dbValue)
                 Else
                     MessageBox.Show(MLString.ml_string(222, "Weight has to be numeric"))
                 End If
@@ -167,37 +167,37 @@ Partial Public Class ProductsForm
             'rowf14 ProductsStatus
 
             If e.Row.Name = "rowf14" Then
-                bindWhere = "products_status"
+                dbColumn = "products_status"
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = ""
-                bindStart = ""
-                UpdateGC("Products", "f2", ProductNbr, "f14", fName)
+                sqlQuote = ""
+                languageClause = ""
+                UpdateGC("Products", "f2", ProductNbr, "f14", dbValue)
             End If
 
             'rowf15 ProductsTaxClass
             If e.Row.Name = "rowf15" Then
-                bindWhere = "products_tax_class_id"
+                dbColumn = "products_tax_class_id"
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = ""
-                bindStart = ""
-                UpdateGC("Products", "f2", ProductNbr, "f15", fName)
+                sqlQuote = ""
+                languageClause = ""
+                UpdateGC("Products", "f2", ProductNbr, "f15", dbValue)
             End If
 
             'rowf16 ProductsManufacturer
             If e.Row.Name = "rowf16" Then
-                bindWhere = "manufacturers_id"
+                dbColumn = "manufacturers_id"
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = ""
-                bindStart = ""
-                UpdateGC("Products", "f2", ProductNbr, "f16", fName)
+                sqlQuote = ""
+                languageClause = ""
+                UpdateGC("Products", "f2", ProductNbr, "f16", dbValue)
             End If
 
             'rowf18 ProductsDescription
             If e.Row.Name = "rowf18" Then
-                bindWhere = "products_description"
+                dbColumn = "products_description"
                 tName = "" + MainForm.TablePrefix + "products_description"
-                bindEnd = "'"
-                bindStart = " and language_id=" & MainForm.Language
+                sqlQuote = "'"
+                languageClause = " and language_id=" & MainForm.Language
             End If
 
             'rowf20 SpecialsNewProductsPrice
@@ -214,10 +214,10 @@ Partial Public Class ProductsForm
                     StatusBar1.Caption = "Value Special Price inserted."
                 End If
                 If IsNumeric(e.Value) Then
-                    bindWhere = "specials_new_products_price"
+                    dbColumn = "specials_new_products_price"
                     tName = "" + MainForm.TablePrefix + "specials"
-                    bindEnd = ""
-                    bindStart = ""
+                    sqlQuote = ""
+                    languageClause = ""
                     ' The product list receives the value as typed. The database receives it after
                     ' FixNumber and, when TaxInc is set, after CalculateGrossPrice.
                     UpdateGC("Products", "f2", ProductNbr, "f20", CStr(e.Value))
@@ -228,12 +228,12 @@ Partial Public Class ProductsForm
                         newvalueh = MainForm.CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
                         newvalueh = MainForm.FixNumber(newvalueh)
                     Else
-                        newvalueh = MainForm.FixNumber(fName)
+                        newvalueh = MainForm.FixNumber(dbValue)
                     End If
-                    ' This update is keyed by specials_id. bindWhere stays set, so the general
+                    ' This update is keyed by specials_id. dbColumn stays set, so the general
                     ' update below also runs against the specials table, keyed by products_id and
                     ' with the same value.
-                    sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(newvalueh) & " where specials_id = " & SpecialNbr & bindStart
+                    sql_query1 = "Update " & tName & " SET " & dbColumn & " = " & QuoteSqlValue(newvalueh) & " where specials_id = " & SpecialNbr & languageClause
                     MainForm.ShowMessages(0, sql_query1, "Update", 0)
                     StatusBar1.Caption = "Value Special Price updated."
                 Else
@@ -248,18 +248,18 @@ Partial Public Class ProductsForm
                     GridView1.SetRowCellValue(MainForm.RowNbr, GridView1.Columns(22), MainForm.LastInsertID)
                     SpecialNbr = MainForm.LastInsertID
                 End If
-                bindWhere = "expires_date"
+                dbColumn = "expires_date"
                 tName = "" + MainForm.TablePrefix + "specials"
-                bindEnd = ""
-                bindStart = ""
-                newvalue = fName
-                fName = ConvertDateToMySQL(newvalue)
+                sqlQuote = ""
+                languageClause = ""
+                newvalue = dbValue
+                dbValue = ConvertDateToMySQL(newvalue)
                 ' UpdateGC gets the raw e.Value here. The product date rows pass the converted
                 ' string instead.
                 UpdateGC("Products", "f2", ProductNbr, "f21", e.Value)
                 ' As with the special price, there are two writes: this one by specials_id with
                 ' the converted date, and the general one below by products_id.
-                sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(fName) & " where specials_id = " & SpecialNbr & bindStart
+                sql_query1 = "Update " & tName & " SET " & dbColumn & " = " & QuoteSqlValue(dbValue) & " where specials_id = " & SpecialNbr & languageClause
                 Console.Write("SQL Special Date: " + sql_query1)
                 MainForm.ShowMessages(0, sql_query1, "Update", 0)
                 StatusBar1.Caption = "Value Special Price updated."
@@ -272,16 +272,16 @@ Partial Public Class ProductsForm
                     GridView1.SetRowCellValue(MainForm.RowNbr, GridView1.Columns(22), MainForm.LastInsertID)
                     SpecialNbr = MainForm.LastInsertID
                 End If
-                bindWhere = "status"
+                dbColumn = "status"
                 tName = "" + MainForm.TablePrefix + "specials"
-                bindEnd = ""
-                bindStart = ""
+                sqlQuote = ""
+                languageClause = ""
 
                 UpdateGC("Products", "f2", ProductNbr, "f22", CStr(e.Value))
 
                 ' Here too the general update below runs a second time against the specials table,
                 ' keyed by products_id.
-                sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(e.Value) & " where specials_id = " & SpecialNbr & bindStart
+                sql_query1 = "Update " & tName & " SET " & dbColumn & " = " & QuoteSqlValue(e.Value) & " where specials_id = " & SpecialNbr & languageClause
                 MainForm.ShowMessages(0, sql_query1, "Update", 0)
                 StatusBar1.Caption = MLString.ml_string(228, "Values updated.")
             End If
@@ -299,311 +299,311 @@ Partial Public Class ProductsForm
                 ' AddFieldsRef(0, 0) and (1, 0), while rowf26 uses AddDescrFieldsRef(0, 0). With a
                 ' count of 0, rowf24 already maps to AddDescrFieldsRef(0, 0).
                 If MainForm.AddFieldsRefCount > 0 Then
-                    bindWhere = MainForm.AddFieldsRef(0, 0)
+                    dbColumn = MainForm.AddFieldsRef(0, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f24", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products"
-                    bindStart = ""
+                    languageClause = ""
                 Else
                     ' Description columns are stored per language, so the update is limited to the
                     ' current language. No UpdateGC call mirrors them into the product list.
-                    bindWhere = MainForm.AddDescrFieldsRef(0 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(0 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products_description"
-                    bindStart = " and language_id=" & MainForm.Language
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                bindEnd = "'"
+                sqlQuote = "'"
 
             ElseIf e.Row.Name = "rowf25" Then
                 If MainForm.AddFieldsRefCount > 1 Then
-                    bindWhere = MainForm.AddFieldsRef(1, 0)
+                    dbColumn = MainForm.AddFieldsRef(1, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f25", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products"
-                    bindStart = ""
+                    languageClause = ""
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(1 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(1 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products_description"
-                    bindStart = " and language_id=" & MainForm.Language
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                bindEnd = "'"
+                sqlQuote = "'"
 
             ElseIf e.Row.Name = "rowf26" Then
                 If MainForm.AddFieldsRefCount > 2 Then
-                    bindWhere = MainForm.AddFieldsRef(2, 0)
+                    dbColumn = MainForm.AddFieldsRef(2, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f26", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products"
-                    bindStart = ""
+                    languageClause = ""
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(2 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(2 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products_description"
-                    bindStart = " and language_id=" & MainForm.Language
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                bindEnd = "'"
+                sqlQuote = "'"
 
             ElseIf e.Row.Name = "rowf27" Then
                 If MainForm.AddFieldsRefCount > 3 Then
-                    bindWhere = MainForm.AddFieldsRef(3, 0)
+                    dbColumn = MainForm.AddFieldsRef(3, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f27", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products"
-                    bindStart = ""
+                    languageClause = ""
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(3 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(3 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products_description"
-                    bindStart = " and language_id=" & MainForm.Language
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                bindEnd = "'"
+                sqlQuote = "'"
 
             ElseIf e.Row.Name = "rowf28" Then
                 If MainForm.AddFieldsRefCount > 4 Then
-                    bindWhere = MainForm.AddFieldsRef(4, 0)
+                    dbColumn = MainForm.AddFieldsRef(4, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f28", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products"
-                    bindStart = ""
+                    languageClause = ""
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(4 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(4 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                     tName = "" + MainForm.TablePrefix + "products_description"
-                    bindStart = " and language_id=" & MainForm.Language
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                bindEnd = "'"
+                sqlQuote = "'"
 
             ElseIf e.Row.Name = "rowf29" Then
                 If MainForm.AddFieldsRefCount > 5 Then
-                    bindWhere = MainForm.AddFieldsRef(5, 0)
+                    dbColumn = MainForm.AddFieldsRef(5, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f29", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(5 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(5 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf30" Then
                 If MainForm.AddFieldsRefCount > 6 Then
-                    bindWhere = MainForm.AddFieldsRef(6, 0)
+                    dbColumn = MainForm.AddFieldsRef(6, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f30", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(6 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(6 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf31" Then
                 If MainForm.AddFieldsRefCount > 7 Then
-                    bindWhere = MainForm.AddFieldsRef(7, 0)
+                    dbColumn = MainForm.AddFieldsRef(7, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f31", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(7 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(7 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf32" Then
                 If MainForm.AddFieldsRefCount > 8 Then
-                    bindWhere = MainForm.AddFieldsRef(8, 0)
+                    dbColumn = MainForm.AddFieldsRef(8, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f32", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(8 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(8 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf33" Then
                 If MainForm.AddFieldsRefCount > 9 Then
-                    bindWhere = MainForm.AddFieldsRef(9, 0)
+                    dbColumn = MainForm.AddFieldsRef(9, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f33", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(9 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(9 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf34" Then
                 If MainForm.AddFieldsRefCount > 10 Then
-                    bindWhere = MainForm.AddFieldsRef(10, 0)
+                    dbColumn = MainForm.AddFieldsRef(10, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f34", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(10 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(10 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf35" Then
                 If MainForm.AddFieldsRefCount > 11 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f35", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(11 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(11 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf36" Then
                 If MainForm.AddFieldsRefCount > 12 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f36", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(12 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(12 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf37" Then
                 If MainForm.AddFieldsRefCount > 13 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f37", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(13 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(13 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf38" Then
                 If MainForm.AddFieldsRefCount > 14 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f38", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(14 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(14 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf39" Then
                 If MainForm.AddFieldsRefCount > 15 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f39", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(15 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(15 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf40" Then
                 If MainForm.AddFieldsRefCount > 16 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f40", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(16 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(16 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf41" Then
                 If MainForm.AddFieldsRefCount > 17 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f41", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(17 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(17 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf42" Then
                 If MainForm.AddFieldsRefCount > 18 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f42", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(18 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(18 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf43" Then
                 If MainForm.AddFieldsRefCount > 19 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f43", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(19 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(19 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
 
             ElseIf e.Row.Name = "rowf44" Then
                 If MainForm.AddFieldsRefCount > 20 Then
-                    bindWhere = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f44", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
-                    bindWhere = MainForm.AddDescrFieldsRef(20 - MainForm.AddFieldsRefCount, 0)
+                    dbColumn = MainForm.AddDescrFieldsRef(20 - MainForm.AddFieldsRefCount, 0)
                     MainForm.AddDescrFieldsRefCountCounter += 1
                 End If
                 tName = "" + MainForm.TablePrefix + "products"
-                bindEnd = "'"
-                bindStart = ""
+                sqlQuote = "'"
+                languageClause = ""
             End If
             ' A description extra (counter raised above) lives per language in products_description.
-            If MainForm.AddDescrFieldsRefCountCounter > 0 Then tName = "" + MainForm.TablePrefix + "products_description" : bindStart = " and language_id=" & MainForm.Language
+            If MainForm.AddDescrFieldsRefCountCounter > 0 Then tName = "" + MainForm.TablePrefix + "products_description" : languageClause = " and language_id=" & MainForm.Language
 
-            ' bindWhere is still Nothing when the row name matched no branch or a numeric check
+            ' dbColumn is still Nothing when the row name matched no branch or a numeric check
             ' failed. In Visual Basic, Nothing compares equal to "", so those cases end here with
             ' "Nothing updated." and no statement is built.
-            If bindWhere <> "" Then
+            If dbColumn <> "" Then
                 Try
                     ' With TaxInc set, the price or special price written is newvalueh, the result
-                    ' of CalculateGrossPrice after FixNumber, while the product list got fName after
+                    ' of CalculateGrossPrice after FixNumber, while the product list got dbValue after
                     ' FixNumber (rowf6) or the value as typed (rowf20).
                     If MainForm.TaxInc And (e.Row.Name = "rowf6" Or e.Row.Name = "rowf20") Then
                         'value is already converted above with pseudo number update
-                        sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(newvalueh) & " where products_id = " & ProductNbr & bindStart
+                        sql_query1 = "Update " & tName & " SET " & dbColumn & " = " & QuoteSqlValue(newvalueh) & " where products_id = " & ProductNbr & languageClause
 
                     Else
-                        sql_query1 = "Update " & tName & " SET " & bindWhere & " = " & QuoteSqlValue(fName) & " where products_id = " & ProductNbr & bindStart
+                        sql_query1 = "Update " & tName & " SET " & dbColumn & " = " & QuoteSqlValue(dbValue) & " where products_id = " & ProductNbr & languageClause
                     End If
 
                     MainForm.ShowMessages(0, sql_query1, "Update", 0)
 
-                    StatusBar1.Caption = MLString.ml_string(223, "Values updated (") & bindWhere & ")"
+                    StatusBar1.Caption = MLString.ml_string(223, "Values updated (") & dbColumn & ")"
                 Catch
                     StatusBar1.Caption = MLString.ml_string(253, "Error: Nothing updated.")
                 End Try

@@ -36,11 +36,11 @@ Partial Public Class ProductsForm
         End Try
         
         Dim strProductID As String
-        Dim temp2 As String = ""
-        Dim temp3 As String
-        Dim temp4 As String
-        Dim temp5 As String
-        Dim temp12 As String
+        Dim dbColumn As String = ""
+        Dim sqlQuote As String
+        Dim languageClause As String
+        Dim dbValue As String
+        Dim dbTable As String
 
         If MainForm.InsertingNewRow = False Then
 
@@ -56,45 +56,45 @@ Partial Public Class ProductsForm
 
             StatusBar1.Caption = ml_string(787, "Updating Values...")
 
-            temp5 = e.Value
+            dbValue = e.Value
 
             If e.Column.Name = "colf1" Then
-                temp2 = "categories_id"
-                temp12 = "" & TablePrefix & "products_to_categories"
-                temp3 = ""
-                UpdateGC("Products", "f2", strProductID, "f1", temp5)
+                dbColumn = "categories_id"
+                dbTable = "" & TablePrefix & "products_to_categories"
+                sqlQuote = ""
+                UpdateGC("Products", "f2", strProductID, "f1", dbValue)
             End If
 
             'Artikelname
             If e.Column.Name = "colf3" Then
-                temp2 = "products_name"
-                temp12 = "" & TablePrefix & "products_description"
-                temp3 = "'"
-                temp4 = " and language_id=" & MainForm.Language
+                dbColumn = "products_name"
+                dbTable = "" & TablePrefix & "products_description"
+                sqlQuote = "'"
+                languageClause = " and language_id=" & MainForm.Language
             End If
 
             'ProductURL-Link
             If e.Column.Name = "colf4" Then
-                temp2 = "products_url"
-                temp12 = "" & TablePrefix & "products_description"
-                temp3 = "'"
-                temp4 = " and language_id=" & MainForm.Language
+                dbColumn = "products_url"
+                dbTable = "" & TablePrefix & "products_description"
+                sqlQuote = "'"
+                languageClause = " and language_id=" & MainForm.Language
             End If
 
             'ProductPrice
 
             If e.Column.Name = "colf6" Then
                 If IsNumeric(e.Value) = True Then
-                    temp2 = "products_price"
-                    temp12 = "" & TablePrefix & "products"
-                    temp3 = ""
-                    temp4 = ""
+                    dbColumn = "products_price"
+                    dbTable = "" & TablePrefix & "products"
+                    sqlQuote = ""
+                    languageClause = ""
                     UpdateGC("Products", "f2", strProductID, "f6", CType(e.Value, String))
 
-                    temp5 = FixNumber(temp5)
+                    dbValue = FixNumber(dbValue)
                     If TaxInc = True Then
-                        temp5 = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
-                        temp5 = FixNumber(temp5)
+                        dbValue = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
+                        dbValue = FixNumber(dbValue)
                     End If
                 Else
                     MessageBox.Show(ml_string(221, "Price hast to be numeric"))
@@ -105,10 +105,10 @@ Partial Public Class ProductsForm
                 Dim strTemp As String
                 strTemp = e.Value
                 If strTemp.Length <= 12 Then
-                    temp2 = "products_model"
-                    temp12 = "" & TablePrefix & "products"
-                    temp3 = "'"
-                    temp4 = ""
+                    dbColumn = "products_model"
+                    dbTable = "" & TablePrefix & "products"
+                    sqlQuote = "'"
+                    languageClause = ""
                     UpdateGC("Products", "f2", strProductID, "f7", CType(e.Value, String))
                 Else
                     MessageBox.Show(ml_string(803, "12 characters is the maximum for the model field. Your Name has ") & _
@@ -118,66 +118,66 @@ Partial Public Class ProductsForm
 
             'Image
             If e.Column.Name = "colf8" Then
-                temp2 = "products_image"
-                temp12 = "" & TablePrefix & "products"
-                temp3 = "'"
-                temp4 = ""
+                dbColumn = "products_image"
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = "'"
+                languageClause = ""
                 UpdateGC("Products", "f2", strProductID, "f8", CType(e.Value, String))
             End If
 
             'Stock
             If e.Column.Name = "colf9" Then
-                temp2 = "products_quantity"
-                temp12 = "" & TablePrefix & "products"
-                temp3 = ""
-                temp4 = ""
+                dbColumn = "products_quantity"
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = ""
+                languageClause = ""
                 UpdateGC("Products", "f2", strProductID, "f9", CType(e.Value, String))
             End If
 
             'ProductsAdded
             If e.Column.Name = "colf10" Then
-                temp2 = "products_date_added"
+                dbColumn = "products_date_added"
                 Dim strDate As String
                 strDate = CType(e.Value, String)
-                temp5 = ConvertDateToMySQL(strDate)
-                temp12 = "" & TablePrefix & "products"
-                temp3 = "'"
-                temp4 = ""
-                UpdateGC("Products", "f2", strProductID, "f10", temp5)
+                dbValue = ConvertDateToMySQL(strDate)
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = "'"
+                languageClause = ""
+                UpdateGC("Products", "f2", strProductID, "f10", dbValue)
             End If
 
             'ProductsLastModified
             If e.Column.Name = "colf11" Then
-                temp2 = "products_last_modified"
+                dbColumn = "products_last_modified"
                 Dim strDate As String
                 strDate = CType(e.Value, String)
-                temp5 = ConvertDateToMySQL(strDate)
-                temp12 = "" & TablePrefix & "products"
-                temp3 = "'"
-                temp4 = ""
-                UpdateGC("Products", "f2", strProductID, "f11", temp5)
+                dbValue = ConvertDateToMySQL(strDate)
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = "'"
+                languageClause = ""
+                UpdateGC("Products", "f2", strProductID, "f11", dbValue)
             End If
 
             'ProductsDateAvailable
             If e.Column.Name = "colf12" Then
-                temp2 = "products_date_available"
+                dbColumn = "products_date_available"
                 Dim strDate As String
                 strDate = CType(e.Value, String)
-                temp5 = ConvertDateToMySQL(strDate)
-                temp12 = "" & TablePrefix & "products"
-                temp3 = "'"
-                temp4 = ""
-                UpdateGC("Products", "f2", strProductID, "f12", temp5)
+                dbValue = ConvertDateToMySQL(strDate)
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = "'"
+                languageClause = ""
+                UpdateGC("Products", "f2", strProductID, "f12", dbValue)
             End If
 
             'Weight
             If e.Column.Name = "colf13" Then
                 If IsNumeric(e.Value) = True Then
-                    temp2 = "products_weight"
-                    temp12 = "" & TablePrefix & "products"
-                    temp3 = ""
-                    temp4 = ""
-                    UpdateGC("Products", "f2", strProductID, "f13", temp5)
+                    dbColumn = "products_weight"
+                    dbTable = "" & TablePrefix & "products"
+                    sqlQuote = ""
+                    languageClause = ""
+                    UpdateGC("Products", "f2", strProductID, "f13", dbValue)
                 Else
                     MessageBox.Show(ml_string(222, "Weight has to be numeric"))
                 End If
@@ -186,52 +186,52 @@ Partial Public Class ProductsForm
 
             'ProductStatus
             If e.Column.Name = "colf14" Then
-                temp2 = "products_status"
-                temp12 = "" & TablePrefix & "products"
-                temp3 = ""
-                temp4 = ""
-                UpdateGC("Products", "f2", strProductID, "f14", temp5)
+                dbColumn = "products_status"
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = ""
+                languageClause = ""
+                UpdateGC("Products", "f2", strProductID, "f14", dbValue)
             End If
 
             'TaxClass
             If e.Column.Name = "colf15" Then
-                temp2 = "products_tax_class_id"
-                temp12 = "" & TablePrefix & "products"
-                temp3 = ""
-                temp4 = ""
-                UpdateGC("Products", "f2", strProductID, "f15", temp5)
+                dbColumn = "products_tax_class_id"
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = ""
+                languageClause = ""
+                UpdateGC("Products", "f2", strProductID, "f15", dbValue)
             End If
 
             'Manufacturer
             If e.Column.Name = "colf16" Then
-                temp2 = "manufacturers_id"
-                temp12 = "" & TablePrefix & "products"
-                temp3 = ""
-                temp4 = ""
-                UpdateGC("Products", "f2", strProductID, "f16", temp5)
+                dbColumn = "manufacturers_id"
+                dbTable = "" & TablePrefix & "products"
+                sqlQuote = ""
+                languageClause = ""
+                UpdateGC("Products", "f2", strProductID, "f16", dbValue)
             End If
 
             'ProductDescription
             If e.Column.Name = "colf18" Then
-                temp2 = "products_description"
-                temp12 = "" & TablePrefix & "products_description"
-                temp3 = "'"
-                temp4 = " and language_id=" & MainForm.Language
+                dbColumn = "products_description"
+                dbTable = "" & TablePrefix & "products_description"
+                sqlQuote = "'"
+                languageClause = " and language_id=" & MainForm.Language
             End If
 
 
             'SpecialsNewProductsPrice
             If e.Column.Name = "colf20" Then
-                temp2 = "specials_new_products_price"
-                temp12 = "" & TablePrefix & "specials"
-                temp3 = ""
-                temp4 = ""
+                dbColumn = "specials_new_products_price"
+                dbTable = "" & TablePrefix & "specials"
+                sqlQuote = ""
+                languageClause = ""
                 UpdateGC("Products", "f2", strProductID, "f20", CType(e.Value, String))
 
-                temp5 = FixNumber(temp5)
+                dbValue = FixNumber(dbValue)
                 If TaxInc = True Then
-                    temp5 = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
-                    temp5 = FixNumber(temp5)
+                    dbValue = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
+                    dbValue = FixNumber(dbValue)
                 End If
 
             End If
@@ -239,11 +239,11 @@ Partial Public Class ProductsForm
 
             'Specials Date
             If e.Column.Name = "colf21" And strSpecialsID <> "" Then
-                temp2 = "expires_date"
-                temp12 = "" & TablePrefix & "specials"
-                temp3 = ""
-                temp4 = ""
-                temp5 = ConvertDateToMySQL(CType(e.Value, String))
+                dbColumn = "expires_date"
+                dbTable = "" & TablePrefix & "specials"
+                sqlQuote = ""
+                languageClause = ""
+                dbValue = ConvertDateToMySQL(CType(e.Value, String))
                 UpdateGC("Products", "f2", strProductID, "f21", e.Value)
 
             End If
@@ -257,15 +257,15 @@ Partial Public Class ProductsForm
 
 
                 End If
-                temp2 = "status"
-                temp12 = "" & TablePrefix & "specials"
-                temp3 = ""
-                temp4 = ""
+                dbColumn = "status"
+                dbTable = "" & TablePrefix & "specials"
+                sqlQuote = ""
+                languageClause = ""
 
                 UpdateGC("Products", "f2", strProductID, "f22", CType(e.Value, String))
                 Dim strquery As String
-                strquery = "Update " & temp12 & " SET " & temp2 & " = " & FormatSqlValue(CType(e.Value, String), temp3) & _
-                    " where specials_id = " & strSpecialsID & temp4
+                strquery = "Update " & dbTable & " SET " & dbColumn & " = " & FormatSqlValue(CType(e.Value, String), sqlQuote) & _
+                    " where specials_id = " & strSpecialsID & languageClause
                 ShowMessages(0, strquery, "Update", 0)
                 StatusBar1.Caption = ml_string(228, "Values updated.")
 
@@ -278,21 +278,21 @@ Partial Public Class ProductsForm
 
             If e.Column.Name = "colf24" Then
                 If AddFieldsRefCount > 0 Then
-                    temp2 = AddFieldsRef(0, 0)
+                    dbColumn = AddFieldsRef(0, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f24", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
 
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
@@ -300,186 +300,186 @@ Partial Public Class ProductsForm
             'AddField 2
             If e.Column.Name = "colf25" Then
                 If AddFieldsRefCount > 1 Then
-                    temp2 = AddFieldsRef(1, 0)
+                    dbColumn = AddFieldsRef(1, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f25", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
 
-                    temp12 = "" & TablePrefix & "products"
+                    dbTable = "" & TablePrefix & "products"
 
-                    temp4 = ""
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 1, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 1, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 3
             If e.Column.Name = "colf26" Then
                 If AddFieldsRefCount > 2 Then
-                    temp2 = AddFieldsRef(2, 0)
+                    dbColumn = AddFieldsRef(2, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f26", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
 
-                    temp12 = "" & TablePrefix & "products"
+                    dbTable = "" & TablePrefix & "products"
 
-                    temp4 = ""
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 2, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 2, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 4
             If e.Column.Name = "colf27" Then
                 If AddFieldsRefCount > 3 Then
-                    temp2 = AddFieldsRef(3, 0)
+                    dbColumn = AddFieldsRef(3, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f27", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
 
-                    temp12 = "" & TablePrefix & "products"
+                    dbTable = "" & TablePrefix & "products"
 
-                    temp4 = ""
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 3, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 3, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 5
             If e.Column.Name = "colf28" Then
                 If AddFieldsRefCount > 4 Then
-                    temp2 = AddFieldsRef(4, 0)
+                    dbColumn = AddFieldsRef(4, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f28", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 4, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 4, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 6
             If e.Column.Name = "colf29" Then
                 If AddFieldsRefCount > 5 Then
-                    temp2 = AddFieldsRef(5, 0)
+                    dbColumn = AddFieldsRef(5, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f29", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 5, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 5, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 7
             If e.Column.Name = "colf30" Then
                 If AddFieldsRefCount > 6 Then
-                    temp2 = AddFieldsRef(6, 0)
+                    dbColumn = AddFieldsRef(6, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f30", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 6, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 6, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 8
             If e.Column.Name = "colf31" Then
                 If AddFieldsRefCount > 7 Then
-                    temp2 = AddFieldsRef(7, 0)
+                    dbColumn = AddFieldsRef(7, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f31", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 7, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 7, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 9
             If e.Column.Name = "colf32" Then
                 If AddFieldsRefCount > 8 Then
-                    temp2 = AddFieldsRef(8, 0)
+                    dbColumn = AddFieldsRef(8, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f32", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 8, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 8, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 10
             If e.Column.Name = "colf33" Then
                 If AddFieldsRefCount > 9 Then
-                    temp2 = AddFieldsRef(9, 0)
+                    dbColumn = AddFieldsRef(9, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f33", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 9, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 9, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
                 MessageBox.Show("None; " & strProductID)
             End If
@@ -487,204 +487,204 @@ Partial Public Class ProductsForm
             'AddField 11
             If e.Column.Name = "colf34" Then
                 If AddFieldsRefCount > 10 Then
-                    temp2 = AddFieldsRef(10, 0)
+                    dbColumn = AddFieldsRef(10, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f34", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 10, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 10, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 12
             If e.Column.Name = "colf35" Then
                 If AddFieldsRefCount > 11 Then
-                    temp2 = AddFieldsRef(11, 0)
+                    dbColumn = AddFieldsRef(11, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f35", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 11, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 11, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 13
             If e.Column.Name = "colf36" Then
                 If AddFieldsRefCount > 12 Then
-                    temp2 = AddFieldsRef(12, 0)
+                    dbColumn = AddFieldsRef(12, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f36", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 12, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 12, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 14
             If e.Column.Name = "colf37" Then
                 If AddFieldsRefCount > 13 Then
-                    temp2 = AddFieldsRef(13, 0)
+                    dbColumn = AddFieldsRef(13, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f37", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 13, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 13, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 15
             If e.Column.Name = "colf38" Then
                 If AddFieldsRefCount > 14 Then
-                    temp2 = AddFieldsRef(14, 0)
+                    dbColumn = AddFieldsRef(14, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f38", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 14, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 14, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 16
             If e.Column.Name = "colf39" Then
                 If AddFieldsRefCount > 15 Then
-                    temp2 = AddFieldsRef(15, 0)
+                    dbColumn = AddFieldsRef(15, 0)
 
                     UpdateGC("Products", "f2", strProductID, "f39", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 15, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 15, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 17
             If e.Column.Name = "colf40" Then
                 If AddFieldsRefCount > 16 Then
-                    temp2 = AddFieldsRef(16, 0)
+                    dbColumn = AddFieldsRef(16, 0)
 
 
                     UpdateGC("Products", "f2", strProductID, "f40", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 16, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 16, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 18
             If e.Column.Name = "colf41" Then
                 If AddFieldsRefCount > 17 Then
-                    temp2 = AddFieldsRef(17, 0)
+                    dbColumn = AddFieldsRef(17, 0)
 
 
                     UpdateGC("Products", "f2", strProductID, "f41", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 17, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 17, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 19
             If e.Column.Name = "colf42" Then
                 If AddFieldsRefCount > 18 Then
-                    temp2 = AddFieldsRef(18, 0)
+                    dbColumn = AddFieldsRef(18, 0)
 
 
                     UpdateGC("Products", "f2", strProductID, "f42", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 18, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 18, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 20
             If e.Column.Name = "colf43" Then
                 If AddFieldsRefCount > 19 Then
-                    temp2 = AddFieldsRef(19, 0)
+                    dbColumn = AddFieldsRef(19, 0)
 
 
                     UpdateGC("Products", "f2", strProductID, "f43", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 19, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 19, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
 
             End If
@@ -692,43 +692,43 @@ Partial Public Class ProductsForm
             'AddField 21
             If e.Column.Name = "colf44" Then
                 If AddFieldsRefCount > 20 Then
-                    temp2 = AddFieldsRef(20, 0)
+                    dbColumn = AddFieldsRef(20, 0)
 
 
                     UpdateGC("Products", "f2", strProductID, "f44", CType(e.Value, String))
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 20, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 20, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
             'AddField 22
             If e.Column.Name = "colf45" Then
                 If AddFieldsRefCount > 21 Then
-                    temp2 = AddFieldsRef(21, 0)
+                    dbColumn = AddFieldsRef(21, 0)
 
 
                     UpdateGC("Products", "f2", strProductID, "f45", CType(e.Value, String))
 
 
                     AddFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products"
-                    temp4 = ""
+                    dbTable = "" & TablePrefix & "products"
+                    languageClause = ""
                 Else
-                    temp2 = AddDescrFieldsRef(-AddFieldsRefCount + 21, 0)
+                    dbColumn = AddDescrFieldsRef(-AddFieldsRefCount + 21, 0)
                     AddDescrFieldsRefCountCounter += 1
-                    temp12 = "" & TablePrefix & "products_description"
-                    temp4 = " and language_id=" & MainForm.Language
+                    dbTable = "" & TablePrefix & "products_description"
+                    languageClause = " and language_id=" & MainForm.Language
                 End If
-                temp3 = "'"
+                sqlQuote = "'"
 
             End If
 
@@ -736,23 +736,23 @@ Partial Public Class ProductsForm
         Try
 
             Dim strquery As String
-            If temp2 <> "" Then
-                Dim strValue As String = FormatSqlValue(temp5, temp3)
+            If dbColumn <> "" Then
+                Dim strValue As String = FormatSqlValue(dbValue, sqlQuote)
                 If TaxInc = True And (e.Column.Name = "colf6" Or e.Column.Name = "colf20") Then
-                    strquery = "Update " & temp12 & " SET " & temp2 & " = " & strValue & _
-                        " where products_id = " & strProductID & temp4
+                    strquery = "Update " & dbTable & " SET " & dbColumn & " = " & strValue & _
+                        " where products_id = " & strProductID & languageClause
                 ElseIf e.Column.Name = "colf10" Or e.Column.Name = "colf21" Or e.Column.Name = "colf12" Or _
                     e.Column.Name = "colf21" Then
 
-                    strquery = "Update " & temp12 & " SET " & temp2 & " = " & strValue & _
-                        " where products_id = " & strProductID & temp4
+                    strquery = "Update " & dbTable & " SET " & dbColumn & " = " & strValue & _
+                        " where products_id = " & strProductID & languageClause
 
                 Else
-                    strquery = "Update " & temp12 & " SET " & temp2 & " = " & strValue & _
-                        " where products_id = " & strProductID & temp4
+                    strquery = "Update " & dbTable & " SET " & dbColumn & " = " & strValue & _
+                        " where products_id = " & strProductID & languageClause
                 End If
                 ShowMessages(0, strquery, "Update", 0)
-                StatusBar1.Caption = ml_string(223, "Values updated (") & temp2 & ")" & strquery
+                StatusBar1.Caption = ml_string(223, "Values updated (") & dbColumn & ")" & strquery
 
             Else
                 StatusBar1.Caption = ml_string(224, "Nothing updated.")
