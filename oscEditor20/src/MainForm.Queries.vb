@@ -9,7 +9,7 @@ Partial Public Class MainForm
         Dim mySQLQuery As CoreLab.MySql.MySqlCommand
         Dim queryTable As CoreLab.MySql.MySqlDataTable
 
-        Dim RevCon As Integer = 3
+        Dim triesLeft As Integer = 3
         Console.Write(vbNewLine & "Show MySQL")
 
         Try
@@ -51,8 +51,8 @@ Partial Public Class MainForm
             Console.Write(vbNewLine & "Open MySQL connection")
         Catch mysqlerror As CoreLab.MySql.MySqlException
             Console.Write(vbNewLine & "Error MySQL connection")
-            RevCon = RevCon - 1
-            If RevCon = 0 Then
+            triesLeft = triesLeft - 1
+            If triesLeft = 0 Then
             End If
             Select Case mysqlerror.Code
                 Case 1045

@@ -87,7 +87,7 @@ Partial Public Class settings
 
     Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim newsrc As String
-        Dim theFile As String = Application.StartupPath
+        Dim startupFolder As String = Application.StartupPath
 
         'upload script
         AxFTP.Host = FTPHost.Text
@@ -108,7 +108,7 @@ Partial Public Class settings
 
         AxFTP.SetCurrDirectory(FTPCatalogdir.Text)
         Try
-            If AxFTP.PutFileProgress(newsrc, theFile & "\" & newsrc) = True Then
+            If AxFTP.PutFileProgress(newsrc, startupFolder & "\" & newsrc) = True Then
                 StatusBar1.Text = "PHP Script uploaded"
             Else
                 StatusBar1.Text = "FTP Error: Script not uploaded - please check FTP settings"
@@ -236,7 +236,7 @@ Partial Public Class settings
     Private Sub SimpleButton3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         If tbPHPpassword.Text <> "" Then
             Dim newsrc As String
-            Dim theFile As String = Application.StartupPath
+            Dim startupFolder As String = Application.StartupPath
 
 
             'upload script
@@ -266,9 +266,9 @@ Partial Public Class settings
             AxFTP.SetCurrDirectory(FTPCatalogdir.Text)
             Try
                 'upload twice - sometimes upload is interrupted
-                AxFTP.PutFileProgress(newsrc, theFile & "\" & newsrc)
+                AxFTP.PutFileProgress(newsrc, startupFolder & "\" & newsrc)
 
-                If AxFTP.PutFileProgress(newsrc, theFile & "\" & newsrc) = True Then
+                If AxFTP.PutFileProgress(newsrc, startupFolder & "\" & newsrc) = True Then
                     StatusBar1.Text = ml_string(261, "PHP Script uploaded")
                 Else
                     StatusBar1.Text = ml_string(262, "FTP Error: Script not uploaded - please check FTP settings")
