@@ -138,7 +138,7 @@ Partial Public Class ConnectForm
         Me.edPort.Font = CType(resources.GetObject("edPort.Font"), System.Drawing.Font)
         Me.edPort.ImeMode = CType(resources.GetObject("edPort.ImeMode"), System.Windows.Forms.ImeMode)
         Me.edPort.Location = CType(resources.GetObject("edPort.Location"), System.Drawing.Point)
-        Me.edPort.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
+        Me.edPort.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.edPort.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.edPort.Name = "edPort"
         Me.edPort.RightToLeft = CType(resources.GetObject("edPort.RightToLeft"), System.Windows.Forms.RightToLeft)
