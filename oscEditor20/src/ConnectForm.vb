@@ -52,8 +52,7 @@ Partial Public Class ConnectForm
             Select Case ex.Code
                 Case 1045
                     Me.ActiveControl = edPassword
-                Case 2003
-                Case 2005
+                Case 2003, 2005
                     Me.ActiveControl = edHost
             End Select
             ' The error always goes on to the caller, even on the last try.
