@@ -53,6 +53,7 @@ Partial Public Class DumpRestore
                 End Select
 
                 ' Rethrows after the hint, so the backup stops. Code 2003 gets no hint of its own.
+                If tmpStream IsNot Nothing Then tmpStream.Close()
                 Throw 'показать ошибку
             End Try
 
@@ -68,6 +69,7 @@ Partial Public Class DumpRestore
                 tmpStream.Close()
                 StatusBar.Panels(0).Text = MLString.ml_string(848, "Backup copmlete")
             End If
+            MainForm.mConnection.Close()
         End If
     End Sub
 
