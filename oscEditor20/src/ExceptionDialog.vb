@@ -15,6 +15,8 @@ Friend Class ExceptionDialog
 #Region " private variables "
 
     Private Const _intSpacing As Integer = 10
+    Private _strEmailFrom As String = ""
+    Private _blnAttachLog As Boolean
 
 #End Region
 
@@ -148,6 +150,8 @@ Friend Class ExceptionDialog
     Private Sub ExceptionToEmail()
         ' Sending runs on its own thread so the dialog stays responsive; the thank-you box in the
         ' click handler appears before the send finishes, whatever its outcome.
+        _strEmailFrom = tbEmailFrom.Text
+        _blnAttachLog = cbErrorLog.Checked
         Dim thr As New Thread(New ThreadStart(AddressOf ThreadHandler))
         thr.Name = "SendExceptionEmail"
         thr.Start()
@@ -161,8 +165,8 @@ Friend Class ExceptionDialog
             .Subject = "Unhandled Exception notification - " & UnhandledExceptionManager._strExceptionType
             .Body = UnhandledExceptionManager._strException
             ' A return address is set only when the user typed one.
-            If tbEmailFrom.Text <> "" Then .From = tbEmailFrom.Text
-            If cbErrorLog.Checked = True Then .AttachmentPath = WriteToFile.strPath() & "\error.log"
+            If _strEmailFrom <> "" Then .From = _strEmailFrom
+            If _blnAttachLog = True Then .AttachmentPath = WriteToFile.strPath() & "\error.log"
         End With
         Try
             client.SendMail(message)
