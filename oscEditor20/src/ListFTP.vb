@@ -12,6 +12,16 @@ Partial Public Class ListFTP
 
     Public FileContents As String
 
+    Private savedSelectedDir As String
+    Private selectedDirSaved As Boolean
+
+    Private Sub RememberSelectedDir()
+        If Not selectedDirSaved Then
+            savedSelectedDir = settings.FTPSelectedDir
+            selectedDirSaved = True
+        End If
+    End Sub
+
     ''' <summary>
     ''' Lists the folders below settings.FTPDirectory, three levels deep, with the FTP login typed
     ''' into the open settings dialog (the stored login if none is open). Each entry is the folder's
@@ -80,8 +90,9 @@ Partial Public Class ListFTP
             Exit Sub
         End If
         If lstRemote.SelectedItems.Item(0).Selected Then
-            ' Selecting an item already stores it, so pressing Cancel afterwards does not undo the
-            ' choice. Each name becomes a root-relative path, e.g. "docs" gives "/docs".
+            ' Selecting an item already stores it; Cancel puts back the folder held before the
+            ' first change. Each name becomes a root-relative path, e.g. "docs" gives "/docs".
+            RememberSelectedDir()
             settings.FTPSelectedDir = "/" & lstRemote.SelectedItems.Item(0).Text
         End If
     End Sub
@@ -106,11 +117,15 @@ Partial Public Class ListFTP
             Exit Sub
         End If
         If lstRemote.SelectedItems.Item(0).Selected Then
+            RememberSelectedDir()
             settings.FTPSelectedDir = "/" & lstRemote.SelectedItems.Item(0).Text
         End If
     End Sub
 
     Private Sub btCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCancel.Click
+        If selectedDirSaved Then
+            settings.FTPSelectedDir = savedSelectedDir
+        End If
         Me.Close()
     End Sub
 
