@@ -17,9 +17,11 @@ Module MLString
 
     Public Function ml_string(ByVal StringID As Integer, Optional ByVal Text As String = "") As String
         Try
-            ' Text is returned only when the lookup throws. A missing key makes GetString return
-            ' Nothing instead.
-            Return MLString.ResMgr.GetString(StringID.ToString)
+            ' Text is returned when the lookup throws or when GetString finds no entry and
+            ' returns Nothing.
+            Dim s As String = MLString.ResMgr.GetString(StringID.ToString)
+            If s Is Nothing Then Return Text
+            Return s
         Catch ex As Exception
             Return Text
         End Try
