@@ -94,7 +94,7 @@ Partial Public Class MainForm : Inherits DevExpress.XtraEditors.XtraForm
         dr.URLCatalog = URLCatalog
         dr.URLcss = URLcss
         dr.URLWebsite = URLWebsite
-        ' Slot n is written from index n-1. Only slots 1 to 5 of each group are written here.
+        ' Slot n is written from index n-1. Slots 1 to 5 of each group, and description slots 6 to 10, are written here.
         dr.ProductsAddFieldCaption1 = ProductsAddFieldCaption(0)
         dr.ProductsAddFieldName1 = ProductsAddFieldName(0)
         dr.ProductsAddFieldActive1 = ProductsAddFieldActive(0)
@@ -142,6 +142,21 @@ Partial Public Class MainForm : Inherits DevExpress.XtraEditors.XtraForm
         dr.ProductsAddDescrFieldCaption5 = ProductsAddDescrFieldCaption(4)
         dr.ProductsAddDescrFieldName5 = ProductsAddDescrFieldName(4)
         dr.ProductsAddDescrFieldActive5 = ProductsAddDescrFieldActive(4)
+        dr.ProductsAddDescrFieldCaption6 = ProductsAddDescrFieldCaption(5)
+        dr.ProductsAddDescrFieldName6 = ProductsAddDescrFieldName(5)
+        dr.ProductsAddDescrFieldActive6 = ProductsAddDescrFieldActive(5)
+        dr.ProductsAddDescrFieldCaption7 = ProductsAddDescrFieldCaption(6)
+        dr.ProductsAddDescrFieldName7 = ProductsAddDescrFieldName(6)
+        dr.ProductsAddDescrFieldActive7 = ProductsAddDescrFieldActive(6)
+        dr.ProductsAddDescrFieldCaption8 = ProductsAddDescrFieldCaption(7)
+        dr.ProductsAddDescrFieldName8 = ProductsAddDescrFieldName(7)
+        dr.ProductsAddDescrFieldActive8 = ProductsAddDescrFieldActive(7)
+        dr.ProductsAddDescrFieldCaption9 = ProductsAddDescrFieldCaption(8)
+        dr.ProductsAddDescrFieldName9 = ProductsAddDescrFieldName(8)
+        dr.ProductsAddDescrFieldActive9 = ProductsAddDescrFieldActive(8)
+        dr.ProductsAddDescrFieldCaption10 = ProductsAddDescrFieldCaption(9)
+        dr.ProductsAddDescrFieldName10 = ProductsAddDescrFieldName(9)
+        dr.ProductsAddDescrFieldActive10 = ProductsAddDescrFieldActive(9)
 
         dr.TaxInc = TaxInc
         dr.FTPPassive = FTPPassive
