@@ -57,11 +57,11 @@ Partial Public Class MainForm
             Select Case mysqlerror.Code
                 Case 1045
                     MessageBox.Show(MLString.ml_string(766, "Check MySQL Password"))
-                Case 2003
-                Case 2005
+                Case 2003, 2005
                     MessageBox.Show(MLString.ml_string(767, "Check MySQL Host"))
             End Select
             MessageBox.Show("MySQL Connection Error: " & mysqlerror.Message)
+            Exit Sub
         End Try
 
 
@@ -133,7 +133,7 @@ Partial Public Class MainForm
 
             With Prg
                 .URL = url
-                .PostData = "view=" & View & "&user=" & user & "&pass=" & pass & "&host=" & host & "&db=" & db & "&SQL=" & SQL & "&root=" & root & "&fieldcnt=" & FieldCnt
+                .PostData = "view=" & View & "&user=" & HttpUtility.UrlEncode(user) & "&pass=" & HttpUtility.UrlEncode(pass) & "&host=" & HttpUtility.UrlEncode(host) & "&db=" & HttpUtility.UrlEncode(db) & "&SQL=" & SQL & "&root=" & root & "&fieldcnt=" & FieldCnt
 
                 Try
 
@@ -220,8 +220,8 @@ Partial Public Class MainForm
 
             frmProductsGrid.Name = "Test"
 
-            frmProductsGrid.TreeList1.DataSource = CreateFilteredView(ds.Tables("Categories"), "[f4] = 1")
             TempFilter = "[f4] = '" & Language & "'"
+            frmProductsGrid.TreeList1.DataSource = CreateFilteredView(ds.Tables("Categories"), TempFilter)
             frmProductsGrid.TreeList1.KeyFieldName = "f1"
             frmProductsGrid.TreeList1.ParentFieldName = "f2"
             frmProductsGrid.TreeList1.PopulateColumns()
@@ -238,13 +238,14 @@ Partial Public Class MainForm
     End Sub
 
     Public Shared Function SelectIntoDataTable(ByVal selectFilter As String, ByVal sourceDataTable As DataTable, ByVal root As String) As DataTable
-        Dim foundRows() As DataRow = sourceDataTable.Select("products_id > 0")
+        Dim foundRows() As DataRow = sourceDataTable.Select(selectFilter)
 
         Dim rowcount As Integer
         For Each foundRow As DataRow In foundRows
             ds.Tables(root).ImportRow(foundRow)
             rowcount += 1
         Next
+        Return ds.Tables(root)
     End Function
 
 End Class
