@@ -404,7 +404,7 @@ Partial Public Class MainForm
                     findfield = "products_id"
                     ' The statements run in a fixed order: products, then products_to_categories,
                     ' then products_description. If ProductNbr is not numeric, CLng throws here,
-                    ' the empty Catch below swallows it, and none of the three statements is sent.
+                    ' the Catch below reports it, and none of the three statements is sent.
                     command = "delete from " & table & " where " & findfield & " = " & CLng(ProductNbr)
                     ShowMessages(0, command, "Update", 0)
 
@@ -421,6 +421,9 @@ Partial Public Class MainForm
                     ShowMessages(0, command, "Update", 0)
 
                 Catch ex As Exception
+                    MessageBox.Show("Deletion error: " & ex.Message)
+                    e.Handled = True
+                    Exit Sub
                 End Try
                 Try
                 Catch ex As Exception
@@ -433,7 +436,7 @@ Partial Public Class MainForm
                     ' changes are accepted.
                     For Each drow In ds.Tables("products").Rows
 
-                        If drow("f1") = ProductNbr Then
+                        If drow.RowState <> DataRowState.Deleted AndAlso drow("f1") = ProductNbr Then
                             drow.Delete()
 
                         End If
@@ -467,31 +470,35 @@ Partial Public Class MainForm
         Dim client As New Net.WebClient
         client.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
 
-        'retrieves the response from the server, same as HTML
-        Dim reply As Byte() = client.DownloadData("http://updates.example/updater.php?version=" & CStr(Version) & "&rand=" & ISDemo & "&rand2=" & CInt(ISDemo) * 3 & "&rand3=" & CInt(ISDemo) * 135 & "&getcurrentversion=true")
+        Try
+            'retrieves the response from the server, same as HTML
+            Dim reply As Byte() = client.DownloadData("http://updates.example/updater.php?version=" & CStr(Version) & "&rand=" & ISDemo & "&rand2=" & CInt(ISDemo) * 3 & "&rand3=" & CInt(ISDemo) * 135 & "&getcurrentversion=true")
 
-        ' The raw reply is decoded as ASCII, so any non-ASCII bytes are not kept as sent.
-        Dim version2 As String = System.Text.Encoding.ASCII.GetString(reply)
-        ' The reply must be plain numeric text. CDbl parses it with the current culture and throws
-        ' out of the handler if it cannot. For example, a reply of "21" against Version 20 offers
-        ' the update.
-        If CDbl(version2) > Version Then
+            ' The raw reply is decoded as ASCII, so any non-ASCII bytes are not kept as sent.
+            Dim version2 As String = System.Text.Encoding.ASCII.GetString(reply)
+            ' The reply must be plain numeric text. CDbl parses it with the current culture and throws
+            ' if it cannot, and the handler reports it. For example, a reply of "21" against Version 20 offers
+            ' the update.
+            If CDbl(version2) > Version Then
 
 
-            Dim msg As String
-            msg = MLString.ml_string(774, "There is a new oscEditor version available. ") + ChrW(13) & ChrW(10) + MLString.ml_string(775, " Click YES to open your webbrowser with the oscEditor download page")
-            Dim result As DialogResult = MessageBox.Show(msg, "oscEditor Updates", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
-            If result = DialogResult.Yes Then
+                Dim msg As String
+                msg = MLString.ml_string(774, "There is a new oscEditor version available. ") + ChrW(13) & ChrW(10) + MLString.ml_string(775, " Click YES to open your webbrowser with the oscEditor download page")
+                Dim result As DialogResult = MessageBox.Show(msg, "oscEditor Updates", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
+                If result = DialogResult.Yes Then
 
-                ' Process.Start hands the address to the shell, which opens the default web
-                ' browser.
-                System.Diagnostics.Process.Start("http://updates.example/updater.php?version=" & Version)
+                    ' Process.Start hands the address to the shell, which opens the default web
+                    ' browser.
+                    System.Diagnostics.Process.Start("http://updates.example/updater.php?version=" & Version)
+                End If
+            Else
+                Dim msg As String
+                msg = MLString.ml_string(776, "You are running the current oscEditor version")
+                MsgBox(System.Text.Encoding.ASCII.GetString(reply) & " " & msg, MsgBoxStyle.Information, "oscEditor Updater")
             End If
-        Else
-            Dim msg As String
-            msg = MLString.ml_string(776, "You are running the current oscEditor version")
-            MsgBox(System.Text.Encoding.ASCII.GetString(reply) & " " & msg, MsgBoxStyle.Information, "oscEditor Updater")
-        End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "oscEditor Updater")
+        End Try
     End Sub
 
     Private Sub BarButtonSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonSave.ItemClick
