@@ -216,9 +216,8 @@ Partial Public Class Modules
     End Sub
 
     ''' <summary>
-    ''' Only product and description boxes 1 to 5 and attribute boxes 1 and 2 are filled here. The
-    ''' other boxes keep their designer text, and btSave_Click still writes boxes 6 to 9 into slots
-    ''' 5 to 8.
+    ''' Product and description boxes 1 to 9 and attribute boxes 1 and 2 are filled here, matching
+    ''' the slots that btSave_Click writes back.
     ''' </summary>
     Private Sub Modules_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tbfieldcaption1.Text = MainForm.ProductsAddFieldCaption(0)
@@ -241,6 +240,22 @@ Partial Public Class Modules
         tbfieldcaption5.Text = MainForm.ProductsAddFieldCaption(4)
         tbfieldname5.Text = MainForm.ProductsAddFieldName(4)
         cbfieldactive5.Checked = MainForm.ProductsAddFieldActive(4)
+
+        tbfieldcaption6.Text = MainForm.ProductsAddFieldCaption(5)
+        tbfieldname6.Text = MainForm.ProductsAddFieldName(5)
+        cbfieldactive6.Checked = MainForm.ProductsAddFieldActive(5)
+
+        tbfieldcaption7.Text = MainForm.ProductsAddFieldCaption(6)
+        tbfieldname7.Text = MainForm.ProductsAddFieldName(6)
+        cbfieldactive7.Checked = MainForm.ProductsAddFieldActive(6)
+
+        tbfieldcaption8.Text = MainForm.ProductsAddFieldCaption(7)
+        tbfieldname8.Text = MainForm.ProductsAddFieldName(7)
+        cbfieldactive8.Checked = MainForm.ProductsAddFieldActive(7)
+
+        tbfieldcaption9.Text = MainForm.ProductsAddFieldCaption(8)
+        tbfieldname9.Text = MainForm.ProductsAddFieldName(8)
+        cbfieldactive9.Checked = MainForm.ProductsAddFieldActive(8)
 
         ' Attributes
         tbAttrFieldCaption1.Text = MainForm.ProductsAddAttrFieldCaption(0)
@@ -269,6 +284,18 @@ Partial Public Class Modules
         tbDescrFieldCaption5.Text = MainForm.ProductsAddDescrFieldCaption(4)
         tbDescrFieldName5.Text = MainForm.ProductsAddDescrFieldName(4)
         cbDescrFieldActive5.Checked = MainForm.ProductsAddDescrFieldActive(4)
+        tbDescrFieldCaption6.Text = MainForm.ProductsAddDescrFieldCaption(5)
+        tbDescrFieldName6.Text = MainForm.ProductsAddDescrFieldName(5)
+        cbDescrFieldActive6.Checked = MainForm.ProductsAddDescrFieldActive(5)
+        tbDescrFieldCaption7.Text = MainForm.ProductsAddDescrFieldCaption(6)
+        tbDescrFieldName7.Text = MainForm.ProductsAddDescrFieldName(6)
+        cbDescrFieldActive7.Checked = MainForm.ProductsAddDescrFieldActive(6)
+        tbDescrFieldCaption8.Text = MainForm.ProductsAddDescrFieldCaption(7)
+        tbDescrFieldName8.Text = MainForm.ProductsAddDescrFieldName(7)
+        cbDescrFieldActive8.Checked = MainForm.ProductsAddDescrFieldActive(7)
+        tbDescrFieldCaption9.Text = MainForm.ProductsAddDescrFieldCaption(8)
+        tbDescrFieldName9.Text = MainForm.ProductsAddDescrFieldName(8)
+        cbDescrFieldActive9.Checked = MainForm.ProductsAddDescrFieldActive(8)
 
     End Sub
 
