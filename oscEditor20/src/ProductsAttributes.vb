@@ -7,7 +7,7 @@ Public Class ProductsAttributes
 
     ''' <summary>
     ''' Holds the display text of column 0 (the products_attributes_id) of the last clicked row.
-    ''' Deletion uses this value, not the focused row, and it is cleared after each delete.
+    ''' Deletion sets it from the focused row, and it is cleared after each delete.
     ''' </summary>
     Public Shared AttrNbr As String
     Public Shared AttrRowNbr As String
@@ -126,7 +126,7 @@ Public Class ProductsAttributes
         ' which are set by code, not by the user.
         ColumnName(0, "", -1, 0)
         ColumnName(1, "", -1, 0)
-        ColumnName(4, "Value", 2, 100)
+        ColumnName(4, "Price", 2, 100)
         ColumnName(5, "Prefix +/-", 3, 100)
         Try
             ' This is the same condition the copy handler uses to decide which extra columns the
@@ -201,12 +201,14 @@ Public Class ProductsAttributes
         Try
             ' ProductNbr is not quoted here, so it must be numeric.
             SaveQuery = "INSERT INTO " & tablename & " (" & TableColumn & ") VALUES (" & MainForm.ProductNbr & ")"
+            MainForm.LastInsertID = ""
             MainForm.ShowMessages(0, SaveQuery, "insert", 0)
         Catch excep As Exception
             MessageBox.Show("Error ins 1:" & excep.Message)
         End Try
         If MainForm.LastInsertID = "" Then
-            MainForm.LastInsertID = 111
+            MessageBox.Show("Error ins 1: no id returned")
+            Exit Sub
         End If
         Try
             ' Column 0 must hold the new database id because CellValueChanged uses it in the WHERE
@@ -327,9 +329,9 @@ Public Class ProductsAttributes
                 Try
                     tablename = MainForm.TablePrefix & "products_attributes"
                     TableColumn = "products_attributes_id "
+                    AttrNbr = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)) & ""
                     TableValue = AttrNbr
-                    ' The id comes from the last clicked row, so the row the grid removes and the
-                    ' row deleted in the database can differ if focus moved by keyboard.
+                    ' The id comes from the focused row, the same row the grid removes.
                     NewQuery = "delete from " & tablename & " where " & TableColumn & " = " & TableValue
                 Catch Excep As Exception
                 End Try

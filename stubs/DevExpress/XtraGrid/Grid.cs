@@ -223,6 +223,8 @@ namespace DevExpress.XtraGrid.Views.Base {
 		public event EventHandler<InitNewRowEventArgs> InitNewRow;
 		DataGridView Grid { get { return GridControl != null && GridControl.MainView == this ? GridControl.Grid : null; } }
 		public int RowCount { get { return GridControl?.List?.Count ?? 0; } }
+		/// <summary>The row that holds the grid's current cell, the one the embedded navigator removes.</summary>
+		public int FocusedRowHandle { get { return Grid?.CurrentCellAddress.Y ?? -1; } }
 		internal object GetRow(int rowHandle) { return rowHandle >= 0 && rowHandle < RowCount ? GridControl.List[rowHandle] : null; }
 		public object GetRowCellValue(int rowHandle, GridColumn column) { return column == null ? null : Cells.Get(GetRow(rowHandle), column.FieldName); }
 		public string GetRowCellDisplayText(int rowHandle, GridColumn column) {
