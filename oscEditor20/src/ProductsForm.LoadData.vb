@@ -190,7 +190,7 @@ Partial Public Class ProductsForm
             StatusBar1.Caption = ml_string(792, "Categories Loaded")
             StatusBar1.Refresh()
             strSQL = "Select  " & TablePrefix & "specials.specials_id," & TablePrefix & "specials.products_id," & TablePrefix & "specials.specials_new_products_price,specials_date_added,expires_date,status from " & TablePrefix & "specials"
-            MainForm.ShowMessages(0, strSQL, "Specials", 2)
+            MainForm.ShowMessages(0, strSQL, "Specials", 6)
             MainForm.CreateSpecialsList(XMLRes, "Specials")
             strSQL = "Select  " & TablePrefix & "manufacturers.manufacturers_id," & TablePrefix & "manufacturers.manufacturers_name from " & TablePrefix & "manufacturers"
             MainForm.ShowMessages(0, strSQL, "Manufacturers", 2)
@@ -317,7 +317,7 @@ Partial Public Class ProductsForm
             If TaxInc = True Then CalculateNetPrice()
 
             Try
-                frmProductsGrid.luLanguages.ItemIndex = 0
+                If frmProductsGrid.luLanguages.ItemIndex < 0 Then frmProductsGrid.luLanguages.ItemIndex = 0
             Catch ex As Exception
 
             End Try
