@@ -13,7 +13,8 @@ Partial Public Class ProductsForm
     ''' <summary>
     ''' Builds the insert text for a new product, its descriptions and its category link, and passes
     ''' it to MainForm.ShowMessages. Each step has its own Try, so one failure shows a message and
-    ''' the remaining steps still run.
+    ''' the remaining steps still run, except that a failed product insert or a missing product id
+    ''' stops the handler.
     ''' </summary>
     Private Sub GridView1_InitNewRow2(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs)
         Dim FDV As FilteredDataView = CType(Me.gcProductList.DataSource, FilteredDataView)
@@ -35,14 +36,19 @@ Partial Public Class ProductsForm
             Try
                 ' Weight, status, price and quantity are sent as 0.
                 SqlStr = "INSERT INTO " & TableName & " (" & SCols & ") VALUES (0,0,0,0)"
+                MainForm.LastInsertID = ""
                 MainForm.ShowMessages(0, SqlStr, "insert", 0)
             Catch ex As Exception
                 MessageBox.Show("Error insert part 1:" & ex.Message)
+                Me.InsertingNewRow = False
+                Exit Sub
             End Try
 
             Try
-                If MainForm.LastInsertID = "" Then ' actually should report an error, however to avoid locking wrong id we set
-                    MainForm.LastInsertID = 111
+                If MainForm.LastInsertID = "" Then ' no product id, so nothing may be attached to another product
+                    MessageBox.Show("Error insert part 2: no product id")
+                    Me.InsertingNewRow = False
+                    Exit Sub
                 End If
                 ' From here LastInsertID is the product id for every later step: grid column 1,
                 ' each description insert, the extra Products rows and the category link.
@@ -102,6 +108,7 @@ Partial Public Class ProductsForm
                         CatRow = DTCat.NewRow
                         CatRow("f1") = MainForm.CategoryNbr
                         CatRow("f2") = MainForm.ProductNbr
+                        CatRow("f19") = row(0)
                         DTCat.Rows.Add(CatRow)
                     End If
 
@@ -472,7 +479,7 @@ Partial Public Class ProductsForm
         Dim Row As DataRow
         Try
             For Each Row In MainForm.ds.Tables(TableName).Rows
-                If Row.Item(ColumnSearch) = SearchValue Then
+                If Not IsDBNull(Row.Item(ColumnSearch)) AndAlso Row.Item(ColumnSearch) = SearchValue Then
                     ' Each change marks the row Modified and raises the table's change events.
                     Row.Item(ColumnUpdate) = UpdateValue
                 End If
