@@ -88,6 +88,8 @@ Partial Public Class ProductsForm
             request.DownloadFile(ImageFrom, strTo) ' Try to download
         Catch ex As Exception
             Console.Write("Error Image " & ex.Message) ' Display error
+        Finally
+            request.Dispose()
         End Try
         Console.Write("Image URL: " & ImageFrom & " Path " & strTo)
     End Sub
@@ -170,6 +172,8 @@ Partial Public Class ProductsForm
                 StatusBar1.Caption = MLString.ml_string(224, "Nothing updated.")
             End If
         Catch e1 As Exception
+            StatusBar1.Caption = MLString.ml_string(224, "Nothing updated.")
+            MessageBox.Show("Error updating category name: " & e1.Message)
         End Try
 
         Cursor.Current = Cursors.Default
