@@ -32,9 +32,9 @@ Public Class WebBridge
 
     Public Property PostData() As Object
         Get
-            ' Every post body starts with the account. With Account "x" and data "id=5", the body
-            ' is "acc=x&id=5". Values go in as given, so they must already be URL-encoded.
-            PostData = "acc=" + Account + "&" & _pdata
+            ' Every post body starts with the URL-encoded account. With Account "x" and data "id=5",
+            ' the body is "acc=x&id=5". The data goes in as given, so its values must already be URL-encoded.
+            PostData = "acc=" + System.Web.HttpUtility.UrlEncode(Account) + "&" & _pdata
         End Get
         Set(ByVal Value As Object)
             _pdata = Value
@@ -95,8 +95,11 @@ Public Class WebBridge
         req.ContentLength = b.Length
 
         reqstream = req.GetRequestStream()
-        reqstream.Write(b, 0, b.Length)
-        reqstream.Close()
+        Try
+            reqstream.Write(b, 0, b.Length)
+        Finally
+            reqstream.Close()
+        End Try
     End Sub
 
     'GetResponseData
@@ -114,6 +117,9 @@ Public Class WebBridge
         Catch e As Exception
             Writer.WriteError("XMLRead error: " & e.Message)
             MessageBox.Show("XMLRead error: " & e.Message)
+        Finally
+            If resps IsNot Nothing Then resps.Close()
+            If resp IsNot Nothing Then resp.Close()
         End Try
 
     End Function
