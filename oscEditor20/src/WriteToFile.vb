@@ -30,8 +30,8 @@ Public Class WriteToFile
     Public Shared Function ReadError()
         Dim fInfo As FileInfo = New FileInfo(strPath() & "\error.log")
         Dim strContents As String
-        Dim sr As StreamReader = fInfo.OpenText
         Try
+            Dim sr As StreamReader = fInfo.OpenText
             strContents = sr.ReadToEnd
             sr.Close()
         Catch e As Exception
