@@ -4,7 +4,7 @@ Public Class ResMgr
 
         Select Case MainForm.CultureName
             Case "de-DE"
-                tempname = "Name"
+                tempname = Name
             Case Else
                 tempname = Name
         End Select
