@@ -188,9 +188,9 @@ Partial Public Class settings
                     If Mid(newLine, testIndex, Len(searchText)) = searchText Then
                         ' The whole matching line is replaced, dropping its indentation and
                         ' anything after the match. The password goes between single quotes in the
-                        ' PHP line. Only letters and digits pass the check in
-                        ' tbPHPpassword_TextChanged.
-                        newLine = "If($acc == '" & tbPHPpassword.Text & "')"
+                        ' PHP line. tbPHPpassword_TextChanged only warns about other characters, so
+                        ' backslashes and quotes are escaped for PHP's single-quoted string.
+                        newLine = "If($acc == '" & tbPHPpassword.Text.Replace("\", "\\").Replace("'", "\'") & "')"
                         theFileContent &= newLine & ControlChars.CrLf 'add line
                         isString = True
                         Exit For
@@ -213,14 +213,15 @@ Partial Public Class settings
             sr.Close()
             sr = Nothing
 
+            ' Cuts the last three characters of the buffer. For an empty or missing file the
+            ' buffer is only one CrLf (length 2), so Mid gets length -1 and throws, which the
+            ' Catch below reports before the file is opened for writing.
+            newText = Mid(theFileContent, 1, Len(theFileContent) - 3)
             ' This constructor overwrites the file, so the password is written into the local copy
             ' in StartupPath itself.
             sw = New StreamWriter(theFile)
             sw.Flush()
-            ' Cuts the last three characters of the buffer. For an empty or missing file the
-            ' buffer is only one CrLf (length 2), so Mid gets length -1 and throws, which the
-            ' Catch below reports.
-            sw.Write(Mid(theFileContent, 1, Len(theFileContent) - 3))
+            sw.Write(newText)
             sw.Close()
             sw = Nothing
 
@@ -256,11 +257,14 @@ Partial Public Class settings
             newsrc = "phpbridge.php"
 
             Try
-                AxFTP.connect()
+                If AxFTP.connect() = False Then
+                    StatusBar1.Text = ml_string(262, "FTP Error: Script not uploaded - please check FTP settings")
+                    Exit Sub
+                End If
             Catch ex As Exception
-                ' A failed connect only shows a message; SetCurrDirectory and the uploads below
-                ' still run.
+                ' A failed connect shows a message and stops before the upload.
                 MessageBox.Show("FTP connection error: " & ex.Message)
+                Exit Sub
             End Try
 
             AxFTP.SetCurrDirectory(FTPCatalogdir.Text)
@@ -396,14 +400,13 @@ Partial Public Class settings
         MainForm.db = MySQLDatabase.Text.Trim
         MainForm.user = MySQLUser.Text.Trim
         MainForm.pass = MySQLPassword.Text.Trim
-        If MySQLPort.Text.Length < 2 Then
+        If MySQLPort.Text.Length < 2 OrElse Not IsNumeric(MySQLPort.Text.Trim) Then
             MainForm.mySQLPort = 3306
             MySQLPort.Text = "3306"
             Console.Write(ControlChars.CrLf & "port set to 3306")
         Else
 
-            ' Text of two or more characters that is not numeric makes CInt throw here.
-            ' SimpleButton8_Click guards with IsNumeric, this path does not.
+            ' Non-numeric text falls back to 3306 above, as SimpleButton8_Click does with IsNumeric.
             MainForm.mySQLPort = CInt(MySQLPort.Text.Trim)
             Console.Write(ControlChars.CrLf & "port is " & MySQLPort.Text)
 
@@ -519,6 +522,7 @@ Partial Public Class settings
 
         If AxFTP.connect() = True Then
             MessageBox.Show(ml_string(432, "FTP settings ok!"))
+            AxFTP.Disconnect()
         Else
             MessageBox.Show(ml_string(357, "FTP connection failed - please check host, user and password!"))
         End If
@@ -665,6 +669,8 @@ Partial Public Class settings
         Catch
             MessageBox.Show(ml_string(824, "Connection to MySQL Port not possible. Please contact your Web Hosting provider or choose connection via PHP script"))
 
+        Finally
+            client.Close()
         End Try
 
     End Sub
@@ -708,9 +714,7 @@ Partial Public Class settings
     End Sub
 
     Private Sub btNextmySQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btNextmySQL.Click
-        ' The page switches to index 2 before the fields are checked, so it moves even when a
-        ' field is missing.
-        XtraTabControl1.SelectedTabPageIndex = 2
+        ' The page switches to index 2 only after all fields are checked.
         If MySQLHost.Text = "" Then
             MessageBox.Show("Please enter the MySQL Host name or IP address. If you don't know what to enter here please have a look at the file /includes/configure.php of your osCommerce installation. It contains all database connection information. You can also contact support@helpdesk.example")
         ElseIf MySQLDatabase.Text = "" Then
