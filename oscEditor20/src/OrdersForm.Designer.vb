@@ -8,7 +8,7 @@ Partial Class OrdersForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(OrdersForm))
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.StatusBar1 = New DevExpress.XtraBars.Bar()
         Me.Bar1 = New DevExpress.XtraBars.Bar()
         Me.btInvoice = New DevExpress.XtraBars.BarButtonItem()
