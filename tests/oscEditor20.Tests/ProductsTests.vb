@@ -107,6 +107,13 @@ Public Class ProductsTests
             Assert.Equal("Haus", CType(Products.TreeList1.Nodes(0).Tag, TreeListNode)("f3"))
             Products.ShowAllProducts.PerformClick()
             Assert.Equal(3, Products.GridView1.RowCount)
+            ' a load shows the language saved in the settings
+            Products.luLanguages.EditValue = "1"
+            Using New KeepSettings
+                MainForm.a.SaveSetting("Language", "2")
+                Load("Direct")
+                Assert.Equal("2", CStr(Products.luLanguages.EditValue))
+            End Using
         Finally
             Products.luLanguages.EditValue = "1"
         End Try
@@ -319,7 +326,10 @@ Public Class ProductsTests
                 view.SetRowCellValue(view.RowCount - 1, view.Columns("f3"), 2)
                 view.SetRowCellValue(view.RowCount - 1, view.Columns("f5"), "3.25")
                 edited = Q("select concat(products_id, '/', options_id, '/', options_values_price) from products_attributes where products_attributes_id = " & added)
-                MouseDownOn(a.gcProductsAttributes, view.RowCount - 1)
+                ' the last click is on the first row; the keyboard then moves to the new one, which the remove button takes
+                MouseDownOn(a.gcProductsAttributes, 0)
+                Dim g = Dialogs.AllControls(a.gcProductsAttributes).OfType(Of DataGridView)().First()
+                g.CurrentCell = g(g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, view.RowCount - 1)
                 Using nested As New Dialogs("Yes") ' this test's own answers wait for this handler to end
                     nav.PerformButtonClick(nav.Buttons.Remove)
                 End Using

@@ -222,6 +222,7 @@ Public Class SettingsTests
                                                     If l IsNot Nothing Then listed.AddRange(l.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text))
                                                 End Sub)
                 Shop.Use(connectionType)
+                MainForm.ProductsAddFieldName(5) = "products_sixth"
                 Dim m As New Modules
                 m.Show()
                 m.btQueryProducts.PerformClick() : m.SimpleButton1.PerformClick() : m.SimpleButton2.PerformClick()
@@ -231,7 +232,7 @@ Public Class SettingsTests
                 Assert.Contains("products_viewed Standard Field", listed)
                 m.tbfieldcaption1.Text = "Extra" : m.cbfieldactive1.Checked = True
                 m.btSave.PerformClick()
-                Assert.Equal({"products_extra1", "Extra", "True"}, {MainForm.ProductsAddFieldName(0), MainForm.ProductsAddFieldCaption(0), MainForm.a.GetSetting("ProductsAddFieldActive1")})
+                Assert.Equal({"products_extra1", "Extra", "True", "products_sixth"}, {MainForm.ProductsAddFieldName(0), MainForm.ProductsAddFieldCaption(0), MainForm.a.GetSetting("ProductsAddFieldActive1"), MainForm.ProductsAddFieldName(5)})
                 ' the products window as at the next start: its grid takes the columns of its first load
                 MainForm.frmProductsGrid = products
                 products.LoadData()

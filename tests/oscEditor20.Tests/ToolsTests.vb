@@ -30,13 +30,14 @@ Public Class ToolsTests
         Shop.Use("PHP")
         MainForm.ConnectionName = "W3 shop" : MainForm.TablePrefix = "osc_" : MainForm.FTPPassive = True : MainForm.mySQLPort = 3307
         MainForm.ProductsAddFieldName(0) = "products_extra1" : MainForm.ProductsAddFieldActive(0) = True
+        MainForm.ProductsAddDescrFieldName(5) = "products_extra_text6"
         MainForm.SaveXMLSettings(profile)
         Shop.Use("Direct")
         MainForm.ConnectionName = "" : MainForm.TablePrefix = "" : MainForm.FTPPassive = False : MainForm.host = ""
-        MainForm.ProductsAddFieldName(0) = "" : MainForm.ProductsAddFieldActive(0) = False
+        MainForm.ProductsAddFieldName(0) = "" : MainForm.ProductsAddFieldActive(0) = False : MainForm.ProductsAddDescrFieldName(5) = ""
         MainForm.LoadXMLSettings(profile)
-        Assert.Equal({"PHP", "W3 shop", "osc_", "True", "3307", "127.0.0.1", "products_extra1", "True"},
-                     {MainForm.ConnectionType, MainForm.ConnectionName, MainForm.TablePrefix, MainForm.FTPPassive.ToString, MainForm.mySQLPort.ToString, MainForm.host, MainForm.ProductsAddFieldName(0), MainForm.ProductsAddFieldActive(0).ToString})
+        Assert.Equal({"PHP", "W3 shop", "osc_", "True", "3307", "127.0.0.1", "products_extra1", "True", "products_extra_text6"},
+                     {MainForm.ConnectionType, MainForm.ConnectionName, MainForm.TablePrefix, MainForm.FTPPassive.ToString, MainForm.mySQLPort.ToString, MainForm.host, MainForm.ProductsAddFieldName(0), MainForm.ProductsAddFieldActive(0).ToString, MainForm.ProductsAddDescrFieldName(5)})
         ' the loaded profile becomes the default settings file
         Assert.Equal(File.ReadAllText(profile), File.ReadAllText(MainForm.Defaultfile))
     End Sub
