@@ -73,14 +73,14 @@ Public Class DataTests
         Try
             Using d As New Dialogs()
                 MainForm.ShowMessages(0, "Update manufacturers set manufacturers_name='Changed' where manufacturers_id=2", "Update", 0)
-                MainForm.ShowMessages(0, "INSERT INTO manufacturers (manufacturers_name) VALUES ('W2 new')", "insert", 0)
+                MainForm.ShowMessages(0, "INSERT INTO manufacturers (manufacturers_name) VALUES ('New maker')", "insert", 0)
                 Assert.Empty(d.Seen)
             End Using
             Assert.Equal("Changed", Shop.Scalar("select manufacturers_name from manufacturers where manufacturers_id=2"))
-            Assert.Equal("W2 new", Shop.Scalar("select manufacturers_name from manufacturers where manufacturers_id=" & CInt(MainForm.LastInsertID)))
+            Assert.Equal("New maker", Shop.Scalar("select manufacturers_name from manufacturers where manufacturers_id=" & CInt(MainForm.LastInsertID)))
         Finally
             Shop.Scalar("update manufacturers set manufacturers_name='Paper House' where manufacturers_id=2")
-            Shop.Scalar("delete from manufacturers where manufacturers_name='W2 new'")
+            Shop.Scalar("delete from manufacturers where manufacturers_name='New maker'")
         End Try
     End Sub
 
@@ -103,7 +103,7 @@ Public Class DataTests
     <Fact>
     Public Sub BackupThenRestoreBringsBackAChangedRow()
         Shop.Use("Direct")
-        Dim file = Path.Combine(Path.GetTempPath(), "w2_backup_" & Guid.NewGuid.ToString("N") & ".sql")
+        Dim file = Path.Combine(Path.GetTempPath(), "backup_" & Guid.NewGuid.ToString("N") & ".sql")
         Dim form As New DumpRestore
         Try
             Using d As New Dialogs()

@@ -36,7 +36,7 @@ Public Class ProductToolsTests
     Public Sub HtmlEditorUploadsImagesAndSavesDescription(connectionType As String)
         LoadAndSelect(connectionType)
         Dim before = Descr(2, 1), others = InMemory(1, 2)
-        Dim name = "w4b_" & Guid.NewGuid.ToString("N") & ".png"
+        Dim name = "upload_" & Guid.NewGuid.ToString("N") & ".png"
         Dim local = Path.Combine(Path.GetTempPath(), name), uploaded = Path.Combine("/tmp/osc-run/www/catalog/images", name)
         File.WriteAllBytes(local, {137, 80, 78, 71})
         Dim editor As DescriptionEditor = Nothing, loaded As String = Nothing
@@ -190,7 +190,7 @@ Public Class ProductToolsTests
     <Fact>
     Public Sub ExportWritesTheGridRows()
         LoadAndSelect("Direct")
-        Dim dir = Path.Combine(Path.GetTempPath(), "w4b_export_" & Guid.NewGuid.ToString("N"))
+        Dim dir = Path.Combine(Path.GetTempPath(), "export_" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(dir)
         Try
             Using d As New Dialogs("No")

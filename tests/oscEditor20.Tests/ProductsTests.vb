@@ -190,10 +190,10 @@ Public Class ProductsTests
     <Fact>
     Public Sub DetailGridWritesSixthDescriptionFieldPerLanguage()
         Dim kept = MainForm.frmProductsGrid, treeBound = MainForm.TreelistLoaded
-        Shop.Scalar("alter table products_description add w1 varchar(32), add w2 varchar(32), add w3 varchar(32), add w4 varchar(32), add w5 varchar(32), add w6 varchar(32)")
+        Shop.Scalar("alter table products_description add extra1 varchar(32), add extra2 varchar(32), add extra3 varchar(32), add extra4 varchar(32), add extra5 varchar(32), add extra6 varchar(32)")
         For i = 0 To 5
             MainForm.ProductsAddDescrFieldActive(i) = True
-            MainForm.ProductsAddDescrFieldName(i) = "w" & (i + 1)
+            MainForm.ProductsAddDescrFieldName(i) = "extra" & (i + 1)
         Next
         MainForm.frmProductsGrid = New ProductsForm ' grids built with the extra columns
         MainForm.TreelistLoaded = False
@@ -202,15 +202,15 @@ Public Class ProductsTests
             Load("Direct")
             ClickRow("3", "1")
             EditDetail("rowf29", "sixth")
-            Assert.Equal("sixth", Q("select w6 from products_description where products_id = 1 and language_id = 1"))
-            Assert.Equal("", Q("select w6 from products_description where products_id = 1 and language_id = 2"))
+            Assert.Equal("sixth", Q("select extra6 from products_description where products_id = 1 and language_id = 1"))
+            Assert.Equal("", Q("select extra6 from products_description where products_id = 1 and language_id = 2"))
         Finally
             Array.Clear(MainForm.ProductsAddDescrFieldActive, 0, 6)
             Array.Clear(MainForm.ProductsAddDescrFieldName, 0, 6)
             MainForm.frmProductsGrid = kept
             MainForm.TreelistLoaded = treeBound
             Products.Dispose()
-            Shop.Scalar("alter table products_description drop w1, drop w2, drop w3, drop w4, drop w5, drop w6")
+            Shop.Scalar("alter table products_description drop extra1, drop extra2, drop extra3, drop extra4, drop extra5, drop extra6")
         End Try
     End Sub
 
@@ -223,7 +223,7 @@ Public Class ProductsTests
                 Dim p = TryCast(f, ProductDetailsForm)
                 If p Is Nothing OrElse tabs > 0 Then Return
                 tabs = p.XtraTabControl1.TabPages.Count
-                p.tbModel.Text = "NEW-W4A" : p.tbPrice.Text = "12.5" : p.tbQuantity.Text = "3"
+                p.tbModel.Text = "NEW-TEST" : p.tbPrice.Text = "12.5" : p.tbQuantity.Text = "3"
                 p.luCategory.EditValue = "4"
                 For t = 0 To tabs - 1
                     p.XtraTabControl1.TabPages(t).Controls(3).Text = "New " & t
@@ -233,13 +233,13 @@ Public Class ProductsTests
             End Sub
             Products.TreeList1.SelectedNode = Node("3")
             Click(Products.BarButtonItemAddProduct)
-            id = Q("select products_id from products where products_model = 'NEW-W4A'")
+            id = Q("select products_id from products where products_model = 'NEW-TEST'")
             Assert.Equal(2, tabs)
             Assert.Equal("4", Q("select categories_id from products_to_categories where products_id = " & id))
             Assert.Equal("New 0,New 1", Q("select group_concat(products_name order by language_id) from products_description where products_id = " & id))
             Assert.Equal(2, MainForm.ds.Tables("Products").Select("f2 = '" & id & "' and f1 = '4'").Length)
         Finally
-            id = Q("select ifnull(max(products_id), 0) from products where products_model = 'NEW-W4A'")
+            id = Q("select ifnull(max(products_id), 0) from products where products_model = 'NEW-TEST'")
             For Each t In {"products", "products_to_categories", "products_description"}
                 Shop.Scalar("delete from " & t & " where products_id = " & id)
             Next
@@ -247,7 +247,7 @@ Public Class ProductsTests
     End Sub
 
     Private Shared Function AddDummyProduct(prefix As String) As String
-        Shop.Scalar("insert into " & prefix & "products (products_model, products_price, products_quantity, products_status) values ('DEL-W4A', 1, 1, 1)")
+        Shop.Scalar("insert into " & prefix & "products (products_model, products_price, products_quantity, products_status) values ('DEL-TEST', 1, 1, 1)")
         Dim id = Q("select max(products_id) from " & prefix & "products")
         Shop.Scalar("insert into " & prefix & "products_to_categories values (" & id & ", 4)")
         Shop.Scalar("insert into " & prefix & "products_description (products_id, language_id, products_name) values (" & id & ", 1, 'Delete me'), (" & id & ", 2, 'Weg damit')")
@@ -277,35 +277,35 @@ Public Class ProductsTests
     <Fact>
     Public Sub DeleteProductUsesTablePrefix()
         For Each t In {"products", "products_to_categories", "products_description"}
-            Shop.Scalar("create table w4a_" & t & " as select * from " & t & " where products_id = 3")
+            Shop.Scalar("create table test_" & t & " as select * from " & t & " where products_id = 3")
         Next
         Try
             Load("Direct")
             ClickRow("4", "3")
-            MainForm.TablePrefix = "w4a_"
+            MainForm.TablePrefix = "test_"
             Products.gcProductList.EmbeddedNavigator.PerformButtonClick(Products.gcProductList.EmbeddedNavigator.Buttons.Remove)
-            Assert.Equal("000", Count("w4a_", "3"))
+            Assert.Equal("000", Count("test_", "3"))
             Assert.Equal("112", Count("", "3"))
         Finally
             MainForm.TablePrefix = ""
             For Each t In {"products", "products_to_categories", "products_description"}
-                Shop.Scalar("drop table if exists w4a_" & t)
+                Shop.Scalar("drop table if exists test_" & t)
             Next
         End Try
     End Sub
 
     <Fact>
     Public Sub RenameCategoryUsesTablePrefix()
-        Shop.Scalar("create table w4a_categories_description as select * from categories_description where categories_id = 4")
+        Shop.Scalar("create table test_categories_description as select * from categories_description where categories_id = 4")
         Try
             Load("Direct")
-            MainForm.TablePrefix = "w4a_"
+            MainForm.TablePrefix = "test_"
             GetType(TreeView).GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Products.TreeList1, {New NodeLabelEditEventArgs(Node("4"), "Novels")})
-            Assert.Equal("Novels", Q("select categories_name from w4a_categories_description where categories_id = 4 and language_id = 1"))
+            Assert.Equal("Novels", Q("select categories_name from test_categories_description where categories_id = 4 and language_id = 1"))
             Assert.Equal("Books", Q("select categories_name from categories_description where categories_id = 4 and language_id = 1"))
         Finally
             MainForm.TablePrefix = ""
-            Shop.Scalar("drop table if exists w4a_categories_description")
+            Shop.Scalar("drop table if exists test_categories_description")
         End Try
     End Sub
 
@@ -352,7 +352,7 @@ Public Class ProductsTests
     Public Sub PreviewHandsProductPageToTheShell()
         Load("Direct")
         ClickRow("3", "2")
-        Dim dir = Path.Combine(Path.GetTempPath(), "w4a_" & Guid.NewGuid.ToString("N"))
+        Dim dir = Path.Combine(Path.GetTempPath(), "test_" & Guid.NewGuid.ToString("N"))
         Dim page = Path.Combine(dir, "product_info.php?products_id=2"), opened = Path.Combine(dir, "opened")
         Directory.CreateDirectory(dir)
         Try

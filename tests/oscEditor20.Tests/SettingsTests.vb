@@ -55,7 +55,7 @@ Public Class SettingsTests
 
     Private Function OpenSettings(connectionType As String) As settings
         Shop.Use(connectionType)
-        MainForm.Defaultfile = Kept.Keep(Path.Combine(Path.GetTempPath(), "w3_default.osc"))
+        MainForm.Defaultfile = Kept.Keep(Path.Combine(Path.GetTempPath(), "test_default.osc"))
         File.Delete(MainForm.Defaultfile)
         Dim f As New settings
         f.Show()
@@ -249,7 +249,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub DebugTab_ShowsTheErrorLogAndMailsItWithTheLogAttached()
-        Dim mark = "w3" & Guid.NewGuid().ToString("N"), smtpLog = Shop.Env("OSC_SMTP_LOG", "/tmp/osc-run/smtp.log")
+        Dim mark = "mark" & Guid.NewGuid().ToString("N"), smtpLog = Shop.Env("OSC_SMTP_LOG", "/tmp/osc-run/smtp.log")
         Call New WriteToFile().WriteError("test error " & mark)
         Using d = KeepSettings.Answer()
             Dim f = OpenSettings("Direct")
@@ -328,19 +328,19 @@ Public Class SettingsTests
         Dim local = Kept.Keep(Path.Combine(Application.StartupPath, "phpbridge.php"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "phpbridge.php"), local, True)
         ' a catalog folder of its own, so that the shop's bridge stays as it is for the other tests
-        Dim folder = Path.Combine(Shop.Env("OSC_FTP_ROOT", "/tmp/osc-run/www"), "w3upload")
+        Dim folder = Path.Combine(Shop.Env("OSC_FTP_ROOT", "/tmp/osc-run/www"), "bridge_upload")
         Directory.CreateDirectory(folder)
         Try
             Using d = KeepSettings.Answer()
                 Dim f = OpenSettings("PHP")
-                f.FTPCatalogdir.Text = "/w3upload" : f.tbPHPpassword.Text = "newPass7"
+                f.FTPCatalogdir.Text = "/bridge_upload" : f.tbPHPpassword.Text = "newPass7"
                 f.SimpleButton3.PerformClick()
                 Assert.Equal("PHP Script uploaded", f.StatusBar1.Text)
                 Assert.Empty(d.Seen)
             End Using
             Assert.Contains("If($acc == 'newPass7')", File.ReadAllLines(Path.Combine(folder, "phpbridge.php")))
             Assert.Equal("newPass7", MainForm.phpPassword)
-            MainForm.url = Shop.Env("OSC_WEB_URL", "http://127.0.0.1:8088") & "/w3upload/phpbridge.php"
+            MainForm.url = Shop.Env("OSC_WEB_URL", "http://127.0.0.1:8088") & "/bridge_upload/phpbridge.php"
             MainForm.ShowMessages(0, "SELECT code FROM languages WHERE languages_id = 2", "Languages", 1)
             Assert.Contains("<f1>de</f1>", MainForm.XMLRes)
         Finally

@@ -24,11 +24,11 @@ Public Class ToolsTests
     ''' menu handlers around them are MainForm's and need a MainForm).</summary>
     <Fact>
     Public Sub Profiles_ASavedOscFileLoadsBackIntoTheProgram()
-        Dim profile = Kept.Keep(Path.Combine(Path.GetTempPath(), "w3shop.osc"))
-        MainForm.Defaultfile = Kept.Keep(Path.Combine(Path.GetTempPath(), "w3_default.osc"))
+        Dim profile = Kept.Keep(Path.Combine(Path.GetTempPath(), "test_shop.osc"))
+        MainForm.Defaultfile = Kept.Keep(Path.Combine(Path.GetTempPath(), "test_default.osc"))
         File.Delete(MainForm.Defaultfile)
         Shop.Use("PHP")
-        MainForm.ConnectionName = "W3 shop" : MainForm.TablePrefix = "osc_" : MainForm.FTPPassive = True : MainForm.mySQLPort = 3307
+        MainForm.ConnectionName = "Test shop" : MainForm.TablePrefix = "osc_" : MainForm.FTPPassive = True : MainForm.mySQLPort = 3307
         MainForm.ProductsAddFieldName(0) = "products_extra1" : MainForm.ProductsAddFieldActive(0) = True
         MainForm.ProductsAddDescrFieldName(5) = "products_extra_text6"
         MainForm.SaveXMLSettings(profile)
@@ -36,7 +36,7 @@ Public Class ToolsTests
         MainForm.ConnectionName = "" : MainForm.TablePrefix = "" : MainForm.FTPPassive = False : MainForm.host = ""
         MainForm.ProductsAddFieldName(0) = "" : MainForm.ProductsAddFieldActive(0) = False : MainForm.ProductsAddDescrFieldName(5) = ""
         MainForm.LoadXMLSettings(profile)
-        Assert.Equal({"PHP", "W3 shop", "osc_", "True", "3307", "127.0.0.1", "products_extra1", "True", "products_extra_text6"},
+        Assert.Equal({"PHP", "Test shop", "osc_", "True", "3307", "127.0.0.1", "products_extra1", "True", "products_extra_text6"},
                      {MainForm.ConnectionType, MainForm.ConnectionName, MainForm.TablePrefix, MainForm.FTPPassive.ToString, MainForm.mySQLPort.ToString, MainForm.host, MainForm.ProductsAddFieldName(0), MainForm.ProductsAddFieldActive(0).ToString, MainForm.ProductsAddDescrFieldName(5)})
         ' the loaded profile becomes the default settings file
         Assert.Equal(File.ReadAllText(profile), File.ReadAllText(MainForm.Defaultfile))
