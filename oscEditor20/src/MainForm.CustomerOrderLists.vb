@@ -23,24 +23,23 @@ Partial Public Class MainForm
 		End If
 		ds.Tables(root).Reset()
 		ds.Tables(root).Columns.Clear()
-		Dim temp1 As DataColumnCollection
-		temp1 = ds.Tables(root).Columns
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
 		' Add with only a name creates String columns, so copied values are stored as text,
 		' for example an integer 42 becomes "42", while DBNull stays DBNull.
-		temp1.Add("f1")
-		temp1.Add("f2")
-		temp1.Add("f3")
-		temp1.Add("f4")
-		temp1.Add("f5")
-		temp1.Add("f6")
-		temp1.Add("f7")
-		temp1.Add("f8")
-		temp1.Add("f9")
-		temp1.Add("f10")
-		temp1.Add("f11")
-		temp1.Add("f12")
-		temp1.Add("f13")
-		temp1 = Nothing
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
+		columns.Add("f5")
+		columns.Add("f6")
+		columns.Add("f7")
+		columns.Add("f8")
+		columns.Add("f9")
+		columns.Add("f10")
+		columns.Add("f11")
+		columns.Add("f12")
+		columns.Add("f13")
 		' The comparison is exact and case-sensitive; any other value, including Nothing,
 		' takes the MySQL branch, which expects mySQLDataTableB to be filled already.
 		If ConnectionType = "PHP" Then
@@ -56,15 +55,15 @@ Partial Public Class MainForm
 				MessageBox.Show("READ XML error - check the error log in Settings-->Debug! (" & e.Message & ")")
 			End Try
 		Else
-			Dim temp2n, row As DataRow
-			For Each row_loopTemp2 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp2 : temp2n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				' Values are copied by position, so a source with more columns than this table
 				' throws, and a source with fewer leaves the trailing columns DBNull.
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp2n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp2n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			' The shared source table is closed and stripped of rows, constraints and columns
 			' so that the next loader's query starts with no leftover columns.
@@ -83,14 +82,13 @@ Partial Public Class MainForm
 		End If
 		ds.Tables(root).Reset()
 		ds.Tables(root).Columns.Clear()
-		Dim temp3 As DataColumnCollection
-		temp3 = ds.Tables(root).Columns
-		temp3.Add("f1")
-		temp3.Add("f2")
-		temp3.Add("f3")
-		temp3.Add("f4")
-		temp3.Add("f5")
-		temp3 = Nothing
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
+		columns.Add("f5")
 		If ConnectionType = "PHP" Then
 			Dim strmXml As New StringReader(XMLString)
 			Try
@@ -99,13 +97,13 @@ Partial Public Class MainForm
 				MessageBox.Show("READ XML error - check the error log in Settings-->Debug! (" & e.Message & ")")
 			End Try
 		Else
-			Dim temp4n, row As DataRow
-			For Each row_loopTemp4 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp4 : temp4n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp4n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp4n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			mySQLDataTableB.Active = False : mySQLDataTableB.Clear() : mySQLDataTableB.Constraints.Clear() : mySQLDataTableB.Columns.Clear() : mySQLDataTableB.Reset()
 		End If
@@ -123,13 +121,12 @@ Partial Public Class MainForm
 		End If
 		ds.Tables(root).Reset()
 		ds.Tables(root).Columns.Clear()
-		Dim temp5 As DataColumnCollection
-		temp5 = ds.Tables(root).Columns
-		temp5.Add("f1")
-		temp5.Add("f2")
-		temp5.Add("f3")
-		temp5.Add("f4")
-		temp5 = Nothing
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
 		If ConnectionType = "PHP" Then
 			Dim strmXml As New StringReader(XMLString)
 			Try
@@ -138,14 +135,13 @@ Partial Public Class MainForm
 				MessageBox.Show("READ XML error - check the error log in Settings-->Debug! (" & e.Message & ")")
 			End Try
 		Else
-			Dim temp6n, row As DataRow
-			For Each row_loopTemp6 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp6
-				temp6n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp6n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp6n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			mySQLDataTableB.Active = False : mySQLDataTableB.Clear() : mySQLDataTableB.Constraints.Clear() : mySQLDataTableB.Columns.Clear() : mySQLDataTableB.Reset()
 		End If
@@ -163,15 +159,14 @@ Partial Public Class MainForm
 		End If
 		ds.Tables(root).Reset()
 		ds.Tables(root).Columns.Clear()
-		Dim temp7 As DataColumnCollection
-		temp7 = ds.Tables(root).Columns
-		temp7.Add("f1")
-		temp7.Add("f2")
-		temp7.Add("f3")
-		temp7.Add("f4")
-		temp7.Add("f5")
-		temp7.Add("f6")
-		temp7 = Nothing
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
+		columns.Add("f5")
+		columns.Add("f6")
 		If ConnectionType = "PHP" Then
 			Dim strmXml As New StringReader(XMLString)
 			Try
@@ -180,14 +175,13 @@ Partial Public Class MainForm
 				MessageBox.Show("READ XML error - check the error log in Settings-->Debug! (" & e.Message & ")")
 			End Try
 		Else
-			Dim temp8n, row As DataRow
-			For Each row_loopTemp8 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp8
-				temp8n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp8n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp8n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			mySQLDataTableB.Active = False : mySQLDataTableB.Clear() : mySQLDataTableB.Constraints.Clear() : mySQLDataTableB.Columns.Clear() : mySQLDataTableB.Reset()
 		End If
@@ -207,53 +201,52 @@ Partial Public Class MainForm
 		End If
 		ds.Tables(root).Reset()
 		ds.Tables(root).Columns.Clear()
-		Dim temp9 As DataColumnCollection
-		temp9 = ds.Tables(root).Columns
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
 		' The caption calls below address these columns by position, so adding, removing or
 		' reordering columns here must be matched there.
-		temp9.Add("f1")
-		temp9.Add("f2")
-		temp9.Add("f3")
-		temp9.Add("f4")
-		temp9.Add("f5")
-		temp9.Add("f6")
-		temp9.Add("f7")
-		temp9.Add("f8")
-		temp9.Add("f9")
-		temp9.Add("f10")
-		temp9.Add("f11")
-		temp9.Add("f12")
-		temp9.Add("f13")
-		temp9.Add("f14")
-		temp9.Add("f15")
-		temp9.Add("f16")
-		temp9.Add("f17")
-		temp9.Add("f18")
-		temp9.Add("f19")
-		temp9.Add("f20")
-		temp9.Add("f21")
-		temp9.Add("f22")
-		temp9.Add("f23")
-		temp9.Add("f24")
-		temp9.Add("f25")
-		temp9.Add("f26")
-		temp9.Add("f27")
-		temp9.Add("f28")
-		temp9.Add("f29")
-		temp9.Add("f30")
-		temp9.Add("f31")
-		temp9.Add("f32")
-		temp9.Add("f33")
-		temp9.Add("f34")
-		temp9.Add("f35")
-		temp9.Add("f36")
-		temp9.Add("f37")
-		temp9.Add("f38")
-		temp9.Add("f39")
-		temp9.Add("f40")
-		temp9.Add("f41")
-		temp9.Add("f42")
-		temp9 = Nothing
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
+		columns.Add("f5")
+		columns.Add("f6")
+		columns.Add("f7")
+		columns.Add("f8")
+		columns.Add("f9")
+		columns.Add("f10")
+		columns.Add("f11")
+		columns.Add("f12")
+		columns.Add("f13")
+		columns.Add("f14")
+		columns.Add("f15")
+		columns.Add("f16")
+		columns.Add("f17")
+		columns.Add("f18")
+		columns.Add("f19")
+		columns.Add("f20")
+		columns.Add("f21")
+		columns.Add("f22")
+		columns.Add("f23")
+		columns.Add("f24")
+		columns.Add("f25")
+		columns.Add("f26")
+		columns.Add("f27")
+		columns.Add("f28")
+		columns.Add("f29")
+		columns.Add("f30")
+		columns.Add("f31")
+		columns.Add("f32")
+		columns.Add("f33")
+		columns.Add("f34")
+		columns.Add("f35")
+		columns.Add("f36")
+		columns.Add("f37")
+		columns.Add("f38")
+		columns.Add("f39")
+		columns.Add("f40")
+		columns.Add("f41")
+		columns.Add("f42")
 		If ConnectionType = "PHP" Then
 			Dim strmXml As New StringReader(XMLString)
 			Try
@@ -262,14 +255,13 @@ Partial Public Class MainForm
 				MessageBox.Show(MLString.ml_string(768, "READ XML error - check the error log in Settings-->Debug! (") & e.Message & ")")
 			End Try
 		Else
-			Dim temp10n, row As DataRow
-			For Each row_loopTemp10 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp10
-				temp10n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp10n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp10n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			mySQLDataTableB.Active = False : mySQLDataTableB.Clear() : mySQLDataTableB.Constraints.Clear() : mySQLDataTableB.Columns.Clear() : mySQLDataTableB.Reset()
 
@@ -351,19 +343,18 @@ Partial Public Class MainForm
 		Else
 			ds.Tables.Add(root)
 		End If
-		Dim temp11 As DataColumnCollection
-		temp11 = ds.Tables(root).Columns
-		temp11.Add("f1")
-		temp11.Add("f2")
-		temp11.Add("f3")
-		temp11.Add("f4")
-		temp11.Add("f5")
-		temp11.Add("f6")
-		temp11.Add("f7")
-		temp11.Add("f8")
-		temp11.Add("f9")
-		temp11.Add("f10")
-		temp11 = Nothing
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
+		columns.Add("f5")
+		columns.Add("f6")
+		columns.Add("f7")
+		columns.Add("f8")
+		columns.Add("f9")
+		columns.Add("f10")
 		If ConnectionType = "PHP" Then
 			Dim strmXml As New StringReader(XMLString)
 			Try
@@ -372,14 +363,13 @@ Partial Public Class MainForm
 				MessageBox.Show(MLString.ml_string(768, "READ XML error - check the error log in Settings-->Debug! (") & e.Message & ")")
 			End Try
 		Else
-			Dim temp12n, row As DataRow
-			For Each row_loopTemp12 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp12
-				temp12n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp12n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp12n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			mySQLDataTableB.Active = False : mySQLDataTableB.Clear() : mySQLDataTableB.Constraints.Clear() : mySQLDataTableB.Columns.Clear() : mySQLDataTableB.Reset()
 		End If
@@ -395,17 +385,16 @@ Partial Public Class MainForm
 		Else
 			ds.Tables.Add(root)
 		End If
-		Dim temp13 As DataColumnCollection
-		temp13 = ds.Tables(root).Columns
-		temp13.Add("f1")
-		temp13.Add("f2")
-		temp13.Add("f3")
-		temp13.Add("f4")
-		temp13.Add("f5")
-		temp13.Add("f6")
-		temp13.Add("f7")
-		temp13.Add("f8")
-		temp13 = Nothing
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
+		columns.Add("f5")
+		columns.Add("f6")
+		columns.Add("f7")
+		columns.Add("f8")
 		If ConnectionType = "PHP" Then
 			Dim strmXml As New StringReader(XMLString)
 			Try
@@ -414,14 +403,13 @@ Partial Public Class MainForm
 				MessageBox.Show(MLString.ml_string(768, "READ XML error - check the error log in Settings-->Debug! (") & e.Message & ")")
 			End Try
 		Else
-			Dim temp14n, row As DataRow
-			For Each row_loopTemp14 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp14
-				temp14n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp14n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp14n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			mySQLDataTableB.Active = False : mySQLDataTableB.Clear() : mySQLDataTableB.Constraints.Clear() : mySQLDataTableB.Columns.Clear() : mySQLDataTableB.Reset()
 		End If
@@ -437,16 +425,15 @@ Partial Public Class MainForm
 		Else
 			ds.Tables.Add(root)
 		End If
-		Dim temp15 As DataColumnCollection
-		temp15 = ds.Tables(root).Columns
-		temp15.Add("f1")
-		temp15.Add("f2")
-		temp15.Add("f3")
-		temp15.Add("f4")
-		temp15.Add("f5")
-		temp15.Add("f6")
-		temp15.Add("f7")
-		temp15 = Nothing
+		Dim columns As DataColumnCollection
+		columns = ds.Tables(root).Columns
+		columns.Add("f1")
+		columns.Add("f2")
+		columns.Add("f3")
+		columns.Add("f4")
+		columns.Add("f5")
+		columns.Add("f6")
+		columns.Add("f7")
 
 		If ConnectionType = "PHP" Then
 			Dim strmXml As New StringReader(XMLString)
@@ -456,14 +443,13 @@ Partial Public Class MainForm
 				MessageBox.Show(MLString.ml_string(768, "READ XML error - check the error log in Settings-->Debug! (") & e.Message & ")")
 			End Try
 		Else
-			Dim temp16n, row As DataRow
-			For Each row_loopTemp16 As DataRow In mySQLDataTableB.Rows
-				row = row_loopTemp16
-				temp16n = ds.Tables(root).NewRow()
+			Dim newRow As DataRow
+			For Each row As DataRow In mySQLDataTableB.Rows
+				newRow = ds.Tables(root).NewRow()
 				For ColumnCount As Integer = 0 To mySQLDataTableB.Columns.Count - 1
-					temp16n(ColumnCount) = row(ColumnCount)
+					newRow(ColumnCount) = row(ColumnCount)
 				Next
-				ds.Tables(root).Rows.Add(temp16n)
+				ds.Tables(root).Rows.Add(newRow)
 			Next
 			mySQLDataTableB.Active = False : mySQLDataTableB.Clear() : mySQLDataTableB.Constraints.Clear() : mySQLDataTableB.Columns.Clear() : mySQLDataTableB.Reset()
 		End If
