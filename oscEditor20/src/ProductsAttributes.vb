@@ -337,7 +337,7 @@ Public Class ProductsAttributes
                 End Try
                 'Delete Row in MySQL
                 Try
-                    ' With no clicked row, e.Handled keeps the grid row, so grid and database stay
+                    ' With no focused row, e.Handled keeps the grid row, so grid and database stay
                     ' in step.
                     If AttrNbr = "" Then
                         MessageBox.Show("Please select attribute by clicking on an attribute row before deleting")
