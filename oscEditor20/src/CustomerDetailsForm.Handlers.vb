@@ -51,10 +51,15 @@ Partial Public Class CustomerDetailsForm
         Try
             Dim sqlstring As String = "INSERT INTO " & sql_table & " (" & sql_columns & ") VALUES ('" & custgender & "','" & custfirstname & "','" & custlastname & "','" & custbirth & "','" & custemail & "'," & custadrid & ",'" & custphone & "','" & custfax & "','" & custpass & "','" & custnewsl & "')"
             System.Windows.Forms.MessageBox.Show(sqlstring)
+            MainForm.LastInsertID = ""
             MainForm.ShowMessages(0, sqlstring, "insert", 0)
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show("Error insert part 1:" & ex.Message)
         End Try
+        If MainForm.LastInsertID = "" Then ' no customer id, so no address may be attached to another customer
+            System.Windows.Forms.MessageBox.Show("Error insert part 1: no customer id")
+            Exit Sub
+        End If
         custid = MainForm.LastInsertID
         Console.Write(vbCrLf & " Custid " & custid)
 

@@ -395,6 +395,7 @@ Public Class CustomersForm
       If e.Column.Name = "colf10" Then
         va = "customers_password"
         TableName = "" & MainForm.TablePrefix & "customers"
+        NewValue = New DataHash.MD5().Encrypt(NewValue)
         va_c = "'"
         va_o = ""
       End If
@@ -547,8 +548,8 @@ Public Class CustomersForm
     'We have to take only 2 bytes off our salt text Hash value
     sSalt = SaltValue.Substring(0, 2)
     Console.Write("Salt " & sSalt & vbCrLf)
-    'Add sSalt to our SaltText, and then get the Hash of that sub-string
-    HashText = sSalt & SaltText
+    'Add sSalt to our SourceText, and then get the Hash of that sub-string
+    HashText = sSalt & SourceText
     'Encode the SourceText byte array with in the HashText string (include sSalt!)
     HashValue = (Convert.ToBase64String(Md5.ComputeHash(Ue.GetBytes(HashText))))
     'Attach sSalt to the Hash value string

@@ -97,7 +97,9 @@ Public Class CustomersOrdersTests
                 set2("f4", "Doe-Smith")
                 set2("f5", "1985-03-04")
                 set2("f11", "1")
+                set2("f10", "letmein")
                 Assert.Equal("Doe-Smith|1985-03-04|1", Shop.Scalar("select concat_ws('|',customers_lastname,date(customers_dob),customers_newsletter) from customers where customers_id=2"))
+                Assert.Equal(1L, CLng(Shop.Scalar("select customers_password=concat(md5(concat(substring_index(customers_password,':',-1),'letmein')),':',substring_index(customers_password,':',-1)) from customers where customers_id=2")))
                 ClickRow(f, f.gcCustomers, 1)
                 Dim v = Grid(f.vgCustomersDetails)
                 v(1, 6).Value = "9 Elm Road"
@@ -105,7 +107,7 @@ Public Class CustomersOrdersTests
                 Assert.Equal("9 Elm Road|81", Shop.Scalar("select concat_ws('|',entry_street_address,entry_country_id) from address_book where address_book_id=2"))
             End Using
         Finally
-            Shop.Scalar("update customers set customers_lastname='Doe',customers_dob='1975-11-23',customers_newsletter='0' where customers_id=2")
+            Shop.Scalar("update customers set customers_lastname='Doe',customers_dob='1975-11-23',customers_newsletter='0',customers_password='5f4dcc3b5aa765d61d8327deb882cf99' where customers_id=2")
             Shop.Scalar("update address_book set entry_street_address='1 Main Street',entry_country_id=223 where address_book_id=2")
         End Try
     End Sub
@@ -142,16 +144,31 @@ Public Class CustomersOrdersTests
         MainForm.TablePrefix = "missing_"
         Try
             Using d As New Dialogs
-                Try
-                    AddAnna()
-                Catch ex As TargetInvocationException ' the failed INSERT leaves no id to read
-                End Try
+                AddAnna()
             End Using
             Assert.Equal(0L, CLng(Shop.Scalar("select count(*) from customers where customers_lastname='Neu'")))
         Finally
             MainForm.TablePrefix = ""
             Application.OpenForms.OfType(Of CustomerDetailsForm).ToList().ForEach(Sub(c) c.Dispose())
             Shop.Scalar("delete from customers where customers_lastname='Neu'")
+            Shop.Scalar("delete from address_book where entry_street_address='Hauptstr. 5'")
+        End Try
+    End Sub
+
+    ''' <summary>When the shop refuses the new customer, the address goes to no customer of an earlier insert.</summary>
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub AddCustomerRefusedAttachesNoAddress(ct As String)
+        Shop.Use(ct)
+        MainForm.LastInsertID = "1" ' left by an earlier insert
+        Shop.Scalar("rename table customers to customers_away")
+        Try
+            Using d As New Dialogs
+                AddAnna().Dispose()
+                Assert.True(d.Said("no customer id"))
+            End Using
+            Assert.Equal(0L, CLng(Shop.Scalar("select count(*) from address_book where entry_street_address='Hauptstr. 5'")))
+        Finally
+            Shop.Scalar("rename table customers_away to customers")
             Shop.Scalar("delete from address_book where entry_street_address='Hauptstr. 5'")
         End Try
     End Sub
