@@ -177,23 +177,28 @@ Public Class ProductDetailsForm
         End If
 
         ' Empty fields are stored as 0, and an empty model is stored as an empty string.
-        If tbWeight.Text <> "" Then
-            ' Text is converted to Double implicitly. Non-numeric text throws here, outside any
-            ' Try, so no insert runs.
-            Weight = tbWeight.Text
-        Else
-            Weight = 0
-        End If
-        If tbQuantity.Text <> "" Then
-            Quantity = tbQuantity.Text
-        Else
-            Quantity = 0
-        End If
-        If tbPrice.Text <> "" Then
-            Price = tbPrice.Text
-        Else
-            Price = 0
-        End If
+        Try
+            If tbWeight.Text <> "" Then
+                ' Text is converted to Double implicitly. Non-numeric text throws here, the Catch
+                ' below shows it, and no insert runs.
+                Weight = tbWeight.Text
+            Else
+                Weight = 0
+            End If
+            If tbQuantity.Text <> "" Then
+                Quantity = tbQuantity.Text
+            Else
+                Quantity = 0
+            End If
+            If tbPrice.Text <> "" Then
+                Price = tbPrice.Text
+            Else
+                Price = 0
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Error insert part 1:" & ex.Message)
+            Exit Sub
+        End Try
         If tbModel.Text <> "" Then
             Model = tbModel.Text
         Else
@@ -205,19 +210,24 @@ Public Class ProductDetailsForm
             Manufacturer = 0
         End If
 
-        cValue = "'" & EscapeSql(Model) & "'," & Weight & "," & Status & "," & Price & "," & Quantity & "," & Manufacturer & "," & TaxClass
+        cValue = "'" & EscapeSql(Model) & "'," & MainForm.FixNumber(Weight) & "," & Status & "," & MainForm.FixNumber(Price) & "," & Quantity & "," & Manufacturer & "," & TaxClass
 
         Try
             insertSql = "INSERT INTO " & cTable & " (" & cField & ") VALUES (" & cValue & ")"
             Console.Write(vbCrLf & insertSql)
 
+            MainForm.LastInsertID = ""
             MainForm.ShowMessages(0, insertSql, "insert", 0)
 
         Catch ex As Exception
             MessageBox.Show("Error insert part 1:" & ex.Message)
         End Try
-        ' This is read even when the products insert above threw. The category and description
-        ' inserts both use it as products_id.
+        ' A failed products insert leaves no id, and nothing may be attached to another product.
+        ' The category and description inserts both use it as products_id.
+        If MainForm.LastInsertID = "" Then
+            MessageBox.Show("Error insert part 1: no product id")
+            Exit Sub
+        End If
         MyLastInsertID = CInt(MainForm.LastInsertID)
         Console.Write("LastInsert: " & MyLastInsertID)
 
