@@ -249,46 +249,45 @@ Partial Public Class MainForm
         AddFieldsRefCountTotal = 0
         Try
             If MainForm.ProductsAddFieldActive(0) = True And MainForm.ProductsAddFieldName(0) <> "" Then
-                ' Product extra fields get fixed grid indexes 23 to 32 by array slot, whether or
-                ' not earlier slots are active. The data columns above are numbered only by how
-                ' many active fields came first.
-                ColumnName(23, ProductsAddFieldCaption(0), 7, 0)
+                ' Product extra fields get grid index 23 plus the count of active fields before
+                ' them, as the data columns above are numbered.
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(0), 7, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(1) = True And MainForm.ProductsAddFieldName(1) <> "" Then
-                ColumnName(24, ProductsAddFieldCaption(1), 8, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(1), 8, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(2) = True And MainForm.ProductsAddFieldName(2) <> "" Then
-                ColumnName(25, ProductsAddFieldCaption(2), 9, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(2), 9, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(3) = True And MainForm.ProductsAddFieldName(3) <> "" Then
-                ColumnName(26, ProductsAddFieldCaption(3), 10, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(3), 10, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(4) = True And MainForm.ProductsAddFieldName(4) <> "" Then
-                ColumnName(27, ProductsAddFieldCaption(4), 11, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(4), 11, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(5) = True And MainForm.ProductsAddFieldName(5) <> "" Then
-                ColumnName(28, ProductsAddFieldCaption(5), 12, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(5), 12, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(6) = True And MainForm.ProductsAddFieldName(6) <> "" Then
-                ColumnName(29, ProductsAddFieldCaption(6), 13, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(6), 13, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(7) = True And MainForm.ProductsAddFieldName(7) <> "" Then
-                ColumnName(30, ProductsAddFieldCaption(7), 14, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(7), 14, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(8) = True And MainForm.ProductsAddFieldName(8) <> "" Then
-                ColumnName(31, ProductsAddFieldCaption(8), 15, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(8), 15, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
             If MainForm.ProductsAddFieldActive(9) = True And MainForm.ProductsAddFieldName(9) <> "" Then
-                ColumnName(32, ProductsAddFieldCaption(9), 16, 0)
+                ColumnName(23 + AddFieldsRefCountTotal, ProductsAddFieldCaption(9), 16, 0)
                 AddFieldsRefCountTotal = AddFieldsRefCountTotal + 1
             End If
 

@@ -53,10 +53,11 @@ Partial Public Class ProductsForm
 
             If e.Row.Name = "rowf1" Then
                 dbColumn = "categories_id"
-                ' The where clause uses only products_id, so every category row of this product is
-                ' set to the new category.
+                ' A product linked to several categories has one row per category here, and only
+                ' its link to the category being browsed is moved.
                 tName = "" + MainForm.TablePrefix + "products_to_categories"
                 sqlQuote = ""
+                If MainForm.ds.Tables("Products").Select("[f2] = '" & ProductNbr & "' and [f19] = '" & MainForm.Language & "'").Length > 1 Then languageClause = " and categories_id=" & MainForm.CategoryNbr
                 UpdateGC("Products", "f2", ProductNbr, "f1", dbValue)
             End If
 
@@ -454,7 +455,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf35" Then
                 If MainForm.AddFieldsRefCount > 11 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(11, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f35", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -467,7 +468,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf36" Then
                 If MainForm.AddFieldsRefCount > 12 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(12, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f36", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -480,7 +481,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf37" Then
                 If MainForm.AddFieldsRefCount > 13 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(13, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f37", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -493,7 +494,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf38" Then
                 If MainForm.AddFieldsRefCount > 14 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(14, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f38", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -506,7 +507,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf39" Then
                 If MainForm.AddFieldsRefCount > 15 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(15, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f39", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -519,7 +520,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf40" Then
                 If MainForm.AddFieldsRefCount > 16 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(16, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f40", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -532,7 +533,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf41" Then
                 If MainForm.AddFieldsRefCount > 17 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(17, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f41", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -545,7 +546,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf42" Then
                 If MainForm.AddFieldsRefCount > 18 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(18, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f42", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -558,7 +559,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf43" Then
                 If MainForm.AddFieldsRefCount > 19 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(19, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f43", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else
@@ -571,7 +572,7 @@ Partial Public Class ProductsForm
 
             ElseIf e.Row.Name = "rowf44" Then
                 If MainForm.AddFieldsRefCount > 20 Then
-                    dbColumn = MainForm.AddFieldsRef(MainForm.AddFieldsRefCountCounter, 0)
+                    dbColumn = MainForm.AddFieldsRef(20, 0)
                     UpdateGC("Products", "f2", ProductNbr, "f44", e.Value) 'prod models added 24072006
                     MainForm.AddFieldsRefCountCounter += 1
                 Else

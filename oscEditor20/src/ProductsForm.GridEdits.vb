@@ -222,16 +222,20 @@ Partial Public Class ProductsForm
 
             'SpecialsNewProductsPrice
             If e.Column.Name = "colf20" Then
-                dbColumn = "specials_new_products_price"
-                dbTable = "" & TablePrefix & "specials"
-                sqlQuote = ""
-                languageClause = ""
-                UpdateGC("Products", "f2", strProductID, "f20", CType(e.Value, String))
+                If IsNumeric(e.Value) = True Then
+                    dbColumn = "specials_new_products_price"
+                    dbTable = "" & TablePrefix & "specials"
+                    sqlQuote = ""
+                    languageClause = ""
+                    UpdateGC("Products", "f2", strProductID, "f20", CType(e.Value, String))
 
-                dbValue = FixNumber(dbValue)
-                If TaxInc = True Then
-                    dbValue = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
                     dbValue = FixNumber(dbValue)
+                    If TaxInc = True Then
+                        dbValue = CalculateGrossPrice(CType(e.Value, Decimal), taxClassId)
+                        dbValue = FixNumber(dbValue)
+                    End If
+                Else
+                    MessageBox.Show(ml_string(805, "Special Price has to be numeric"))
                 End If
 
             End If

@@ -246,8 +246,8 @@ Partial Public Class ProductsForm
                     If Not Long.TryParse(MainForm.ProductNbr, productId) Then Exit Try
 
                     ' The product row is deleted first, then its category links, then its
-                    ' descriptions. An exception stops the remaining deletes without a message,
-                    ' and the status caption then shows the last table that succeeded.
+                    ' descriptions. An exception stops the remaining deletes, is shown, and the
+                    ' local rows are kept.
                     tablename = MainForm.TablePrefix & "products"
                     idfield = "products_id"
                     update_sql = "delete from " & tablename & " where " & idfield & " = " & productId
@@ -270,6 +270,9 @@ Partial Public Class ProductsForm
                     Me.StatusBar1.Caption = "Product deleted."
 
                 Catch ex As Exception
+                    MessageBox.Show("Deletion error: " & ex.Message)
+                    e.Handled = True
+                    Exit Sub
                 End Try
 
                 Try

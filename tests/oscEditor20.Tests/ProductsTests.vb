@@ -86,6 +86,8 @@ Public Class ProductsTests
             Products.TreeList1.SelectedNode = Node("3")
             Products.GridView1.SetRowCellValue(Row("1"), Products.GridView1.Columns("f6"), "11.90")
             Assert.Equal(10D, CDec(Shop.Scalar("select products_price from products where products_id = 1")))
+            Products.GridView1.SetRowCellValue(Row("1"), Products.GridView1.Columns("f20"), "soon")
+            Assert.True(Answers.Said("Special Price has to be numeric"))
             ClickRow("3", "1")
             EditDetail("rowf20", "11.90")
             Assert.Equal(10D, CDec(Shop.Scalar("select specials_new_products_price from specials where products_id = 1")))
@@ -214,6 +216,42 @@ Public Class ProductsTests
         End Try
     End Sub
 
+    ''' <summary>A product in two categories moves only its link to the category being browsed.</summary>
+    <Fact>
+    Public Sub DetailGridMovesOneCategoryLinkOfAProductInTwo()
+        Shop.Scalar("insert into products_to_categories values (1, 4)")
+        Try
+            Load("Direct")
+            ClickRow("3", "1")
+            EditDetail("rowf1", "2")
+            Assert.Equal("2,4", Q("select group_concat(categories_id order by categories_id) from products_to_categories where products_id = 1"))
+        Finally
+            Shop.Scalar("delete from products_to_categories where products_id = 1")
+            Shop.Scalar("insert into products_to_categories values (1, 3)")
+        End Try
+    End Sub
+
+    ''' <summary>An active product field after an inactive slot is the first extra data column, and its caption goes there.</summary>
+    <Fact>
+    Public Sub ExtraProductFieldCaptionSitsOverItsDataColumn()
+        Dim kept = MainForm.frmProductsGrid, treeBound = MainForm.TreelistLoaded
+        Shop.Scalar("alter table products add extra2 varchar(32)")
+        MainForm.ProductsAddFieldActive(1) = True : MainForm.ProductsAddFieldName(1) = "extra2" : MainForm.ProductsAddFieldCaption(1) = "Second"
+        MainForm.frmProductsGrid = New ProductsForm ' grids built with the extra column
+        MainForm.TreelistLoaded = False
+        Products = MainForm.frmProductsGrid
+        Try
+            Load("Direct")
+            Assert.Equal("Second", Products.GridView1.Columns("f24").Caption)
+        Finally
+            MainForm.ProductsAddFieldActive(1) = False : MainForm.ProductsAddFieldName(1) = Nothing : MainForm.ProductsAddFieldCaption(1) = Nothing
+            MainForm.frmProductsGrid = kept
+            MainForm.TreelistLoaded = treeBound
+            Products.Dispose()
+            Shop.Scalar("alter table products drop extra2, ALGORITHM=COPY")
+        End Try
+    End Sub
+
     <Theory, InlineData("Direct"), InlineData("PHP")>
     Public Sub AddProductWithOneTabPerLanguage(connectionType As String)
         Load(connectionType)
@@ -243,6 +281,57 @@ Public Class ProductsTests
             For Each t In {"products", "products_to_categories", "products_description"}
                 Shop.Scalar("delete from " & t & " where products_id = " & id)
             Next
+        End Try
+    End Sub
+
+    ''' <summary>Fills the new-product dialog's model and weight and presses Add; shown modeless, so its message boxes get answered.</summary>
+    Private Sub AddProduct(model As String, weight As String)
+        Products.TreeList1.SelectedNode = Node("3")
+        Using p As New ProductDetailsForm
+            p.Show()
+            p.tbModel.Text = model : p.tbWeight.Text = weight
+            p.btnAddProduct.PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>A weight typed with the culture's decimal comma is stored as that number; text that is no number is refused.</summary>
+    <Fact>
+    Public Sub AddProductReadsTheWeightInTheUsersCulture()
+        Load("Direct")
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            AddProduct("W-COMMA", "0,5")
+            Assert.Equal(0.5D, CDec(Shop.Scalar("select products_weight from products where products_model = 'W-COMMA'")))
+            AddProduct("W-TEXT", "heavy")
+            Assert.True(Answers.Said("Error insert part 1"))
+            Assert.Equal(0L, CLng(Shop.Scalar("select count(*) from products where products_model = 'W-TEXT'")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            For Each t In {"products_to_categories", "products_description"}
+                Shop.Scalar("delete from " & t & " where products_id in (select products_id from products where products_model like 'W-%')")
+            Next
+            Shop.Scalar("delete from products where products_model like 'W-%'")
+        End Try
+    End Sub
+
+    ''' <summary>When the shop refuses the new product, nothing is attached to the product of an earlier insert.</summary>
+    <Theory, InlineData("Direct"), InlineData("PHP")>
+    Public Sub AddProductRefusedAttachesNothingToAnEarlierProduct(connectionType As String)
+        Load(connectionType)
+        Dim before = Count("", "3")
+        MainForm.LastInsertID = "3" ' left by an earlier insert
+        Shop.Scalar("rename table products to products_away")
+        Try
+            AddProduct("REFUSED", "")
+        Finally
+            Shop.Scalar("rename table products_away to products")
+        End Try
+        Try
+            Assert.True(Answers.Said("no product id"))
+            Assert.Equal(before, Count("", "3"))
+        Finally
+            Shop.Scalar("delete from products_to_categories where products_id = 3 and categories_id = 3")
         End Try
     End Sub
 
