@@ -9,7 +9,7 @@ Partial Public Class OrdersForm
 
         Dim myrpt As New DevExpress.XtraReports.UI.XtraReport
         myrpt.DataSource = MainForm.ds.Tables("Orders")
-        myrpt.DataMember = "ProductAttributes"
+        myrpt.DataMember = ""
 
         Dim bncustomer As New DevExpress.XtraReports.UI.DetailBand
         bncustomer.Name = "DetailsOrder"
